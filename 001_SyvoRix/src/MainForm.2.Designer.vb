@@ -1,0 +1,56 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStripMainForm As System.Windows.Forms.MenuStrip
+    Friend WithEvents StatusStripMainForm As System.Windows.Forms.StatusStrip
+    Friend WithEvents DataToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OptionsTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AboutTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolTipMainForm As System.Windows.Forms.ToolTip
+    Friend WithEvents dgvMain As System.Windows.Forms.DataGridView
+    Friend WithEvents OpenDatabaseTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents VACDCollectionTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CDCollectionTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DVDCollectionTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LPCollectionTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CassetteCollectionTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP3CollectionTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WishlistsTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AudioOriginalTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AudioCustomTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VideoOriginalTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VideoCustomTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WLAudioTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WLVideoTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AddNewRecordTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeleteRecordTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents LookupWishlistItemTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ListEditorTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WLAllTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WLSelectTSCB As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents lblStatusFilterIndex As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents MP3ManagerTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExportTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PrintPreviewDialogMain As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents PrintDialogMain As System.Windows.Forms.PrintDialog
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditRecordTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BatchEditorTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StatisticsTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WordDocumentTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExcelWorkbookTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextFileTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lblStatusLoadMain As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents HelpProviderMain As System.Windows.Forms.HelpProvider
+    Friend WithEvents lblStatusExportMain As System.Windows.Forms.ToolStripStatusLabel
+End Class

@@ -1,0 +1,57 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BackupTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FolderBrowserDialogMain As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents OpenFileDialogMain As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents SortTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PrintDocumentMain As System.Drawing.Printing.PrintDocument
+    Friend WithEvents lblStatusRecordsMain As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents cmnuMainDGV As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cmnuMainDGVCopyTitle As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmnuMainDGVSearch As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AudioTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VideoTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WLElimTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CatNrTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CassDiscTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator16 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator15 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator19 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents FeedbackTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DupCheckTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsbRecordAdd As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbRecordEdit As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbRecordDelete As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbExport As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbSort As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbPrint As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbStatistics As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbListMan As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbDownloadMan As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbBatchEdit As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator17 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbWishLookup As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbDupCheck As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbHelp As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbCustDB As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tstextFind As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents tsbExit As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tssbFind As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents tsmiFindSimilar As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiFindExact As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiFindEqual As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator18 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsmiAdvSearch As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMainForm As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripButtonSpaceRight As System.Windows.Forms.ToolStripButton
+End Class

@@ -1,0 +1,55 @@
+Partial Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblLoadedDB As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripButtonSpaceLeft As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripMain As System.Windows.Forms.ToolStrip
+    Friend WithEvents tssbOpen As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents tsmiVACD As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiCD As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiDVD As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiLP As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiCassette As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiCompressed As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiWishlist As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator21 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsmiCustomDB As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tslAppIcon As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripSeparator22 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator20 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CustDBCollectionTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tslAppLogo As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripSeparator23 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CustDBTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator24 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsmiSearchCustomDB As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbDBBackup As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents tsmiDBAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator25 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsmiDBMain As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiDBCustom As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WebTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator26 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents UpdateTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator27 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents lblStatusCheckUpdate As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents DBBackupAllTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator28 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents DBBackupMainTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DBBackupCustTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ActivateTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator29 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator30 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsmiBackupSettings As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator31 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents DBBackupSettingsTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VACheckTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tssbOptions As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents tsmiCatNum As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiWLEliminate As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiCassToDisc As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmiVACheck As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator32 As System.Windows.Forms.ToolStripSeparator
+End Class

@@ -1,0 +1,57 @@
+Partial Class frmBatchEdit
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblBatchYear As System.Windows.Forms.Label
+    Friend WithEvents lblBatchDistrLabel As System.Windows.Forms.Label
+    Friend WithEvents lblBatchGenre As System.Windows.Forms.Label
+    Friend WithEvents lblBatchSort As System.Windows.Forms.Label
+    Friend WithEvents lblBatchSearch As System.Windows.Forms.Label
+    Friend WithEvents lblBatchCategory As System.Windows.Forms.Label
+    Friend WithEvents cbBatchDistrLabel As System.Windows.Forms.ComboBox
+    Friend WithEvents cbBatchGenre As System.Windows.Forms.ComboBox
+    Friend WithEvents cbBatchSort As System.Windows.Forms.ComboBox
+    Friend WithEvents cbBatchCategory As System.Windows.Forms.ComboBox
+    Friend WithEvents cbBatchYear As System.Windows.Forms.ComboBox
+    Friend WithEvents ToolTipBatchEdit As System.Windows.Forms.ToolTip
+    Friend WithEvents SplitContainerBatchEdit As System.Windows.Forms.SplitContainer
+    Friend WithEvents cbBatchChoosePhrase As System.Windows.Forms.ComboBox
+    Friend WithEvents txtBatchEditPhrase As System.Windows.Forms.TextBox
+    Friend WithEvents cbBatchChooseCol As System.Windows.Forms.ComboBox
+    Friend WithEvents lblBatchEditPhrase As System.Windows.Forms.Label
+    Friend WithEvents lblBatchChooseCol As System.Windows.Forms.Label
+    Friend WithEvents dgvBatchEdit As System.Windows.Forms.DataGridView
+    Friend WithEvents StatusStripBatch As System.Windows.Forms.StatusStrip
+    Friend WithEvents lblStatusLoadBatch As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripBatch As System.Windows.Forms.ToolStrip
+    Friend WithEvents tsbBatchSpace1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tslBatchMain As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents tsbBatchHelp As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbBatchUpdate As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbBatchSelect As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbBatchExport As System.Windows.Forms.ToolStripButton
+    Friend WithEvents cbBatchSearch As System.Windows.Forms.ComboBox
+    Friend WithEvents lblStatusRecordsBatch As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents tsbBatchClose As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tslBatchDB As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents lblStatusExportBatch As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lblBatchTapeCnt As System.Windows.Forms.Label
+    Friend WithEvents cbBatchTapeCnt As System.Windows.Forms.ComboBox
+    Friend WithEvents cbBatchVidCat As System.Windows.Forms.ComboBox
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsbBatchSearch As System.Windows.Forms.ToolStripButton
+    Friend WithEvents lblBatchVidCat As System.Windows.Forms.Label
+    Friend WithEvents lblStatusBatchSelected As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents MenuStripBatchEdit As System.Windows.Forms.MenuStrip
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DataToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BatchCloseTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BatchSearchTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BatchExportTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BatchSelectTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BatchUpdateTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BatchHelpTSMI As System.Windows.Forms.ToolStripMenuItem
+End Class

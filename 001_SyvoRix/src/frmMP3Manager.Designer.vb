@@ -1,0 +1,52 @@
+Partial Class frmMP3Manager
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuStripDownloadMan As System.Windows.Forms.MenuStrip
+    Friend WithEvents FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP3OpenTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP3CloseTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP3HelpTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP3AboutTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StatusStripDownloadMan As System.Windows.Forms.StatusStrip
+    Friend WithEvents dgvMP3 As System.Windows.Forms.DataGridView
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents FolderBrowserDialogDownload As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents ToolTipMP3Manager As System.Windows.Forms.ToolTip
+    Friend WithEvents lblStatusMP3BarFileCount As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents BackgroundWorkerFindFiles As System.ComponentModel.BackgroundWorker
+    Friend WithEvents DataToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MP3ExportTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents WordDocumentToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExcelWorkbookToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextFileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MP3AboutAudioFileFormatsTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BackgroundWorkerImportFile As System.ComponentModel.BackgroundWorker
+    Friend WithEvents MP3EraseTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents lblStatusMP3General As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lblStatusMP3Load As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents lblStatusMP3BarDataType As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents MP3AboutVideoFileFormatsTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP3EraseAudioTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP3EraseVideoTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP3EraseRejectsTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents MP3SwitchDBTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP3AudioDBOpenTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP3VideoDBOpenTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP3SearchTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP3SelectAllTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP3ImportTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP3AudioRejectsTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP3DuplicatesTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MP3ExceptionsTSMI As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripDownload As System.Windows.Forms.ToolStrip
+    Friend WithEvents tsbMP3Space1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsbMP3Space2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tslDLMain As System.Windows.Forms.ToolStripLabel
+End Class

@@ -1,0 +1,103 @@
+Module modWinVersion
+    ''' <summary>
+    ''' Returns "Windows 7", "Vista", "XP" or an empty string by searching the WMI
+    ''' Win32_OperatingSystem caption. When the query returns several items, only the last caption
+    ''' is kept.
+    ''' </summary>
+    Public Function WinFamily() As String
+        Dim strComputer As String = "."
+        Dim objWMIService As Object
+        Dim objItems As Object
+        Dim objItem As Object
+        Dim sAccum As String
+        Dim strWinGeneration As String
+        objWMIService = GetObject("winmgmts:\\" & strComputer & "\root\cimv2")
+        objItems = objWMIService.ExecQuery("Select * from Win32_OperatingSystem")
+        sAccum = ""
+        strWinGeneration = ""
+        For Each objItem In objItems
+            sAccum = Convert.ToString(objItem.Caption)
+        Next
+        ' This test runs first, so any caption containing the character 7 gives "Windows 7" even
+        ' if it also names Vista or XP.
+        If InStr(1, sAccum, "7", CompareMethod.Text) Then
+            strWinGeneration = "Windows 7"
+        ElseIf InStr(1, sAccum, "Vista", CompareMethod.Text) Then
+            strWinGeneration = "Vista"
+        ElseIf InStr(1, sAccum, "XP", CompareMethod.Text) Then
+            strWinGeneration = "XP"
+        End If
+        objWMIService = Nothing
+        objItems = Nothing
+
+        Return strWinGeneration
+
+    End Function
+
+    ''' <summary>
+    ''' Sets strAppData from Environment.OSVersion. XP builds the Documents and Settings path, Vista
+    ''' and 7 use the ApplicationData special folder, and "Unknown" clears it. Any other detected
+    ''' name leaves strAppData unchanged.
+    ''' </summary>
+    Public Sub WinVersion()
+
+        Dim ws As OperatingSystem = Environment.OSVersion
+
+        Dim macaw As String = ""
+        Select Case ws.Platform
+            Case PlatformID.Win32Windows
+                Select Case ws.Version.Minor
+                    Case 0
+                        macaw = "Windows 95"
+                    Case 10
+                        macaw = ws.Version.Revision.ToString
+                    Case 90
+                        macaw = "Windows Me"
+                End Select
+            Case PlatformID.Win32NT
+                Select Case ws.Version.Major
+                    Case 3
+                        macaw = "Windows NT 3.51"
+                    Case 4
+                        macaw = "Windows NT 4.0"
+                    Case 5
+                        Select Case ws.Version.Minor
+                            Case 0
+                                macaw = "Windows 2000"
+                            Case 1
+                                macaw = "Windows XP"
+                            Case 2
+                                macaw = "Windows Server 2003"
+                        End Select
+                    Case 6
+                        Select Case ws.Version.Minor
+
+                            Case 0
+                                macaw = "Windows Vista"
+
+                            Case 1
+                                macaw = "Windows 7"
+                        End Select
+
+                    ' An NT major version 6 with a minor other than 0 or 1 leaves macaw empty
+                    ' rather than "Unknown", so strAppData keeps its previous value.
+                    Case Else
+                        macaw = "Unknown"
+                End Select
+            Case Else
+                macaw = "Unknown"
+        End Select
+
+        If macaw = "Windows XP" Then
+            strAppData = "C:\Documents and Settings\" & Environment.UserName & "\Application Data"
+
+        ElseIf macaw = "Windows Vista" Or macaw = "Windows 7" Then
+            strAppData = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
+
+        ElseIf macaw = "Unknown" Then
+            strAppData = ""
+
+        End If
+
+    End Sub
+End Module
