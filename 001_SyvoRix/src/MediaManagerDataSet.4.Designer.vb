@@ -4,9 +4,576 @@ Option Explicit On
 Partial Public Class MediaManagerDataSet
     Inherits Global.System.Data.DataSet
     
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
     Partial Public Class Cassette_Video_CustomDataTable
         Inherits Global.System.Data.DataTable
         Implements Global.System.Collections.IEnumerable
+        
+        Private columnID As Global.System.Data.DataColumn
+        
+        Private columnHeading As Global.System.Data.DataColumn
+        
+        Private columnTitle1 As Global.System.Data.DataColumn
+        
+        Private columnArtist1 As Global.System.Data.DataColumn
+        
+        Private columnTitle2 As Global.System.Data.DataColumn
+        
+        Private columnArtist2 As Global.System.Data.DataColumn
+        
+        Private columnTitle3 As Global.System.Data.DataColumn
+        
+        Private columnArtist3 As Global.System.Data.DataColumn
+        
+        Private columnTitle4 As Global.System.Data.DataColumn
+        
+        Private columnArtist4 As Global.System.Data.DataColumn
+        
+        Private columnTitle5 As Global.System.Data.DataColumn
+        
+        Private columnArtist5 As Global.System.Data.DataColumn
+        
+        Private columnTitle6 As Global.System.Data.DataColumn
+        
+        Private columnArtist6 As Global.System.Data.DataColumn
+        
+        Private columnTitle7 As Global.System.Data.DataColumn
+        
+        Private columnArtist7 As Global.System.Data.DataColumn
+        
+        Private columnTitle8 As Global.System.Data.DataColumn
+        
+        Private columnArtist8 As Global.System.Data.DataColumn
+        
+        Private columnTitle9 As Global.System.Data.DataColumn
+        
+        Private columnArtist9 As Global.System.Data.DataColumn
+        
+        Private columnTitle10 As Global.System.Data.DataColumn
+        
+        Private columnArtist10 As Global.System.Data.DataColumn
+        
+        Private columnTitle11 As Global.System.Data.DataColumn
+        
+        Private columnArtist11 As Global.System.Data.DataColumn
+        
+        Private columnTitle12 As Global.System.Data.DataColumn
+        
+        Private columnArtist12 As Global.System.Data.DataColumn
+        
+        Private columnTitle13 As Global.System.Data.DataColumn
+        
+        Private columnArtist13 As Global.System.Data.DataColumn
+        
+        Private columnTitle14 As Global.System.Data.DataColumn
+        
+        Private columnArtist14 As Global.System.Data.DataColumn
+        
+        Private columnTitle15 As Global.System.Data.DataColumn
+        
+        Private columnArtist15 As Global.System.Data.DataColumn
+        
+        Private columnTitle16 As Global.System.Data.DataColumn
+        
+        Private columnArtist16 As Global.System.Data.DataColumn
+        
+        Private columnTitle17 As Global.System.Data.DataColumn
+        
+        Private columnArtist17 As Global.System.Data.DataColumn
+        
+        Private columnTitle18 As Global.System.Data.DataColumn
+        
+        Private columnArtist18 As Global.System.Data.DataColumn
+        
+        Private columnTitle19 As Global.System.Data.DataColumn
+        
+        Private columnArtist19 As Global.System.Data.DataColumn
+        
+        Private columnTitle20 As Global.System.Data.DataColumn
+        
+        Private columnArtist20 As Global.System.Data.DataColumn
+        
+        Private columnComments As Global.System.Data.DataColumn
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event Cassette_Video_CustomRowChanging As Cassette_Video_CustomRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event Cassette_Video_CustomRowChanged As Cassette_Video_CustomRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event Cassette_Video_CustomRowDeleting As Cassette_Video_CustomRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event Cassette_Video_CustomRowDeleted As Cassette_Video_CustomRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Cassette_Video_Custom"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnID
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property HeadingColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHeading
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Title1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTitle1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Artist1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArtist1
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Title2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTitle2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Artist2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArtist2
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Title3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTitle3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Artist3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArtist3
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Title4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTitle4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Artist4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArtist4
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Title5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTitle5
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Artist5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArtist5
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Title6Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTitle6
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Artist6Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArtist6
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Title7Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTitle7
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Artist7Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArtist7
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Title8Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTitle8
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Artist8Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArtist8
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Title9Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTitle9
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Artist9Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArtist9
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Title10Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTitle10
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Artist10Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArtist10
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Title11Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTitle11
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Artist11Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArtist11
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Title12Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTitle12
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Artist12Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArtist12
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Title13Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTitle13
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Artist13Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArtist13
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Title14Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTitle14
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Artist14Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArtist14
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Title15Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTitle15
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Artist15Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArtist15
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Title16Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTitle16
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Artist16Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArtist16
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Title17Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTitle17
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Artist17Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArtist17
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Title18Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTitle18
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Artist18Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArtist18
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Title19Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTitle19
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Artist19Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArtist19
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Title20Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTitle20
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property Artist20Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArtist20
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property CommentsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnComments
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Default Public ReadOnly Property Item(ByVal index As Integer) As Cassette_Video_CustomRow
+            Get
+                Return CType(Me.Rows(index),Cassette_Video_CustomRow)
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Cassette_Video_CustomDataTable = CType(MyBase.Clone,Cassette_Video_CustomDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Cassette_Video_CustomDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnID = MyBase.Columns("ID")
+            Me.columnHeading = MyBase.Columns("Heading")
+            Me.columnTitle1 = MyBase.Columns("Title1")
+            Me.columnArtist1 = MyBase.Columns("Artist1")
+            Me.columnTitle2 = MyBase.Columns("Title2")
+            Me.columnArtist2 = MyBase.Columns("Artist2")
+            Me.columnTitle3 = MyBase.Columns("Title3")
+            Me.columnArtist3 = MyBase.Columns("Artist3")
+            Me.columnTitle4 = MyBase.Columns("Title4")
+            Me.columnArtist4 = MyBase.Columns("Artist4")
+            Me.columnTitle5 = MyBase.Columns("Title5")
+            Me.columnArtist5 = MyBase.Columns("Artist5")
+            Me.columnTitle6 = MyBase.Columns("Title6")
+            Me.columnArtist6 = MyBase.Columns("Artist6")
+            Me.columnTitle7 = MyBase.Columns("Title7")
+            Me.columnArtist7 = MyBase.Columns("Artist7")
+            Me.columnTitle8 = MyBase.Columns("Title8")
+            Me.columnArtist8 = MyBase.Columns("Artist8")
+            Me.columnTitle9 = MyBase.Columns("Title9")
+            Me.columnArtist9 = MyBase.Columns("Artist9")
+            Me.columnTitle10 = MyBase.Columns("Title10")
+            Me.columnArtist10 = MyBase.Columns("Artist10")
+            Me.columnTitle11 = MyBase.Columns("Title11")
+            Me.columnArtist11 = MyBase.Columns("Artist11")
+            Me.columnTitle12 = MyBase.Columns("Title12")
+            Me.columnArtist12 = MyBase.Columns("Artist12")
+            Me.columnTitle13 = MyBase.Columns("Title13")
+            Me.columnArtist13 = MyBase.Columns("Artist13")
+            Me.columnTitle14 = MyBase.Columns("Title14")
+            Me.columnArtist14 = MyBase.Columns("Artist14")
+            Me.columnTitle15 = MyBase.Columns("Title15")
+            Me.columnArtist15 = MyBase.Columns("Artist15")
+            Me.columnTitle16 = MyBase.Columns("Title16")
+            Me.columnArtist16 = MyBase.Columns("Artist16")
+            Me.columnTitle17 = MyBase.Columns("Title17")
+            Me.columnArtist17 = MyBase.Columns("Artist17")
+            Me.columnTitle18 = MyBase.Columns("Title18")
+            Me.columnArtist18 = MyBase.Columns("Artist18")
+            Me.columnTitle19 = MyBase.Columns("Title19")
+            Me.columnArtist19 = MyBase.Columns("Artist19")
+            Me.columnTitle20 = MyBase.Columns("Title20")
+            Me.columnArtist20 = MyBase.Columns("Artist20")
+            Me.columnComments = MyBase.Columns("Comments")
+        End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _

@@ -351,7 +351,7 @@ Partial Public Class frmDBManager
                 ' none, in which case the whole path is kept. Example: "C:\Pics\a.jpg" has length
                 ' 13 with its last "\" at 8, so Right takes 5 characters, "a.jpg".
                 intFileNameStart = InStrRev(strImageSource, "\")
-                strImageFileName = Right(strImageSource, Len(strImageSource) - intFileNameStart)
+                strImageFileName = Microsoft.VisualBasic.Right(strImageSource, Len(strImageSource) - intFileNameStart)
                 ' Only the file name is kept. Two sources with the same name in different folders
                 ' therefore map to the same destination, hence the replace prompt below.
                 strImageDestination = strAppData & strImageFolder & strImageFileName

@@ -24,6 +24,8 @@ Public Class frmDisclaimer
 
     Private Sub frmDisclaimer_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        lblDisclaimerText.Text = strDisclaimerText
+
     End Sub
 
     Private Sub btnDisclaimerAccept_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDisclaimerAccept.Click

@@ -48,7 +48,7 @@ Partial Public Class MainForm
 		If blnMainform_Loading = True Then
 			Thread.Sleep(500)	'for alt tab display - to hopefully allow removal of an extra blank screen to appear
 			If My.Settings.StartupCheckUpdate = True Then
-				If HasInternetConnection("http://www.microsoft.com/") = True Then AMM_Update()
+				If HasInternetConnection("http://www.microsoft.com/") = True Then CheckForUpdates.AMM_Update()
 			End If
 
 			Call User_Legal_Status()
@@ -75,7 +75,7 @@ Partial Public Class MainForm
 				' Cleared before the check, so an activation raised during AMM_Update does not
 				' start it again.
 				blnUpdateAutoCheck = False
-				If HasInternetConnection("http://www.microsoft.com/") = True Then AMM_Update()
+				If HasInternetConnection("http://www.microsoft.com/") = True Then CheckForUpdates.AMM_Update()
 				lblStatusCheckUpdate.Text = ""
 				Me.Refresh()
 			ElseIf My.Settings.StartupCheckUpdate = False Then		'already run so reset

@@ -35,9 +35,9 @@ Module modWinVersion
     End Function
 
     ''' <summary>
-    ''' Sets strAppData from Environment.OSVersion. XP builds the Documents and Settings path, Vista
-    ''' and 7 use the ApplicationData special folder, and "Unknown" clears it. Any other detected
-    ''' name leaves strAppData unchanged.
+    ''' Sets strAppData from Environment.OSVersion. XP builds the Documents and Settings path, Vista,
+    ''' 7 and Unix (Mono) use the ApplicationData special folder, and any other "Unknown" clears
+    ''' it. Any other detected name leaves strAppData unchanged.
     ''' </summary>
     Public Sub WinVersion()
 
@@ -91,7 +91,7 @@ Module modWinVersion
         If macaw = "Windows XP" Then
             strAppData = "C:\Documents and Settings\" & Environment.UserName & "\Application Data"
 
-        ElseIf macaw = "Windows Vista" Or macaw = "Windows 7" Then
+        ElseIf macaw = "Windows Vista" Or macaw = "Windows 7" Or ws.Platform = PlatformID.Unix Then
             strAppData = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
 
         ElseIf macaw = "Unknown" Then
