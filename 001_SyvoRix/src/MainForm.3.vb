@@ -308,7 +308,7 @@ Partial Public Class MainForm
         'Collection has been identified so print it
         MainPrintStart()
 	End Sub
-	Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitTSMI.Click
+	Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitTSMI.Click, tsbExit.Click
 		'Close the program
 		ProgramExit()
 	End Sub
