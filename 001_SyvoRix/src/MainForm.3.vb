@@ -347,6 +347,21 @@ Partial Public Class MainForm
         End If
         Me.Close()
     End Sub
+	Private Sub PlayTSMI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlayTSMI.Click, tsbPlay.Click, cmnuMainDGVPlay.Click
+		'Play the compressed media files of the loaded index
+		strWMPEvent = "1"
+		WMP_Support_Check(strWMPEvent)
+	End Sub
+	Private Sub AddToListTSMI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddToListTSMI.Click, cmnuMainDGVAddToList.Click
+		strWMPEvent = "2"
+		WMP_Support_Check(strWMPEvent)
+	End Sub
+	Private Sub DeletePlaylistTSMI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeletePlaylistTSMI.Click
+		'Delete the temporary playlist files the player saved
+		SplashScreenWait.Show()
+		Remove_Playlists()
+		SplashScreenWait.Close()
+	End Sub
 	Private Sub BackupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackupTSMI.Click
         'Backup the custom db
         DB_Backup()

@@ -75,12 +75,6 @@ Public Class frmTagEditor
     Inherits Form
 End Class
 
-'Issue 9
-Public Class SplashScreenWait
-    Inherits Form
-    Friend lblSplashWaitProgress As Label
-End Class
-
 'Issue 10
 Public Class frmCustomDB
     Inherits Form

@@ -1,0 +1,111 @@
+Public Class PlayerTests
+
+    ''' <summary>A short MP3 (silent MPEG-1 Layer III frames) with an ID3v2 artist and title.</summary>
+    Private Shared Function MakeMp3(ByVal strName As String, ByVal strArtist As String, ByVal strTitle As String) As String
+        Dim strPath As String = Path.Combine(strAppData, strName)
+        Dim frame(416) As Byte
+        frame(0) = &HFF : frame(1) = &HFB : frame(2) = &H90
+        Using fs As New FileStream(strPath, FileMode.Create)
+            For i As Integer = 1 To 40
+                fs.Write(frame, 0, frame.Length)
+            Next
+        End Using
+        Using f As TagLib.File = TagLib.File.Create(strPath)
+            f.Tag.Performers = {strArtist}
+            f.Tag.Title = strTitle
+            f.Save()
+        End Using
+        Return strPath
+    End Function
+
+    ''' <summary>Puts the files into the compressed audio index and opens it in the main grid.</summary>
+    Private Shared Sub OpenAudioIndex(ByVal ParamArray strFiles As String())
+        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & strApplicationPath & "/amm_main_db.mdb")
+            cn.Open()
+            For Each strFile As String In strFiles
+                Using cmd As New Mono.Data.Sqlite.SqliteCommand("INSERT INTO MP3Col (TrackTitle, TrackArtist, FilePath) VALUES ('t', @a, @p)", cn)
+                    cmd.Parameters.AddWithValue("@a", Path.GetFileName(strFile))
+                    cmd.Parameters.AddWithValue("@p", strFile)
+                    cmd.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+        DB_MP3_Open()
+    End Sub
+
+    <Fact>
+    Public Sub PlayOpensThePlayerWithTheIndexFiles()
+        RunProgram(Sub()
+                       StartProgram()
+                       OpenAudioIndex(MakeMp3("a.mp3", "Ann Artist", "First Song"), MakeMp3("b.mp3", "Bob Band", "Second Song"))
+
+                       Forms.MainForm.PlayTSMI.PerformClick()
+
+                       With Forms.frmPlayer
+                           Assert.True(.Visible)
+                           Assert.Equal(2, .listPlay.Items.Count)
+                           Assert.Equal(WMPLib.WMPPlayState.wmppsPlaying, .WMPlayer.playState)
+                           Assert.StartsWith("Now playing: ", .tsslStatusPlayer.Text)
+                       End With
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AddToListAppendsToThePlayingList()
+        RunProgram(Sub()
+                       StartProgram()
+                       OpenAudioIndex(MakeMp3("a.mp3", "Ann Artist", "First Song"), MakeMp3("b.mp3", "Bob Band", "Second Song"), MakeMp3("c.mp3", "Cat", "Third"))
+                       Forms.MainForm.PlayTSMI.PerformClick()
+                       Forms.MainForm.dgvMain.Rows(1).Selected = True
+
+                       Forms.MainForm.AddToListTSMI.PerformClick()
+
+                       Assert.Equal(4, Forms.frmPlayer.listPlay.Items.Count)
+                       Assert.Equal(4, Forms.frmPlayer.WMPlayer.currentPlaylist.count)
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PlayWithAMissingFileSaysSo()
+        RunProgram(Sub()
+                       StartProgram()
+                       OpenAudioIndex(Path.Combine(strAppData, "gone.mp3"))
+
+                       Forms.MainForm.PlayTSMI.PerformClick()
+
+                       Assert.False(Forms.frmPlayer.Visible)
+                       Assert.Contains(Dialogs, Function(d) d.Contains("The media file(s) could not be found."))
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AddToListWithNoRowSelectedAddsNothing()
+        RunProgram(Sub()
+                       StartProgram()
+                       OpenAudioIndex(MakeMp3("a.mp3", "Ann Artist", "First Song"))
+
+                       Forms.MainForm.AddToListTSMI.PerformClick()
+
+                       Assert.False(Forms.frmPlayer.Visible)
+                       Assert.Empty(Forms.frmPlayer.listPlay.Items)
+                       Assert.Contains(Dialogs, Function(d) d.StartsWith("Media Player Playlist Error"))
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DeletePlaylistFilesRemovesTheTemporaryPlaylists()
+        RunProgram(Sub()
+                       StartProgram()
+                       OpenAudioIndex(MakeMp3("a.mp3", "Ann Artist", "First Song"), MakeMp3("b.mp3", "Bob Band", "Second Song"))
+                       Forms.MainForm.PlayTSMI.PerformClick()
+                       Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
+                       Dim strPlaylists As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyMusic), "Playlists")
+                       Assert.NotEmpty(Directory.GetFiles(strPlaylists, "*tempListAMM*.wpl"))
+
+                       Forms.MainForm.DeletePlaylistTSMI.PerformClick()
+
+                       Assert.Empty(Directory.GetFiles(strPlaylists, "*tempListAMM*.wpl"))
+                   End Sub)
+    End Sub
+
+End Class
