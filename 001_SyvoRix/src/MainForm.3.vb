@@ -153,7 +153,7 @@ Partial Public Class MainForm
 		End If
 	End Sub
 
-	Private Sub DupCheckToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DupCheckTSMI.Click
+	Private Sub DupCheckToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DupCheckTSMI.Click, tsbDupCheck.Click
 		' The reset and the flag come before ConnectAllDB and Stats_GetAllSongs, so both are
 		' already in effect while those calls run.
 		Batch_Delete_Reset()
@@ -280,7 +280,7 @@ Partial Public Class MainForm
             DeleteRecord()
         End If
 	End Sub
-	Private Sub ListEditorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListEditorTSMI.Click
+	Private Sub ListEditorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListEditorTSMI.Click, tsbListMan.Click
 		'Opens list editor
 		With lblStatusLoadMain
 			.Text = "Opening Resource Lists..."
@@ -322,8 +322,38 @@ Partial Public Class MainForm
         End If
 	End Sub
 
-	Private Sub BatchEditorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BatchEditorTSMI.Click
+	Private Sub BatchEditorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BatchEditorTSMI.Click, tsbBatchEdit.Click
         Open_Batch_Editor()
+	End Sub
+	Private Sub Open_Batch_Editor()
+		'Open the batch editor; its Load clears the status again.
+		With lblStatusLoadMain
+			.Text = "Opening Batch Editor..."
+			.Image = My.Resources.status_wait_16
+			Me.Refresh()
+		End With
+		frmBatchEdit.ShowDialog()
+	End Sub
+	Private Sub tssbBatchDelete_ButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tssbBatchDelete.ButtonClick
+		'Pop up the batch delete options
+		tssbBatchDelete.ShowDropDown()
+	End Sub
+	Private Sub BatchDelActivateTSMI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BatchDelActivateTSMI.Click, tsmiBatchDelActivate.Click
+		'Allow several rows of the compressed audio or video index to be selected
+		Batch_Delete_Activate()
+	End Sub
+	Private Sub BatchDelSelectedTSMI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BatchDelSelectedTSMI.Click, tsmiBatchDelSelected.Click
+		'Delete the selected rows
+		blnBatchDelSelect = True
+		Batch_Delete_Prepare()
+	End Sub
+	Private Sub BatchDelCancelTSMI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BatchDelCancelTSMI.Click, tsmiBatchDelCancel.Click
+		Batch_Delete_Reset()
+	End Sub
+	Private Sub BatchDelEraseAllTSMI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BatchDelEraseAllTSMI.Click, tsmiBatchDelEraseAll.Click
+		'Erase the whole loaded compressed audio or video index
+		blnBatchDelAll = True
+		Batch_Delete_Prepare()
 	End Sub
 	Private Sub CustDBToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustDBTSMI.Click
 		'Open the custom db connector

@@ -153,6 +153,50 @@ Public Class frmSearchResults
         Call Delete_Duplicates()
     End Sub
 
+    ''' <summary>
+    ''' Deletes the selected duplicates by their ID from the compressed audio or video table, one
+    ''' database update per record as Delete_Audio_Video_Selected does, takes them out of the
+    ''' results and reloads the main grid. Rows of other databases are left alone.
+    ''' </summary>
+    Private Sub Delete_Duplicates()
+        Dim i As Integer
+        Try
+            With Me.dgvSearchResults
+                For i = .Rows.Count - 1 To 0 Step -1
+                    If .Rows(i).Selected Then
+                        strRecID = .Rows(i).Cells("ID").Value
+                        If .Rows(i).Cells("Database").Value = "MP3Col" Then
+                            dcDataCol(0) = g_dtMP3.Columns("ID")
+                            g_dtMP3.PrimaryKey = dcDataCol
+                            g_dtMP3.Rows.Find(strRecID).Delete()
+                            AddHandler g_daMP3.RowUpdated, AddressOf OnRowDelete
+                            g_daMP3.Update(g_dtMP3)
+                        ElseIf .Rows(i).Cells("Database").Value = "VideoCol" Then
+                            dcDataCol(0) = g_dtVideoCol.Columns("ID")
+                            g_dtVideoCol.PrimaryKey = dcDataCol
+                            g_dtVideoCol.Rows.Find(strRecID).Delete()
+                            AddHandler g_daVideoCol.RowUpdated, AddressOf OnRowDelete
+                            g_daVideoCol.Update(g_dtVideoCol)
+                        Else
+                            Continue For
+                        End If
+                        .Rows.RemoveAt(i)
+                    End If
+                Next
+            End With
+            Me.lblStatusRecordsSR.Text = CStr(Me.dgvSearchResults.RowCount) & " duplicate(s)."
+
+            'Refresh the main grid.
+            If MainForm.lblLoadedDB.Text = "Compressed Format Audio Index" Then
+                DB_MP3_Open()
+            ElseIf MainForm.lblLoadedDB.Text = "Compressed Format Video Index" Then
+                DB_Video_Open()
+            End If
+        Catch ex As Exception
+            MessageBox.Show("Error: " & ex.Message, "Duplicates Delete Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
 
     ''' <summary>
     ''' For inserted rows only, this reads the identity just generated and writes it into the row's

@@ -10,28 +10,6 @@ Module modPending
     Public Sub DeleteRecord()
     End Sub
 
-    'Issue 5: resource lists, batch editing and duplicates
-    Public Sub AddNewGenreAudio()
-    End Sub
-    Public Sub AddNewGenreVideo()
-    End Sub
-    Public Sub AddNewDistributor()
-    End Sub
-    Public Sub AddNewLabel()
-    End Sub
-    Public Sub AddNewException()
-    End Sub
-    Public Sub AddNewEra()
-    End Sub
-    Public Sub AddNewWishlist()
-    End Sub
-    Public Sub AddNewMediaType()
-    End Sub
-    Public Sub Delete_Duplicates()
-    End Sub
-    Public Sub Open_Batch_Editor()
-    End Sub
-
     'Issue 6: statistics
     Public Sub Stat_Specific_Collector(ByVal strFindWhat As String, ByVal strFindString As String, ByVal strColumn As String)
     End Sub
