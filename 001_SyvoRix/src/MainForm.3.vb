@@ -254,7 +254,7 @@ Partial Public Class MainForm
 		End With
 		Me.Refresh()
 	End Sub
-	Private Sub CustDBCollectionTSMI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustDBCollectionTSMI.Click
+	Private Sub CustDBCollectionTSMI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustDBCollectionTSMI.Click, tsmiCustomDB.Click
 		'Open the custom db connector
 		frmCustomDB.ShowDialog()
 	End Sub
@@ -325,9 +325,13 @@ Partial Public Class MainForm
 	Private Sub BatchEditorToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BatchEditorTSMI.Click
         Open_Batch_Editor()
 	End Sub
-	Private Sub CustDBToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustDBTSMI.Click
+	Private Sub CustDBToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustDBTSMI.Click, tsbCustDB.Click
 		'Open the custom db connector
 		frmCustomDB.ShowDialog()
+	End Sub
+	Private Sub tsmiSearchCustomDB_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmiSearchCustomDB.Click
+		'Search the custom databases
+		Search_Custom_DB()
 	End Sub
 	Private Sub StatisticsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatisticsTSMI.Click
 		'Open the Statistics Form

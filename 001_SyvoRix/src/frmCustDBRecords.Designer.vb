@@ -244,7 +244,7 @@ Partial Class frmCustDBRecords
         'frmCustDBRecords
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.Silver
         Me.CancelButton = Me.btnCustDBRecClose
         Me.ClientSize = New System.Drawing.Size(494, 272)

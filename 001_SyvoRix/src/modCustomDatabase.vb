@@ -183,7 +183,9 @@ Module modCustomDatabase
 
     End Sub
 
-    Public Sub Open_CDB_From_Mainform()
+    Public Sub Open_CDB_From_Mainform(ByVal sender As Object, ByVal e As EventArgs)
+        ' The clicked menu item's text is the database's display name.
+        strCDBMenuItemClicked = sender.Text
         Try
             If strCDBMenuItemClicked <> "" Then
                 strApplicationPath = strAppData & strAppName
@@ -232,6 +234,101 @@ Module modCustomDatabase
                 .Text = ""
                 .Image = My.Resources.AMM_main_watermark_48 'Reset the watermark image.
             End With
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' Lists in frmSearchResults every field of every custom database that contains the phrase in
+    ''' the main search box, ignoring case, as SearchAll's "Similar" search does: the database, the
+    ''' column, the field, the whole record and its hidden ID. frmSearchResults does not go to
+    ''' records from this mode.
+    ''' </summary>
+    Public Sub Search_Custom_DB()
+        Dim strSearchPhrase As String = MainForm.tstextFind.Text
+        Dim dtSearch As DataTable
+        Dim daSearch As OleDbDataAdapter
+        Dim strRecord As String
+        Dim i As Integer
+
+        Try
+            With MainForm.lblStatusEventWait
+                .Text = "Searching custom databases..."
+                .Image = My.Resources.status_wait_16
+            End With
+            MainForm.Refresh()
+
+            c_daCustDBName = New OleDbDataAdapter("Select * From cust_db_names ORDER BY DB_Name", c_cnADONetConnection)
+            c_cbCustDBName = New OleDbCommandBuilder(c_daCustDBName)
+            c_dtCustDBName.Clear()
+            c_daCustDBName.Fill(c_dtCustDBName)
+
+            With frmSearchResults.dgvSearchResults
+                .Rows.Clear()
+                .ColumnCount = 5
+                For Each drName As DataRow In c_dtCustDBName.Rows
+                    ' Each table is named from its display name as DB_Custom_Open names it.
+                    dtSearch = New DataTable
+                    daSearch = New OleDbDataAdapter("Select * From [" & Replace(Replace(LCase(drName("DB_Name")), " ", "_"), "]", "") & "] ORDER BY ID", c_cnADONetConnection)
+                    daSearch.Fill(dtSearch)
+
+                    For Each drRecord As DataRow In dtSearch.Rows
+                        strRecord = String.Join(" - ", drRecord.ItemArray.Skip(1))
+                        For i = 1 To dtSearch.Columns.Count - 1
+                            If InStr(drRecord(i).ToString, strSearchPhrase, CompareMethod.Text) > 0 Then
+                                .Rows.Add(drName("DB_Name"), dtSearch.Columns(i).ColumnName, drRecord(i).ToString, strRecord, drRecord("ID").ToString)
+                            End If
+                        Next i
+                    Next
+                Next
+            End With
+
+            ClearCustomDBNameConnections()
+
+            If frmSearchResults.dgvSearchResults.Rows.Count > 0 Then
+                ' frmSearchResults keys its custom database behaviour on this caption.
+                With frmSearchResults.tslSearchResultsMain
+                    .Text = "Custom Database Search Results"
+                    .Image = My.Resources.Search_results_48
+                End With
+
+                With frmSearchResults
+                    .lblStatusRecordsSR.Text = CStr(.dgvSearchResults.Rows.Count) & " record(s) total."
+                    .lblStatusPhraseSR.Text = "Search phrase: " & strSearchPhrase
+                End With
+
+                With frmSearchResults.dgvSearchResults
+                    .ColumnHeadersVisible = True
+                    .Columns(0).Name = "Database"
+                    .Columns(1).Name = "Category"
+                    .Columns(2).Name = "Found"
+                    .Columns(3).Name = "Record"
+                    .Columns(4).Name = "ID"
+                    .Columns("ID").Visible = False
+                    For i = 0 To 3
+                        .Columns(i).AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
+                    Next i
+                    .CurrentCell = Nothing
+                End With
+
+                If frmSearchResults.Visible = False Then
+                    frmSearchResults.Show()
+                Else
+                    frmSearchResults.WindowState = FormWindowState.Normal
+                End If
+            Else
+                MessageBox.Show("Records containing a phrase similar to '" & strSearchPhrase & "' were not found in any custom database.", _
+                                "Custom Database Search Results", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                frmSearchResults.Close()
+            End If
+
+            With MainForm.lblStatusEventWait
+                .Text = ""
+                .Image = Nothing
+            End With
+
+        Catch ex As Exception
+            MessageBox.Show("Error: " & ex.Message, "Custom Database Search Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
     End Sub

@@ -81,14 +81,3 @@ Public Class SplashScreenWait
     Friend lblSplashWaitProgress As Label
 End Class
 
-'Issue 10
-Public Class frmCustomDB
-    Inherits Form
-    Friend cbCDBSelect As ComboBox
-    Friend dgvCDBCreate As DataGridView
-    Friend btnCDBCreate, btnCDBAddCol, btnCDBColDataDelete, btnCDBIconRemove As Button
-    Friend txtCDBName, txtCDBColName As TextBox
-    Friend checkCDBColDataEdit, checkCDBIconUseForAll As CheckBox
-    Friend pbCDBIcon As PictureBox
-    Friend CustDBNewTSMI, tsmiCDBNew As ToolStripMenuItem
-End Class
