@@ -89,6 +89,18 @@ Namespace Global.System.Data.OleDb
             Command = New SqliteCommand(OleDbConnection.ToSqlite(cmdText), connection.Connection)
         End Sub
 
+        Friend Sub New(ByVal command As SqliteCommand)
+            Me.Command = command
+        End Sub
+
+        ' Jet's parameters are "?" marks filled in the order the values are added; SQLite binds
+        ' a named value to a "?" by that order too.
+        Public ReadOnly Property Parameters() As SqliteParameterCollection
+            Get
+                Return Command.Parameters
+            End Get
+        End Property
+
         Public Function ExecuteScalar() As Object
             Try
                 Return Command.ExecuteScalar()
@@ -119,6 +131,13 @@ Namespace Global.System.Data.OleDb
             Adapter = New SqliteDataAdapter(OleDbConnection.ToSqlite(selectCommandText), selectConnection.Connection)
             AddHandler Adapter.RowUpdated, AddressOf Adapter_RowUpdated
         End Sub
+
+        ' The adapter's SELECT, for its parameters.
+        Public ReadOnly Property SelectCommand() As OleDbCommand
+            Get
+                Return New OleDbCommand(Adapter.SelectCommand)
+            End Get
+        End Property
 
         Public Function Fill(ByVal dataTable As DataTable) As Integer
             Return Adapter.Fill(dataTable)

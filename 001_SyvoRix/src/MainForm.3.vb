@@ -185,7 +185,11 @@ Partial Public Class MainForm
         'Open the custom video cassette index
         DB_CassVidCus_Open()
 	End Sub
-	Private Sub VACDCollectionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VACDCollectionTSMI.Click
+	Private Sub tsmiCassette_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmiCassette.Click
+		'Choose the cassette index to open
+		frmCassetteOption.ShowDialog()
+	End Sub
+	Private Sub VACDCollectionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VACDCollectionTSMI.Click, tsmiVACD.Click
 		With Me
 			'Set to default values
 			.lblStatusRecordsMain.Text = ""
@@ -205,7 +209,7 @@ Partial Public Class MainForm
 		End With
 		Me.Refresh()
 	End Sub
-	Private Sub CDCollectionToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CDCollectionTSMI.Click
+	Private Sub CDCollectionToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CDCollectionTSMI.Click, tsmiCD.Click
 		With Me
 			'Set to default values
 			.lblStatusRecordsMain.Text = ""
@@ -221,7 +225,7 @@ Partial Public Class MainForm
 		End With
 		Me.Refresh()
 	End Sub
-	Private Sub DVDCollectionToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DVDCollectionTSMI.Click
+	Private Sub DVDCollectionToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DVDCollectionTSMI.Click, tsmiDVD.Click
 		With Me
 			'Set to default values
 			.lblStatusRecordsMain.Text = ""
@@ -238,7 +242,7 @@ Partial Public Class MainForm
 		End With
 		Me.Refresh()
 	End Sub
-	Private Sub LPVinylRecordCollectionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LPCollectionTSMI.Click
+	Private Sub LPVinylRecordCollectionToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LPCollectionTSMI.Click, tsmiLP.Click
 		With Me
 			'Set to default values
 			.lblStatusRecordsMain.Text = ""
@@ -258,11 +262,15 @@ Partial Public Class MainForm
 		'Open the custom db connector
 		frmCustomDB.ShowDialog()
 	End Sub
+	Private Sub tssbOpen_ButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles tssbOpen.ButtonClick
+		'Show the collections to open
+		tssbOpen.ShowDropDown()
+	End Sub
 	''' <summary>
 	''' An empty lblLoadedDB means no collection is loaded. Its text is also the key that decides
 	''' which editor opens.
 	''' </summary>
-	Private Sub NewRecordToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddNewRecordTSMI.Click
+	Private Sub NewRecordToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddNewRecordTSMI.Click, tsbRecordAdd.Click
 		'Check to see if a db has been loaded
         If (lblLoadedDB.Text = "") Then
             'no loaded db so do nothing
@@ -271,7 +279,7 @@ Partial Public Class MainForm
             AddNewRecord()
         End If
 	End Sub
-	Private Sub DeleteRecordToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteRecordTSMI.Click
+	Private Sub DeleteRecordToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteRecordTSMI.Click, tsbRecordDelete.Click
         'Check to see if a db has been loaded
         If (lblLoadedDB.Text = "") Then
             'no loaded db so do nothing
@@ -312,7 +320,7 @@ Partial Public Class MainForm
 		'Close the program
 		ProgramExit()
 	End Sub
-	Private Sub EditRecordToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditRecordTSMI.Click
+	Private Sub EditRecordToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditRecordTSMI.Click, tsbRecordEdit.Click
 		'Check to see if a db has been loaded
         If (lblLoadedDB.Text = "") Then
             'no loaded db so do nothing
@@ -396,6 +404,10 @@ Partial Public Class MainForm
         ' The parent menu is closed after a choice, because choosing an item in the combo box does
         ' not close it.
         DataToolStripMenuItem.HideDropDown()
+	End Sub
+	Private Sub tsmiWishlist_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmiWishlist.Click
+		'Choose the wishlists to open
+		frmWishlistOption.ShowDialog()
 	End Sub
 #End Region
 
@@ -523,6 +535,56 @@ Partial Public Class MainForm
 			End If
 		Catch ex As Exception
 			MessageBox.Show("Error: " & ex.Message, "Record Edit Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+		End Try
+	End Sub
+
+	Private Sub DeleteRecord()
+		Dim dtDelete As DataTable
+		Dim daDelete As OleDbDataAdapter
+
+		Try
+			'**VERIFY A RECORD HAS BEEN SELECTED**
+			If dgvMain.CurrentRow Is Nothing Then Exit Sub
+			intDGVRow = dgvMain.CurrentRow.Index
+			strRecID = Convert.ToString(dgvMain.Item("ID", intDGVRow).Value)
+			' The grid's empty new row has no ID, so there is nothing to delete.
+			If strRecID = "" Then Exit Sub
+
+			' The first two displayed fields name the record, e.g. "Nick Drake - Pink Moon".
+			If MessageBox.Show("Do you really want to delete this record?" & vbNewLine & vbNewLine & dgvMain.Item(1, intDGVRow).Value.ToString & " - " & dgvMain.Item(2, intDGVRow).Value.ToString, "Delete Record", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2) = Windows.Forms.DialogResult.No Then
+				Exit Sub
+			End If
+
+			'**Collection and data adapter of the loaded database**
+			dtDelete = Determine_LoadedDB_Table(lblLoadedDB.Text)
+			Select Case lblLoadedDB.Text
+				Case "Various Artists CD Collection Track Index" : daDelete = g_daCompSong
+				Case "CD Collection Index" : daDelete = g_daCDCol
+				Case "Video Disc Index" : daDelete = g_daDVDCol
+				Case "Vinyl Record Collection Index" : daDelete = g_daLPCol
+				Case "Compressed Format Audio Index" : daDelete = g_daMP3
+				Case "Compressed Format Video Index" : daDelete = g_daVideoCol
+				Case "Original Audio Cassette Index" : daDelete = g_daCassAudOri
+				Case "Original Video Cassette Index" : daDelete = g_daCassVidOri
+				Case "Custom Audio Cassette Index" : daDelete = g_daCassAudCus
+				Case "Custom Video Cassette Index" : daDelete = g_daCassVidCus
+				Case "Wishlists" : daDelete = g_daWishlists
+				Case Else 'Custom DB
+					dtDelete = c_dtCustomDB
+					daDelete = c_daCustomDB
+			End Select
+
+			'Find the record by its ID, delete it and apply the change to the database
+			dcDataCol(0) = dtDelete.Columns("ID")
+			dtDelete.PrimaryKey = dcDataCol
+			drDataRow = dtDelete.Rows.Find(strRecID)
+			drDataRow.Delete()
+			daDelete.Update(dtDelete)
+
+			'Display the main record count
+			lblStatusRecordsMain.Text = CStr(dgvMain.Rows.Count - 1) & " record(s) total."
+		Catch ex As Exception
+			MessageBox.Show("Error: " & ex.Message, "Record Delete Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 		End Try
 	End Sub
 

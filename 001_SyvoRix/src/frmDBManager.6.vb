@@ -298,6 +298,156 @@ Partial Public Class frmDBManager
         End Select
     End Sub
 
+    '----- Show the page of the loaded collection and, when editing, fill it from the selected record
+    Private Sub DetermineOpenDatabase()
+        Dim strPage As String = ""
+        Dim fsImageFile As FileStream
+
+        '----- Determine what is currently loaded
+        strLoadedDB = My.Forms.MainForm.lblLoadedDB.Text
+
+        Select Case strLoadedDB
+            Case "Various Artists CD Collection Track Index"
+                strPage = "tpCompSong"
+            Case "CD Collection Index"
+                strPage = "tpCDCol"
+            Case "Video Disc Index"
+                strPage = "tpDVDCol"
+            Case "Vinyl Record Collection Index"
+                strPage = "tpLPCol"
+            Case "Original Audio Cassette Index"
+                strPage = "tpCassAudOri"
+            Case "Original Video Cassette Index"
+                strPage = "tpCassVidOri"
+            Case "Wishlists"
+                strPage = "tpWishlist"
+        End Select
+
+        '----- Select the page while every page is enabled, then disable the others, so that
+        '----- tcDatabaseManager_Selecting keeps the user on this page
+        With tcDatabaseManager
+            For Each tpPage As TabPage In .TabPages
+                tpPage.Enabled = True
+            Next
+            If strPage <> "" Then .SelectedTab = .TabPages(strPage)
+            For Each tpPage As TabPage In .TabPages
+                tpPage.Enabled = (tpPage.Name = strPage)
+            Next
+        End With
+
+        '----- Adding a record starts from empty fields
+        If btnDBManUpdate.Enabled = False Then Exit Sub
+
+        '----- Fill the page from the record selected in the main screen; btnDBManUpdate writes it back
+        With My.Forms.MainForm.dgvMain.CurrentRow
+            Select Case strLoadedDB
+                Case "Various Artists CD Collection Track Index"
+                    txtVACompTitle.Text = .Cells("Song_Title").Value.ToString
+                    txtVACompArtist.Text = .Cells("Artist").Value.ToString
+                    cbVACompAlbum.Text = .Cells("Album").Value.ToString
+                    txtVACompComposer.Text = .Cells("Composer").Value.ToString
+                    ' The media number starts with the media code, e.g. "LP 2"; choosing the media
+                    ' type refills the number list with that code.
+                    Select Case Strings.Left(.Cells("Media_Nr").Value.ToString, 2)
+                        Case "LP"
+                            cbVACompMedType.Text = "Vinyl Record"
+                        Case "CT"
+                            cbVACompMedType.Text = "Cassette Tape"
+                        Case Else
+                            cbVACompMedType.Text = "Compact Disc"
+                    End Select
+                    cbVACompMedNr.Text = .Cells("Media_Nr").Value.ToString
+                    checkVACDPersRec.Checked = (.Cells("Personal_Rec").Value.ToString = "Yes")
+                Case "CD Collection Index"
+                    txtCDArtist.Text = .Cells("Artist").Value.ToString
+                    txtCDAlbum.Text = .Cells("Album").Value.ToString
+                    txtCDComposer.Text = .Cells("Composer").Value.ToString
+                    txtCDCatalogNr.Text = .Cells("Catalog_Number").Value.ToString
+                    cbCDDistributor.Text = .Cells("Distributor").Value.ToString
+                    cbCDGenre.Text = .Cells("Genre").Value.ToString
+                    cbCDCDQty.Text = .Cells("CD_Count").Value.ToString
+                    cbCDYear.Text = .Cells("Release_Year").Value.ToString
+                    cbCDCountry.Text = .Cells("Country").Value.ToString
+                    checkCDPersRec.Checked = (.Cells("Personal_Rec").Value.ToString = "Yes")
+                    checkCDCompilation.Checked = (.Cells("VA_Compilation").Value.ToString <> "")
+                Case "Video Disc Index"
+                    txtDVDStar.Text = .Cells("Starring").Value.ToString
+                    txtDVDTitle.Text = .Cells("Title").Value.ToString
+                    txtDVDDirProd.Text = .Cells("Director_Producer").Value.ToString
+                    txtDVDCatalogNr.Text = .Cells("Catalog_Number").Value.ToString
+                    cbDVDLabel.Text = .Cells("Label").Value.ToString
+                    cbDVDGenre.Text = .Cells("Genre").Value.ToString
+                    cbDVDQty.Text = .Cells("Disc_Count").Value.ToString
+                    cbDVDYear.Text = .Cells("Release_Year").Value.ToString
+                    cbDVDCountry.Text = .Cells("Country").Value.ToString
+                    cbDVDMediaType.Text = .Cells("Media_Type").Value.ToString
+                    cbDVDFilmRating.Text = .Cells("Rating").Value.ToString
+                    checkDVDPersRec.Checked = (.Cells("Personal_Rec").Value.ToString = "Yes")
+                Case "Vinyl Record Collection Index"
+                    txtLPArtist.Text = .Cells("Artist").Value.ToString
+                    txtLPAlbum.Text = .Cells("Album").Value.ToString
+                    txtLPComposer.Text = .Cells("Composer").Value.ToString
+                    txtLPCatalogNr.Text = .Cells("Catalog_Number").Value.ToString
+                    cbLPDistributor.Text = .Cells("Distributor").Value.ToString
+                    cbLPGenre.Text = .Cells("Genre").Value.ToString
+                    cbLPLPQty.Text = .Cells("LP_Count").Value.ToString
+                    cbLPYear.Text = .Cells("Release_Year").Value.ToString
+                    cbLPCountry.Text = .Cells("Country").Value.ToString
+                    cbLPDiameter.Text = .Cells("Diameter").Value.ToString
+                    cbLPRPM.Text = .Cells("RPM").Value.ToString
+                    checkLPCompilation.Checked = (.Cells("VA_Compilation").Value.ToString <> "")
+                Case "Original Audio Cassette Index"
+                    txtCassAuOrArtist.Text = .Cells("Artist").Value.ToString
+                    txtCassAuOrAlbum.Text = .Cells("Album").Value.ToString
+                    txtCassAuOrComposer.Text = .Cells("Composer").Value.ToString
+                    cbCassAuOrGenre.Text = .Cells("Genre").Value.ToString
+                    cbCassAuOrQty.Text = .Cells("Tape_Count").Value.ToString
+                    cbCassAuOrYear.Text = .Cells("Release_Year").Value.ToString
+                    cbCassAuOrCountry.Text = .Cells("Country").Value.ToString
+                    checkCassAuOrDiscStatus.Checked = (.Cells("On_Disc").Value.ToString <> "")
+                    checkCTCompilation.Checked = (.Cells("VA_Compilation").Value.ToString <> "")
+                Case "Original Video Cassette Index"
+                    txtCassViOrStar.Text = .Cells("Starring").Value.ToString
+                    txtCassViOrTitle.Text = .Cells("Title").Value.ToString
+                    txtCassViOrDirProd.Text = .Cells("Director_Producer").Value.ToString
+                    txtCassViOrDesc.Text = .Cells("Description").Value.ToString
+                    cbCassViOrLabel.Text = .Cells("Label").Value.ToString
+                    cbCassViOrGenre.Text = .Cells("Genre").Value.ToString
+                    cbCassViOrQty.Text = .Cells("Tape_Count").Value.ToString
+                    cbCassViOrYear.Text = .Cells("Release_Year").Value.ToString
+                    cbCassViOrCountry.Text = .Cells("Country").Value.ToString
+                    cbCassViOrRating.Text = .Cells("Rating").Value.ToString
+                    checkCassViOrDiscStatus.Checked = (.Cells("On_Disc").Value.ToString <> "")
+                Case "Wishlists"
+                    cbWLList.Text = .Cells("List_Name").Value.ToString
+                    ' The list's media type is set here, as the list's selection handler is off
+                    ' while the form opens.
+                    lblWLMedia.Text = .Cells("Media").Value.ToString
+                    txtWLArtist.Text = .Cells("Artist").Value.ToString
+                    txtWLTitle.Text = .Cells("Title").Value.ToString
+                    txtWLAlbum.Text = .Cells("Info").Value.ToString
+            End Select
+
+            '----- The stored review is kept unless the film review changes it before the update
+            If strLoadedDB = "Video Disc Index" Or strLoadedDB = "Original Video Cassette Index" Then
+                strReviewText = .Cells("Review").Value.ToString
+                strReviewSummary = .Cells("Summary").Value.ToString
+                If Not IsDBNull(.Cells("Stars").Value) Then intStarCount = .Cells("Stars").Value
+            End If
+
+            '----- The stored cover art; CopyImage leaves an unchanged path as it is
+            lblDBManPicPath.Text = .Cells("Cover_Art").Value.ToString
+            If lblDBManPicPath.Text <> "" AndAlso File.Exists(lblDBManPicPath.Text) Then
+                fsImageFile = New FileStream(lblDBManPicPath.Text, FileMode.Open, FileAccess.Read)
+                pbDBManager.BackgroundImageLayout = ImageLayout.Zoom
+                pbDBManager.BackgroundImage = Image.FromStream(fsImageFile)
+                fsImageFile.Dispose()
+                ' Image_Zoom opens the image from the dialog's file name.
+                OpenFileDialogDBMan.FileName = lblDBManPicPath.Text
+            End If
+        End With
+    End Sub
+
     '----- Reset the selected controls for CD Collection
     Private Sub btnDBManCDReset_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCDReset.Click
         With Me
@@ -347,10 +497,11 @@ Partial Public Class frmDBManager
             ' Removing the image relies on this.
             If Len(lblDBManPicPath.Text) > 0 Then
                 strImageSource = lblDBManPicPath.Text
-                ' InStrRev gives the 1-based position of the last backslash, or 0 when there is
-                ' none, in which case the whole path is kept. Example: "C:\Pics\a.jpg" has length
-                ' 13 with its last "\" at 8, so Right takes 5 characters, "a.jpg".
-                intFileNameStart = InStrRev(strImageSource, "\")
+                ' InStrRev gives the 1-based position of the last folder separator ("\" on
+                ' Windows, "/" on Linux), or 0 when there is none, in which case the whole path is
+                ' kept. Example: "C:\Pics\a.jpg" has length 13 with its last "\" at 8, so Right
+                ' takes 5 characters, "a.jpg".
+                intFileNameStart = InStrRev(strImageSource, Path.DirectorySeparatorChar)
                 strImageFileName = Microsoft.VisualBasic.Right(strImageSource, Len(strImageSource) - intFileNameStart)
                 ' Only the file name is kept. Two sources with the same name in different folders
                 ' therefore map to the same destination, hence the replace prompt below.

@@ -416,6 +416,123 @@ Module modDBOpenMain
 
 #End Region
 
+#Region "Wishlists"
+
+    ''' <summary>
+    '''     Wishlist items: all of them ("All"), one media type ("Audio" or "Video") or one named
+    '''     list ("List", or "" with the name in strUserList)
+    ''' </summary>
+    ''' <remarks>
+    '''     The filter is shown as "Filter: Audio", "Filter: Video" or "Filter: <list name>" in
+    '''     lblStatusFilterIndex, which Determine_Loaded_Database and frmDBManager read back.
+    ''' </remarks>
+    Public Sub DB_Wishlist_Open_All(ByVal strUserSelect As String, ByVal strUserList As String)
+
+        Dim intRightEdge As Integer, intIndex As Integer, intColEnd As Integer
+        Dim strFilterColumn As String = "", strFilter As String = ""
+
+        Try
+            'Clear main grid before every DB open
+            Call ClearDataGrid()
+
+            Select Case strUserSelect
+                Case "All"
+                    'No filter
+                Case "Audio", "Video"
+                    strFilterColumn = "Media"
+                    strFilter = strUserSelect
+                Case Else
+                    strFilterColumn = "List_Name"
+                    strFilter = strUserList
+            End Select
+
+            ' When blnNewRec is True, g_dtWishlists is rebound as it stands, without a query.
+            If blnNewRec = False Then
+                'fill dataset
+                If strFilterColumn = "" Then
+                    g_daWishlists = New OleDb.OleDbDataAdapter("Select * From WishlistData ORDER BY List_Name", m_cnADONetConnection)
+                Else
+                    g_daWishlists = New OleDb.OleDbDataAdapter("Select * From WishlistData WHERE " & strFilterColumn & " = ? ORDER BY List_Name", m_cnADONetConnection)
+                    g_daWishlists.SelectCommand.Parameters.AddWithValue(strFilterColumn, strFilter)
+                End If
+                g_cbWishlists = New OleDb.OleDbCommandBuilder(g_daWishlists)
+                ' The wishlists may already be loaded under another filter, and ClearDataGrid keeps
+                ' the loaded table, so its rows are dropped before the new ones are added.
+                g_dtWishlists.Clear()
+                g_daWishlists.Fill(g_dtWishlists)
+            End If
+            MainForm.dgvMain.DataSource = g_dtWishlists
+
+            With MainForm.dgvMain
+                .Columns("ID").Visible = False
+                .Columns("List_Name").DisplayIndex = 0
+                .Columns("Artist").DisplayIndex = 1
+                .Columns("Title").DisplayIndex = 2
+                .Columns("Info").DisplayIndex = 3
+                .Columns("Media").DisplayIndex = 4
+                .Columns("Cover_Art").Visible = False
+
+                ' Seven named fields, ID through Cover_Art, give indices 0 to 6.
+                intColEnd = 6
+
+                For intIndex = 0 To intColEnd
+                    If .Columns(intIndex).Visible = True Then
+                        .Columns(intIndex).AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
+                        intRightEdge += .Columns(intIndex).Width
+                    End If
+                Next
+
+                ' Cover_Art is hidden, so the fill goes to Media at intColEnd - 1.
+                If intRightEdge < .Width Then .Columns(intColEnd - 1).AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+
+            End With
+
+            With MainForm.lblLoadedDB
+                .Text = "Wishlists"
+                .Image = My.Resources.wishlist_32
+            End With
+
+            'Show the filter in the status strip; ClearDataGrid has emptied it
+            If strFilterColumn <> "" Then
+                MainForm.lblStatusFilterIndex.Text = "Filter: " & strFilter
+            End If
+
+            'Set db DD menu name and ctx menu name colors
+            Call Reset_DB_Name_Colors()
+            'Set db name DD menu color
+            With MainForm.tsmiWishlist
+                .BackColor = colDBBackColor
+                .ForeColor = colDBForeColor
+            End With
+            With MainForm.WishlistsTSMI
+                .BackColor = colDBBackColor
+                .ForeColor = colDBForeColor
+            End With
+
+        Catch exc As Exception
+            MessageBox.Show("Error: " & exc.Message, _
+                            "Wishlist Load Error", _
+                            MessageBoxButtons.OK, _
+                            MessageBoxIcon.Error
+                            )
+            Exit Sub
+        End Try
+
+        With MainForm
+            ' The caption follows the displayed columns after the list name, Artist and Title.
+            .cmnuMainDGVCopyTitle.Text = "Copy artist/title"
+            .cmnuMainDGVCopyTitle.Enabled = True
+            .cmnuMainDGVCopyAlbum.Enabled = False
+        End With
+
+        Call EnableButtons()
+
+        MainForm.dgvMain.Rows(0).Selected = False
+
+    End Sub
+
+#End Region
+
 #Region "Compress Audio & Video"
 
     ''' <summary>

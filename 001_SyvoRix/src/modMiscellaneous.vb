@@ -10,6 +10,10 @@ Module modMiscellaneous
 
             'Clear DataGridView for new search results
             With MainForm
+                ' A new row the grid has begun in its table (Mono's grid begins one when the first
+                ' record is added to an empty table) is cancelled, so that it is neither shown nor
+                ' saved once the table is bound again.
+                If .dgvMain.DataSource IsNot Nothing Then .BindingContext(.dgvMain.DataSource).CancelCurrentEdit()
                 ' The DataSource is unbound first because a data-bound DataGridView throws on
                 ' Rows.Clear().
                 .dgvMain.DataSource = Nothing
@@ -173,7 +177,7 @@ Module modMiscellaneous
             End Select
 
 
-            'Enable Export  Print buttons when the datagridview contains records
+            'Enable Export  Print and record edit buttons when the datagridview contains records
             If MainForm.dgvMain.RowCount > 0 AndAlso Len(MainForm.dgvMain.Rows(0).Cells(0).Value) > 0 Then
                 'Export as Word or text document
                 .ExportTSMI.Enabled = True
@@ -182,6 +186,11 @@ Module modMiscellaneous
                 .tsbPrint.Enabled = True
                 .WordDocumentTSMI.Enabled = True
                 .TextFileTSMI.Enabled = True
+                'Edit or delete the selected record
+                .tsbRecordEdit.Enabled = True
+                .EditRecordTSMI.Enabled = True
+                .tsbRecordDelete.Enabled = True
+                .DeleteRecordTSMI.Enabled = True
             End If
 
 

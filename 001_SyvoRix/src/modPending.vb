@@ -2,14 +2,6 @@
 ' its members out of this file and writes them for real where they belong.
 Module modPending
 
-    'Issue 4: records
-    Public Sub DB_Wishlist_Open_All(ByVal strUserSelect As String, ByVal strUserList As String)
-    End Sub
-    Public Sub DetermineOpenDatabase()
-    End Sub
-    Public Sub DeleteRecord()
-    End Sub
-
     'Issue 5: resource lists, batch editing and duplicates
     Public Sub AddNewGenreAudio()
     End Sub
@@ -64,16 +56,6 @@ Module modPending
     End Sub
 
 End Module
-
-'Issue 4
-Public Class frmCassetteManager
-    Inherits Form
-    Friend btnCassManAddNew, btnCassManUpdate, btnCassManAuCuCopyFile, btnCassManViCuCopyFile As Button
-    Friend lblCuAuCassID, lblCuViCassID As Label
-End Class
-Public Class frmTagEditor
-    Inherits Form
-End Class
 
 'Issue 10
 Public Class frmCustomDB
