@@ -62,6 +62,7 @@ Friend Module Harness
         OnDialog = Nothing
         m_cnADONetConnection.Close()
         c_cnADONetConnection.Close()
+        ResetGlobals()
         Registry.CurrentUser.DeleteSubKeyTree("Software\Rendaro", False)
         WinVersion()
         strApplicationPath = strAppData & strAppName
@@ -72,6 +73,18 @@ Friend Module Harness
         Next
         For Each strFile As String In Directory.GetFiles(source, "*", SearchOption.AllDirectories)
             File.Copy(strFile, strApplicationPath & strFile.Substring(source.Length))
+        Next
+    End Sub
+
+    ''' <summary>The program's globals as a new process has them: tables new, flags and texts cleared.</summary>
+    Private Sub ResetGlobals()
+        For Each field As FieldInfo In GetType(SyvoRix.modPending).Assembly.GetType("SyvoRix.modDeclarations").GetFields(BindingFlags.Public Or BindingFlags.Static)
+            If field.IsLiteral OrElse field.IsInitOnly Then Continue For
+            If field.FieldType Is GetType(DataTable) Then
+                field.SetValue(Nothing, New DataTable)
+            ElseIf field.FieldType Is GetType(Boolean) OrElse field.FieldType Is GetType(Integer) OrElse field.FieldType Is GetType(String) Then
+                field.SetValue(Nothing, If(field.FieldType Is GetType(String), Nothing, Activator.CreateInstance(field.FieldType)))
+            End If
         Next
     End Sub
 

@@ -2,14 +2,6 @@
 ' its members out of this file and writes them for real where they belong.
 Module modPending
 
-    'Issue 4: records
-    Public Sub DB_Wishlist_Open_All(ByVal strUserSelect As String, ByVal strUserList As String)
-    End Sub
-    Public Sub DetermineOpenDatabase()
-    End Sub
-    Public Sub DeleteRecord()
-    End Sub
-
     'Issue 6: statistics
     Public Sub Stat_Specific_Collector(ByVal strFindWhat As String, ByVal strFindString As String, ByVal strColumn As String)
     End Sub
@@ -42,14 +34,3 @@ Module modPending
     End Sub
 
 End Module
-
-'Issue 4
-Public Class frmCassetteManager
-    Inherits Form
-    Friend btnCassManAddNew, btnCassManUpdate, btnCassManAuCuCopyFile, btnCassManViCuCopyFile As Button
-    Friend lblCuAuCassID, lblCuViCassID As Label
-End Class
-Public Class frmTagEditor
-    Inherits Form
-End Class
-
