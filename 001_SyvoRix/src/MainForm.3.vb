@@ -129,11 +129,48 @@ Partial Public Class MainForm
         End Try
 	End Sub
 
-	Private Sub OptionsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionsTSMI.Click
+	Private Sub OptionsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionsTSMI.Click, tssbOptions.ButtonClick
         Clear_Panel_Selection()
 		blnOptionsGeneral = True
 		With frmOptions
 			.pnlOptionsGen.BringToFront()
+			.ShowDialog()
+		End With
+	End Sub
+	Private Sub CatNrTSMI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CatNrTSMI.Click, tsmiCatNum.Click
+		'Open the options on the catalog number page
+		Clear_Panel_Selection()
+		blnOptionsCatNr = True
+		With frmOptions
+			.pnlOptionsCat.BringToFront()
+			.ShowDialog()
+		End With
+	End Sub
+	Private Sub WLElimTSMI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WLElimTSMI.Click, tsmiWLEliminate.Click
+		'Open the options on the wishlist eliminator page
+		Clear_Panel_Selection()
+		blnOptionsWLE = True
+		With frmOptions
+			.pnlOptionsWLE.BringToFront()
+			Wishlist_Eliminator_Open()
+			.ShowDialog()
+		End With
+	End Sub
+	Private Sub CassDiscTSMI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CassDiscTSMI.Click, tsmiCassToDisc.Click
+		'Open the options on the cassette to disc page
+		Clear_Panel_Selection()
+		blnOptionsCassDisc = True
+		With frmOptions
+			.pnlOptionsCass.BringToFront()
+			.ShowDialog()
+		End With
+	End Sub
+	Private Sub VACheckTSMI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VACheckTSMI.Click, tsmiVACheck.Click
+		'Open the options on the compilation check page
+		Clear_Panel_Selection()
+		blnOptionsVA = True
+		With frmOptions
+			.pnlOptionsCompSong.BringToFront()
 			.ShowDialog()
 		End With
 	End Sub
@@ -347,10 +384,27 @@ Partial Public Class MainForm
         End If
         Me.Close()
     End Sub
-	Private Sub BackupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackupTSMI.Click
+	Private Sub BackupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BackupTSMI.Click, DBBackupAllTSMI.Click, tsbDBBackup.ButtonClick, tsmiDBAll.Click
         'Backup the custom db
         DB_Backup()
     End Sub
+	Private Sub DBBackupMainTSMI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DBBackupMainTSMI.Click, tsmiDBMain.Click
+		'Backup the main db
+		DB_Backup_Main()
+	End Sub
+	Private Sub DBBackupCustTSMI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DBBackupCustTSMI.Click, tsmiDBCustom.Click
+		'Backup the custom db
+		DB_Backup_Custom()
+	End Sub
+	Private Sub DBBackupSettingsTSMI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DBBackupSettingsTSMI.Click, tsmiBackupSettings.Click
+		'Open the options on the backup page
+		Clear_Panel_Selection()
+		blnOptionsBackup = True
+		With frmOptions
+			.pnlOptionsBackup.BringToFront()
+			.ShowDialog()
+		End With
+	End Sub
 
 #End Region
 

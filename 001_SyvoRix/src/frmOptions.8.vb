@@ -176,10 +176,11 @@ Partial Public Class frmOptions
         Dim lngLength As Integer = 0
         Dim strTempName As String = ""
 
-        ' InStrRev gives the 1-based position of the last backslash, so the directory keeps its
-        ' trailing backslash. For example, "C:\b\amm_main_db_x.mdb" has length 22 and its last "\"
-        ' at 5, so Left(path, 22 - (22 - 5)) gives "C:\b\".
-        lngLength = InStrRev(strRestoreFilePath, "\")
+        ' InStrRev gives the 1-based position of the last directory separator ("\" on Windows, "/"
+        ' under Mono on Linux), so the directory keeps its trailing separator. For example,
+        ' "C:\b\amm_main_db_x.mdb" has length 22 and its last "\" at 5, so Left(path, 22 - (22 - 5))
+        ' gives "C:\b\".
+        lngLength = InStrRev(strRestoreFilePath, IO.Path.DirectorySeparatorChar)
         strDir = Microsoft.VisualBasic.Left(strRestoreFilePath, strRestoreFilePath.Length - (strRestoreFilePath.Length - lngLength))
 
         If Not My.Computer.FileSystem.DirectoryExists(strDir & "rest_temp") Then
