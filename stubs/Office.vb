@@ -1,7 +1,8 @@
 ' Stands in for Microsoft Office 2010: Access, Word, Excel and Outlook as the program reaches them
 ' (CreateObject by ProgId and the Microsoft.Office.Interop types). Excel and Word, when shown or
 ' printed, write what the program put into them as plain text to a file in the user's Documents
-' folder and print that file's path.
+' folder and print that file's path; shown, they also open a window with that text, which takes
+' the focus as Office's own window does.
 Imports System.Runtime.InteropServices
 
 Namespace Global.Microsoft.Office.Interop
@@ -27,6 +28,17 @@ Namespace Global.Microsoft.Office.Interop
             Next
             IO.File.WriteAllText(strFile, strText)
             Console.WriteLine(strFile)
+        End Sub
+
+        ''' <summary>
+        ''' Writes the text out and shows it in a window of its own, as Office shows a workbook or
+        ''' document. The program's wait dialog closes itself when the focus comes back to it.
+        ''' </summary>
+        Friend Shared Sub ShowOut(ByVal strApp As String, ByVal strText As String)
+            WriteOut(strApp, strText)
+            Dim frmOffice As New Form With {.Text = "Microsoft " & strApp, .Size = New Size(640, 360)}
+            frmOffice.Controls.Add(New TextBox With {.Multiline = True, .ReadOnly = True, .ScrollBars = ScrollBars.Both, .WordWrap = False, .Dock = DockStyle.Fill, .Text = strText.Replace(vbTab, "    ")})
+            frmOffice.Show()
         End Sub
 
     End Class
@@ -81,7 +93,8 @@ Namespace Global.Microsoft.Office.Interop.Excel
         End Property
 
         ''' <summary>
-        ''' Showing Excel writes every sheet's cells, row by row with the columns tab-separated.
+        ''' Showing Excel writes every sheet's cells, row by row with the columns tab-separated, and
+        ''' shows them in a window.
         ''' </summary>
         Public Property Visible As Boolean
             Get
@@ -90,7 +103,7 @@ Namespace Global.Microsoft.Office.Interop.Excel
             Set(ByVal value As Boolean)
                 blnVisible = value
                 If value Then
-                    OfficeStandIn.WriteOut("Excel", String.Concat(Workbooks.Items.SelectMany(Function(wb) wb.Worksheets.Items).Select(Function(ws) ws.ToText())))
+                    OfficeStandIn.ShowOut("Excel", String.Concat(Workbooks.Items.SelectMany(Function(wb) wb.Worksheets.Items).Select(Function(ws) ws.ToText())))
                 End If
             End Set
         End Property
@@ -210,7 +223,7 @@ Namespace Global.Microsoft.Office.Interop.Word
         Private blnVisible As Boolean
 
         ''' <summary>
-        ''' Showing Word writes the text of every open document.
+        ''' Showing Word writes the text of every open document and shows it in a window.
         ''' </summary>
         Public Property Visible As Boolean
             Get
@@ -219,7 +232,7 @@ Namespace Global.Microsoft.Office.Interop.Word
             Set(ByVal value As Boolean)
                 blnVisible = value
                 If value Then
-                    OfficeStandIn.WriteOut("Word", String.Concat(Documents.Items.Select(Function(doc) doc.ToText())))
+                    OfficeStandIn.ShowOut("Word", String.Concat(Documents.Items.Select(Function(doc) doc.ToText())))
                 End If
             End Set
         End Property
@@ -227,7 +240,7 @@ Namespace Global.Microsoft.Office.Interop.Word
         ''' <summary>
         ''' Nothing runs outside the program, so closing Word closes its documents.
         ''' </summary>
-        Public Sub Quit()
+        Public Sub Quit(Optional ByVal SaveChanges As Object = Nothing)
             Documents.Items.Clear()
         End Sub
     End Class

@@ -298,7 +298,7 @@ Partial Public Class MainForm
 		End With
 		frmMP3Manager.ShowDialog()
 	End Sub
-	Private Sub PrintToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintTSMI.Click
+	Private Sub PrintToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintTSMI.Click, tsbPrint.Click
         'Check to see if a db has been loaded
         If (lblLoadedDB.Text = "") Then
             'no loaded db so do nothing
@@ -307,6 +307,70 @@ Partial Public Class MainForm
 
         'Collection has been identified so print it
         MainPrintStart()
+	End Sub
+    ''' <summary>
+    ''' Sets what the wait dialog reads when Print_Director shows it (the loaded collection goes to
+    ''' Word, which prints it), then opens the printer choice.
+    ''' </summary>
+    Private Sub MainPrintStart()
+        strExpLoc = "MainPrint"
+        strExpLocation = "Main"
+        strOpenDB = lblLoadedDB.Text
+        blnExpPrint = True
+        strWaitMessage = "Data is being exported to Word for printing." & vbNewLine & vbNewLine _
+            & "This may take a while depending on the amount of data being exported, and the speed of your system."
+        frmWait.Text = "Export in progress"
+
+        Show_Print()
+    End Sub
+	Private Sub ExportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WordDocumentTSMI.Click, ExcelWorkbookTSMI.Click, TextFileTSMI.Click
+        'Check to see if a db has been loaded
+        If (lblLoadedDB.Text = "") Then
+            'no loaded db so do nothing
+            Exit Sub
+        End If
+
+        'The values the wait dialog reads: the export starts here, from the loaded collection
+        strExportOriginate = "Main"
+        strExpLocation = "Main"
+        strOpenDB = lblLoadedDB.Text
+        blnExpPrint = False
+
+        If sender Is WordDocumentTSMI Then
+            strExportType = "Word Document"
+            strExpLoc = "MainWord"
+        ElseIf sender Is ExcelWorkbookTSMI Then
+            strExportType = "Excel Workbook"
+            strExpLoc = "MainExcel"
+        Else
+            strExportType = "Text File"
+            strExpLoc = "MainText"
+        End If
+
+        With frmWait
+            .Text = "Export in progress"
+            .lblWaitMessage.Text = "Data is being exported to " & strExportType & " file format." & vbNewLine & vbNewLine _
+                & "This may take a while depending on the amount of data being exported, and the speed of your system."
+            .ShowDialog()
+        End With
+	End Sub
+	Private Sub tsbExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbExport.Click
+        'Check to see if a db has been loaded
+        If (lblLoadedDB.Text = "") Then
+            'no loaded db so do nothing
+            Exit Sub
+        End If
+
+        ' Tells the export dialog where the export was started from.
+        strExportOriginate = "Main"
+
+        With lblStatusLoadMain
+            .Text = "Loading export options..."
+            .Image = My.Resources.status_wait_16
+        End With
+        Me.Refresh()
+
+        frmExportOption.ShowDialog()
 	End Sub
 	Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitTSMI.Click, tsbExit.Click
 		'Close the program

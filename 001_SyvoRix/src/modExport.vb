@@ -336,6 +336,173 @@ Module modExport
 
 #End Region
 
+#Region "Export to Word"
+
+    ''' <summary>
+    ''' The Word twin of Export_Excel: the same visible columns and selected rows, as a table under
+    ''' a heading line. With blnExpPrint the document is printed on the default printer and Word is
+    ''' closed; otherwise Word is shown with the document.
+    ''' </summary>
+    Public Sub Export_Word(ByVal strExpLocation As String, ByVal blnExpPrint As Boolean, ByVal strOpenDB As String)
+
+        Dim intCols As Integer
+        Dim intRows As Integer
+
+        Dim intColIdx As Integer = 1
+        Dim ccolData
+        Dim tempcolID As String
+
+        Try
+            'word API
+            Dim wordApp As New Microsoft.Office.Interop.Word.Application
+            Dim document As Microsoft.Office.Interop.Word.Document = wordApp.Documents.Add()
+
+            'get form's datagridview
+            ccolData = GetFormDGVName(strExpLocation)
+
+            'get row and column count based on control
+            'the form data is coming from
+            intColumnCnt = GetColumnCount(strExpLocation)
+            intRowCount = ccolData.Rows.Count - 1
+
+            ' Progress is counted as in Export_Excel.
+            intPC = intRowCount
+            If strExpLocation <> "Main" Then
+                intPC += 1
+            End If
+
+            intTotalCount = 0
+            If strExpLocation = "Main" Then 'setup record progress for main
+                intTotalData = (intColumnCnt * intPC) + intColumnCnt
+            Else 'setup total record progress for everything except main
+                intTotalData = intColumnCnt * intPC
+            End If
+
+            'select all rows except for last bogus row
+            'so newly added rows are not included when exporting data
+            If strExpLocation = "Main" Then
+                With MainForm
+                    .dgvMain.MultiSelect = True
+                    .dgvMain.CurrentCell = .dgvMain(1, 0)
+                    .dgvMain.SelectAll()
+                    .dgvMain.Rows(.dgvMain.RowCount - 1).Selected = False
+                End With
+            ElseIf strExpLocation = "SearchRes" Then
+                With frmSearchResults
+                    .dgvSearchResults.MultiSelect = True
+                    .dgvSearchResults.CurrentCell = .dgvSearchResults(0, 0)
+                    .dgvSearchResults.SelectAll()
+                End With
+            ElseIf strExpLocation = "StatRes" Then
+                With frmStatsResults
+                    .dgvStatsResults.MultiSelect = True
+                    .dgvStatsResults.CurrentCell = .dgvStatsResults(0, 0)
+                    .dgvStatsResults.SelectAll()
+                End With
+            End If
+
+            ' The loaded collection heads a Main document; the other grids are named as their text
+            ' files are.
+            If strExpLocation = "Main" Then
+                document.Content.Text = strOpenDB & vbCrLf & vbCrLf
+            Else
+                document.Content.Text = NewFileName(strExpLocation) & vbCrLf & vbCrLf
+            End If
+
+            ' One row of headings, then one row per selected grid row.
+            Dim table As Microsoft.Office.Interop.Word.Table = document.Tables.Add(document.Range(), ccolData.SelectedRows.Count + 1, intColumnCnt)
+
+            'export column headings
+            For intCols = 0 To ccolData.ColumnCount - 1
+
+                If ccolData.Columns(intCols).Visible = True Then
+                    tempcolID = Replace(ccolData.Columns(intCols).Name, "_", " ")
+                    table.Cell(1, intColIdx).Range.Text = tempcolID
+                    intColIdx += 1
+
+                    For intRows = 0 To intRowCount
+                        If ccolData.Rows(intRows).Selected = True Then
+                            ' The nth selected row fills table row n + 1 in every column, as in
+                            ' Export_Excel.
+                            table.Cell(intSelCntr + 2, intColIdx - 1).Range.Text = "" & ccolData.Rows(intRows).Cells(intCols).Value
+                            intSelCntr += 1
+                        End If
+
+                        'progress bar
+                        With frmWait
+                            .lblWaitProgress.Text = "Processing record " & CStr(intRows) & " of " & intPC & " [" & tempcolID & "]..."
+                            .lblWaitProgress.Text &= ccolData.Rows(intRows).Cells(intCols).Value
+
+                            .progbarWait.Value = (intTotalCount / intTotalData) * 100
+                            .Text = "Export in progress [" & .progbarWait.Value & "%]"
+                            .Refresh()
+                        End With
+
+                        intTotalCount += 1 'part of progress bar value
+
+                    Next intRows
+
+                    'set progress value to 100% at end of column loop
+                    With frmWait
+                        .progbarWait.Value = 100
+                        .Refresh()
+                    End With
+
+                End If
+
+                'reset selected row counter
+                intSelCntr = 0
+
+            Next intCols
+
+            'return multiselect to false
+            If strExpLocation = "Main" Then
+                MainForm.dgvMain.MultiSelect = False
+            ElseIf strExpLocation = "SearchRes" Then
+                frmSearchResults.dgvSearchResults.MultiSelect = False
+            ElseIf strExpLocation = "StatRes" Then
+                frmStatsResults.dgvStatsResults.MultiSelect = False
+            End If
+
+            'update wait form
+            With frmWait
+                .lblWaitMessage.Text = "Data export complete, preparing document."
+                .lblWaitProgress.Text = ""
+                .Refresh()
+            End With
+
+            If blnExpPrint = True Then
+                'print on the default printer Print_Director has set, then close Word unsaved
+                document.PrintOut()
+                wordApp.Quit(False)
+            Else
+                'done with progress bar form status
+                With frmWait
+                    .lblWaitMessage.Text = "Document ready."
+                    .Refresh()
+                End With
+
+                wordApp.Visible = True 'open document after export
+            End If
+
+            table = Nothing
+            document = Nothing
+            wordApp = Nothing
+
+            GC.Collect()
+            GC.WaitForPendingFinalizers()
+            GC.Collect()
+            GC.WaitForPendingFinalizers()
+
+            ResetLabels()
+
+        Catch ex As Exception
+            MessageBox.Show("Error: " & ex.Message, "Word Export Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+#End Region
+
 #Region "Export to Text"
 
     Public Sub Export_Text(ByVal strExpLocation As String)

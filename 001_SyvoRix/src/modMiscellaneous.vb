@@ -180,7 +180,8 @@ Module modMiscellaneous
                 .PrintTSMI.Enabled = True
                 .tsbExport.Enabled = True
                 .tsbPrint.Enabled = True
-                .WordDocumentTSMI.Enabled = True
+                ' Word is offered only when installed in the required version, as start-up decides.
+                .WordDocumentTSMI.Enabled = Not (Word_Version() < dblMSOfficeVers)
                 .TextFileTSMI.Enabled = True
             End If
 

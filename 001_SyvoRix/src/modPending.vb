@@ -44,12 +44,6 @@ Module modPending
     Public Sub Stat_Specific_List(ByVal strFindString As String, ByVal strColumn As String)
     End Sub
 
-    'Issue 7: export
-    Public Sub Export_Word(ByVal strExpLocation As String, ByVal blnExpPrint As Boolean, ByVal strOpenDB As String)
-    End Sub
-    Public Sub MainPrintStart()
-    End Sub
-
     'Issue 8: tag display
     Public Sub ResizeListViewColumns(ByVal lv As ListView, ByVal style As ColumnHeaderAutoResizeStyle)
     End Sub
