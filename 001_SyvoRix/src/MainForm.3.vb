@@ -168,6 +168,42 @@ Partial Public Class MainForm
 		'Open the about box
 		frmAbout.ShowDialog()
 	End Sub
+	Private Sub HelpToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpTSMI.Click, tsbHelp.Click
+		'Open the help file
+		ShowHelp()
+	End Sub
+	Private Sub FeedbackToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FeedbackTSMI.Click
+		'Open the contact form
+		frmContact.ShowDialog()
+	End Sub
+	Private Sub WebToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebTSMI.Click
+		' Checked first so that no browser is started without a connection.
+		If IsConnectionAvailable() = False Then
+			MessageBox.Show("You are not connected to the internet.", "No Connection", MessageBoxButtons.OK, MessageBoxIcon.Information)
+			Exit Sub
+		End If
+		Try
+			'Open the product website in the default browser
+			Process.Start("http://www.product-site.example/")
+		Catch ex As Exception
+			MessageBox.Show("Error: " & ex.Message, "Website Open Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+		End Try
+	End Sub
+	Private Sub ActivateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActivateTSMI.Click
+		'Check the license status and show the activation form
+		Call modRegister.User_Legal_Status()
+	End Sub
+	Private Sub UpdateToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateTSMI.Click
+		lblStatusCheckUpdate.Text = "Checking for updates..."
+		Me.Refresh()
+		If HasInternetConnection("http://www.microsoft.com/") = True Then
+			CheckForUpdates.AMM_Update()
+		Else
+			MessageBox.Show("You are not connected to the internet.", "Check for Update", MessageBoxButtons.OK, MessageBoxIcon.Information)
+		End If
+		lblStatusCheckUpdate.Text = ""
+		Me.Refresh()
+	End Sub
 
 	Private Sub AudioOriginalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AudioOriginalTSMI.Click
         'Open the original audio cassette index

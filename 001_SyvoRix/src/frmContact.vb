@@ -14,6 +14,13 @@ Public Class frmContact
 
 #Region "Form actions"
 
+    Private Sub btnContactSend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        ' Sends the message, subject and address of this form to support.
+        modSendMail.SendMail()
+
+    End Sub
+
     Private Sub btnContactCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnContactCancel.Click
 
         Me.Close()

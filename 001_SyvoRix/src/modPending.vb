@@ -56,13 +56,6 @@ Module modPending
     Public Sub InitializeComponent()
     End Sub
 
-    'Issue 12: licence
-    Public Function Main_Lic_Enc_Dec(ByVal strData As String) As String
-        Return "ERROR"
-    End Function
-    Public Sub btnContactSend_Click(ByVal sender As Object, ByVal e As EventArgs)
-    End Sub
-
 End Module
 
 'Issue 4

@@ -1,3 +1,5 @@
+Imports System.Security.Cryptography
+
 Module modRegister
     Dim strActivateData As String = ""
     Const c_strKeyName As String = "HKEY_CURRENT_USER\Software\Rendaro\MediaManager\"
@@ -358,6 +360,30 @@ Module modRegister
 
         Catch ex As Exception
             Exit Function
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Encrypts the activation key for the registry when blnEncryptKey is set, or decrypts the
+    ''' stored licence key when blnDecryptLic is set. Answers "ERROR" when either fails.
+    ''' </summary>
+    Public Function Main_Lic_Enc_Dec(ByVal strData As String) As String
+        Dim bytData() As Byte
+        Try
+            ' Triple DES, its key made from the MD5 hash of the registry key name
+            Dim tdes As New TripleDESCryptoServiceProvider()
+            tdes.Key = New MD5CryptoServiceProvider().ComputeHash(System.Text.Encoding.UTF8.GetBytes(c_strKeyName))
+            tdes.Mode = CipherMode.ECB
+
+            If blnEncryptKey = True Then
+                bytData = System.Text.Encoding.UTF8.GetBytes(strData)
+                Return Convert.ToBase64String(tdes.CreateEncryptor().TransformFinalBlock(bytData, 0, bytData.Length))
+            ElseIf blnDecryptLic = True Then
+                bytData = Convert.FromBase64String(strData)
+                Return System.Text.Encoding.UTF8.GetString(tdes.CreateDecryptor().TransformFinalBlock(bytData, 0, bytData.Length))
+            End If
+        Catch ex As Exception
+            Return "ERROR"
         End Try
     End Function
 End Module

@@ -103,11 +103,11 @@ Module modSendMail
                 .Body = objEmailMsg
             End With
 
-            Dim smtp As New SmtpClient("smtp.gmail.com")
+            Dim smtp As New SmtpClient(My.Settings.SmtpServer)
 
-            smtp.EnableSsl = True
+            smtp.EnableSsl = My.Settings.SmtpSsl
             smtp.Credentials = New System.Net.NetworkCredential(strEmail, strPass)
-            smtp.Port = "587"
+            smtp.Port = My.Settings.SmtpPort
             smtp.Send(Mail)
 
             ' Only contact and error-log sends get a confirmation; validation-failure mails go out
