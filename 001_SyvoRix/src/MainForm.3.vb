@@ -138,7 +138,7 @@ Partial Public Class MainForm
 		End With
 	End Sub
 
-	Private Sub LookupWishlistItemToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LookupWishlistItemTSMI.Click
+	Private Sub LookupWishlistItemToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LookupWishlistItemTSMI.Click, tsbWishLookup.Click
 		' The lookup runs only while the wishlists view is loaded. In any other view the click
 		' does nothing.
 		If (lblLoadedDB.Text = "Wishlists") Then
@@ -152,6 +152,12 @@ Partial Public Class MainForm
 			WLILookup()
 		End If
 	End Sub
+	Private Sub WLILookup()
+		'Look the selected wishlist item up in all collections; the places found follow this header
+		WishlistEliminator("The wishlist item was found in:" & vbCrLf & vbCrLf)
+		'Release the collections the lookup loaded, as the other searches do
+		ClearDataConnections()
+	End Sub
 
 	Private Sub DupCheckToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DupCheckTSMI.Click
 		' The reset and the flag come before ConnectAllDB and Stats_GetAllSongs, so both are
@@ -163,6 +169,11 @@ Partial Public Class MainForm
 		ConnectAllDB()
 		'Fill datatable with Songs
 		Stats_GetAllSongs()
+	End Sub
+	Private Sub ListCompContToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListCompContTSMI.Click, tsbListCompContents.Click
+		'List the tracks of the compilation album selected in the main grid
+		strCompAlbumCallSource = "CompCallMain"
+		View_Comp_Contents()
 	End Sub
 	Private Sub AboutToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AboutTSMI.Click
 		'Open the about box
@@ -329,7 +340,7 @@ Partial Public Class MainForm
 		'Open the custom db connector
 		frmCustomDB.ShowDialog()
 	End Sub
-	Private Sub StatisticsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatisticsTSMI.Click
+	Private Sub StatisticsToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatisticsTSMI.Click, tsbStatistics.Click
 		'Open the Statistics Form
 		With lblStatusLoadMain
 			.Text = "Opening statistics..."
@@ -400,10 +411,115 @@ Partial Public Class MainForm
 #End Region
 
 #Region "Sort Menu"
-	Private Sub SortToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SortTSMI.Click
+	Private Sub SortToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SortTSMI.Click, tsbSort.Click
 		'Open the sort screen
 		frmMainSort.ShowDialog()
 	End Sub
+#End Region
+
+#Region "Search Menu"
+	Private Sub tstextFind_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles tstextFind.Enter, tstextFind.Click
+		'Clear the placeholder text so a phrase can be typed
+		If (tstextFind.Text = "Search...") Then tstextFind.Text = ""
+	End Sub
+	Private Sub FindSimilarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmiFindSimilar.Click, tssbFind.ButtonClick
+		FindAll("Similar")
+	End Sub
+	Private Sub FindExactToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmiFindExact.Click
+		FindAll("Exact")
+	End Sub
+	Private Sub FindEqualToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmiFindEqual.Click
+		FindAll("Equal")
+	End Sub
+	Private Sub FindAll(ByVal strSearchType As String)
+		'The box shows its placeholder until a phrase is typed
+		If (tstextFind.Text = "" Or tstextFind.Text = "Search...") Then
+			MessageBox.Show("Type a search phrase.", "Missing Search String", MessageBoxButtons.OK, MessageBoxIcon.None)
+			Exit Sub
+		End If
+		'Clear the search results grid
+		With frmSearchResults.dgvSearchResults
+			.Rows.Clear()
+			.Columns.Clear()
+		End With
+		'Search all collections
+		SearchAll(strSearchType)
+	End Sub
+	Private Sub QuickSearchToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmiQuickSearch.Click
+		'Search_Current_DB compares the lowered cell text with the phrase
+		Search_Current_DB(tstextFind.Text.ToLower)
+	End Sub
+	Private Sub AdvSearchToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmiAdvSearch.Click
+		'Open the advanced search beside the main window
+		frmAdvancedSearch.Show()
+	End Sub
+#End Region
+
+#Region "Main Grid"
+	Private Sub dgvMain_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvMain.CellClick
+		' A chosen record enables the single-record actions, which stay off in batch delete mode.
+		' Opening the same collection again disables them without changing lblLoadedDB, so the
+		' collection's own record buttons are set again here too.
+		If (e.RowIndex > -1 And blnBatchDeleteSet = False) Then
+			tsbRecordEdit.Enabled = True
+			EditRecordTSMI.Enabled = True
+			tsbRecordDelete.Enabled = True
+			DeleteRecordTSMI.Enabled = True
+			lblLoadedDB_TextChanged(sender, e)
+		End If
+	End Sub
+	Private Sub dgvMain_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvMain.CellDoubleClick
+		'Open the record in its editor, as Edit Record does
+		If (e.RowIndex > -1 And EditRecordTSMI.Enabled = True) Then EditExistingRecord()
+	End Sub
+	Private Sub dgvMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgvMain.MouseUp
+		' A right click on a cell of a row that is not selected makes it the current cell, so the
+		' context menu that opens next acts on its row.
+		If (e.Button = MouseButtons.Right) Then
+			Dim htiMouse As DataGridView.HitTestInfo = dgvMain.HitTest(e.X, e.Y)
+			If (htiMouse.RowIndex > -1 AndAlso htiMouse.ColumnIndex > -1 AndAlso dgvMain.Rows(htiMouse.RowIndex).Selected = False) Then
+				dgvMain.CurrentCell = dgvMain(htiMouse.ColumnIndex, htiMouse.RowIndex)
+			End If
+		End If
+	End Sub
+	Private Sub lblLoadedDB_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblLoadedDB.TextChanged
+		'Wishlist lookup serves the wishlists; compilation contents the CD, record and audio cassette albums
+		Dim blnWishlists As Boolean = (lblLoadedDB.Text = "Wishlists")
+		Dim blnAlbums As Boolean = (lblLoadedDB.Text = "CD Collection Index" Or lblLoadedDB.Text = "Vinyl Record Collection Index" _
+									Or lblLoadedDB.Text = "Original Audio Cassette Index")
+		tsbWishLookup.Enabled = blnWishlists
+		LookupWishlistItemTSMI.Enabled = blnWishlists
+		tsbListCompContents.Enabled = blnAlbums
+		ListCompContTSMI.Enabled = blnAlbums
+	End Sub
+	Private Sub cmnuMainDGVCopyTitle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuMainDGVCopyTitle.Click
+		'Copy the two columns the caption names, the first two shown
+		If dgvMain.CurrentRow Is Nothing Then Exit Sub
+		Clipboard.SetDataObject(Main_Row_Title())
+	End Sub
+	Private Sub cmnuMainDGVCopyAlbum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuMainDGVCopyAlbum.Click
+		'The compressed audio index names its album column AlbumTitle
+		If dgvMain.CurrentRow Is Nothing Then Exit Sub
+		If dgvMain.Columns.Contains("Album") Then
+			Clipboard.SetDataObject(Convert.ToString(dgvMain.CurrentRow.Cells("Album").Value))
+		Else
+			Clipboard.SetDataObject(Convert.ToString(dgvMain.CurrentRow.Cells("AlbumTitle").Value))
+		End If
+	End Sub
+	Private Sub cmnuMainDGVSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuMainDGVSearch.Click
+		'Search the internet for the selected row in the program's browser window
+		If dgvMain.CurrentRow Is Nothing Then Exit Sub
+		With frmHelp
+			.Text = "Webbrowser"
+			.WebBrowserHelp.Navigate(GOOGLE_SEARCH & Uri.EscapeDataString(Main_Row_Title()))
+			.Show()
+		End With
+	End Sub
+	Private Function Main_Row_Title() As String
+		'The first two shown columns of the current row, for example "Title - Artist"
+		Dim colShown() As DataGridViewColumn = dgvMain.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).ToArray()
+		Return Convert.ToString(dgvMain.CurrentRow.Cells(colShown(0).Index).Value) & " - " & Convert.ToString(dgvMain.CurrentRow.Cells(colShown(1).Index).Value)
+	End Function
 #End Region
 
 #Region "Main Form Record Edit Functions"

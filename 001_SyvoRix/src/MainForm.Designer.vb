@@ -1625,6 +1625,7 @@ Partial Class MainForm
         Me.lblLoadedDB.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         Me.lblLoadedDB.Name = "lblLoadedDB"
         Me.lblLoadedDB.Size = New System.Drawing.Size(550, 50)
+        Me.lblLoadedDB.Text = ""
         Me.lblLoadedDB.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         '
         'ToolStripButtonSpaceLeft

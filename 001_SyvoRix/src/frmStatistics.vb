@@ -188,6 +188,7 @@ Public Class frmStatistics
                     Stats_Video()
             End Select
             ClearDataConnections()
+            ClearRejectsDBConnections()
         Catch ex As Exception
             MessageBox.Show("Error: " & ex.Message, "Treeview Selection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

@@ -32,18 +32,6 @@ Module modPending
     Public Sub Open_Batch_Editor()
     End Sub
 
-    'Issue 6: statistics
-    Public Sub Stat_Specific_Collector(ByVal strFindWhat As String, ByVal strFindString As String, ByVal strColumn As String)
-    End Sub
-    Public Sub Stat_Specific_Movies(ByVal strFindString As String, ByVal strColumn As String)
-    End Sub
-    Public Sub Stat_Specific_List_Gen_Year(ByVal strFindString As String, ByVal strColumn As String)
-    End Sub
-    Public Sub WLILookup()
-    End Sub
-    Public Sub Stat_Specific_List(ByVal strFindString As String, ByVal strColumn As String)
-    End Sub
-
     'Issue 7: export
     Public Sub Export_Word(ByVal strExpLocation As String, ByVal blnExpPrint As Boolean, ByVal strOpenDB As String)
     End Sub

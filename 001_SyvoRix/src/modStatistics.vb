@@ -2611,6 +2611,159 @@ Module modStatistics
     End Sub
 #End Region
 
+#Region "   Statistics - Specific Results"
+    ''' <summary>
+    ''' Lists in frmStatsResults the songs (strFindWhat "Song") or albums ("Album") of the chosen
+    ''' artist when strColumn is "Artist", or the records holding the chosen song when strColumn is
+    ''' "Song". The row cells are the database, song title, artist, album and ID, the columns
+    ''' frmStatistics names after the call. Albums come from the collections the artist and album
+    ''' lists are built from; songs from the song collections, with the compressed audio,
+    ''' compressed video and rejects databases only while their boxes on frmStatistics are
+    ''' checked. Rejects only keep a file name, so they are listed when it contains the value.
+    ''' </summary>
+    Public Sub Stat_Specific_Collector(ByVal strFindWhat As String, ByVal strFindString As String, ByVal strColumn As String)
+        Dim intCounter As Integer
+        Dim blnByArtist As Boolean = (strColumn = "Artist")
+
+        Try
+            Stat_Specific_Prepare()
+
+            If strFindWhat = "Album" Then
+                Stat_Specific_Add("VACompSong", g_dtCompSong, "Artist", strFindString, "Song_Title", "Artist", "Album")
+                Stat_Specific_Add("CDCol", g_dtCDCol, "Artist", strFindString, "", "Artist", "Album")
+                Stat_Specific_Add("LPCol", g_dtLPCol, "Artist", strFindString, "", "Artist", "Album")
+                Stat_Specific_Add("Cassette_Audio_Original", g_dtCassAudOri, "Artist", strFindString, "", "Artist", "Album")
+            Else
+                Stat_Specific_Add("VACompSong", g_dtCompSong, If(blnByArtist, "Artist", "Song_Title"), strFindString, "Song_Title", "Artist", "Album")
+                ' A custom cassette holds twenty title and artist pairs under its heading.
+                For intCounter = 1 To 20
+                    Stat_Specific_Add("Cassette_Audio_Custom", g_dtCassAudCus, If(blnByArtist, "Artist", "Title") & intCounter, strFindString, _
+                                      "Title" & intCounter, "Artist" & intCounter, "Heading")
+                Next
+                If frmStatistics.checkStatsIncludeAudio.Checked = True Then _
+                    Stat_Specific_Add("MP3Col", g_dtMP3, If(blnByArtist, "TrackArtist", "TrackTitle"), strFindString, "TrackTitle", "TrackArtist", "AlbumTitle")
+                If frmStatistics.checkStatsIncludeVideo.Checked = True Then _
+                    Stat_Specific_Add("VideoCol", g_dtVideoCol, If(blnByArtist, "VideoArtist", "VideoTitle"), strFindString, "VideoTitle", "VideoArtist", "")
+                If frmStatistics.checkStatsIncludeReject.Checked = True Then
+                    For Each drRow As DataRow In g_dtRejects.Rows
+                        If InStr(drRow("File_Name").ToString, strFindString, CompareMethod.Text) > 0 Then _
+                            frmStatsResults.dgvStatsResults.Rows.Add("Rejects", drRow("File_Name").ToString, "", "", drRow("ID").ToString)
+                    Next
+                End If
+            End If
+
+        Catch ex As Exception
+            MessageBox.Show("Error: " & ex.Message, "Statistics Specific Find Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+
+        ClearDataConnections()
+        ClearRejectsDBConnections()
+    End Sub
+
+    ''' <summary>
+    ''' Lists in frmStatsResults the videos of the chosen star: database, star, title, genre and ID.
+    ''' The compressed video database is searched only while its box on frmStatistics is checked.
+    ''' </summary>
+    Public Sub Stat_Specific_Movies(ByVal strFindString As String, ByVal strColumn As String)
+        Dim intCounter As Integer
+
+        Try
+            Stat_Specific_Prepare()
+
+            Stat_Specific_Add("DVDCol", g_dtDVDCol, strColumn, strFindString, "Starring", "Title", "Genre")
+            Stat_Specific_Add("Cassette_Video_Original", g_dtCassVidOri, strColumn, strFindString, "Starring", "Title", "Genre")
+            ' Custom video cassettes keep no genre.
+            For intCounter = 1 To 20
+                Stat_Specific_Add("Cassette_Video_Custom", g_dtCassVidCus, "Artist" & intCounter, strFindString, _
+                                  "Artist" & intCounter, "Title" & intCounter, "")
+            Next
+            If frmStatistics.checkStatsIncludeVideo.Checked = True Then _
+                Stat_Specific_Add("VideoCol", g_dtVideoCol, "VideoArtist", strFindString, "VideoArtist", "VideoTitle", "Genre")
+
+        Catch ex As Exception
+            MessageBox.Show("Error: " & ex.Message, "Statistics Movie Find Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+
+        ClearDataConnections()
+        ClearRejectsDBConnections()
+    End Sub
+
+    ''' <summary>
+    ''' Genre, Release_Year and Country are kept by every main collection. The compressed formats
+    ''' keep no country and name the year column ReleaseYear.
+    ''' </summary>
+    Public Sub Stat_Specific_List_Gen_Year(ByVal strFindString As String, ByVal strColumn As String)
+        Stat_Specific_List_Tables(strFindString, strColumn, Replace(strColumn, "_", ""))
+    End Sub
+
+    ''' <summary>
+    ''' Distributor, Label, Era, Media_Type, Rating, VideoCategory and Stars are each kept by a few
+    ''' collections under the same name.
+    ''' </summary>
+    Public Sub Stat_Specific_List(ByVal strFindString As String, ByVal strColumn As String)
+        Stat_Specific_List_Tables(strFindString, strColumn, strColumn)
+    End Sub
+
+    ''' <summary>
+    ''' Lists in frmStatsResults the records whose strColumn (strCompColumn in the compressed
+    ''' formats) equals the chosen list item: database, artist or star, title, the column and ID.
+    ''' Collections without the column add nothing.
+    ''' </summary>
+    Private Sub Stat_Specific_List_Tables(ByVal strFindString As String, ByVal strColumn As String, ByVal strCompColumn As String)
+        Try
+            Stat_Specific_Prepare()
+
+            Stat_Specific_Add("CDCol", g_dtCDCol, strColumn, strFindString, "Artist", "Album", strColumn)
+            Stat_Specific_Add("DVDCol", g_dtDVDCol, strColumn, strFindString, "Starring", "Title", strColumn)
+            Stat_Specific_Add("LPCol", g_dtLPCol, strColumn, strFindString, "Artist", "Album", strColumn)
+            Stat_Specific_Add("Cassette_Audio_Original", g_dtCassAudOri, strColumn, strFindString, "Artist", "Album", strColumn)
+            Stat_Specific_Add("Cassette_Video_Original", g_dtCassVidOri, strColumn, strFindString, "Starring", "Title", strColumn)
+            If frmStatistics.checkStatsIncludeAudio.Checked = True Then _
+                Stat_Specific_Add("MP3Col", g_dtMP3, strCompColumn, strFindString, "TrackArtist", "TrackTitle", strCompColumn)
+            If frmStatistics.checkStatsIncludeVideo.Checked = True Then _
+                Stat_Specific_Add("VideoCol", g_dtVideoCol, strCompColumn, strFindString, "VideoArtist", "VideoTitle", strCompColumn)
+
+        Catch ex As Exception
+            MessageBox.Show("Error: " & ex.Message, "Statistics List Find Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+
+        ClearDataConnections()
+        ClearRejectsDBConnections()
+    End Sub
+
+    ''' <summary>
+    ''' Loads the collections and gives the results grid five fresh columns, so a column that an
+    ''' earlier search hid is shown again.
+    ''' </summary>
+    Private Sub Stat_Specific_Prepare()
+        ConnectAllDB() : ConnectRejects()
+
+        With frmStatsResults.dgvStatsResults
+            .Rows.Clear()
+            .Columns.Clear()
+            .ColumnCount = 5
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' Adds a results row for each row of dtTable whose strMatchCol equals strFindString, ignoring
+    ''' case: the database, the three named columns (an empty name gives an empty cell) and the ID.
+    ''' A table without strMatchCol adds nothing.
+    ''' </summary>
+    Private Sub Stat_Specific_Add(ByVal strDatabase As String, ByVal dtTable As DataTable, ByVal strMatchCol As String, ByVal strFindString As String, _
+                                  ByVal strCol1 As String, ByVal strCol2 As String, ByVal strCol3 As String)
+        If dtTable.Columns.Contains(strMatchCol) = False Then Exit Sub
+
+        For Each drRow As DataRow In dtTable.Rows
+            If LCase(drRow(strMatchCol).ToString) = LCase(strFindString) Then
+                frmStatsResults.dgvStatsResults.Rows.Add(strDatabase, If(strCol1 = "", "", drRow(strCol1).ToString), _
+                                                         If(strCol2 = "", "", drRow(strCol2).ToString), _
+                                                         If(strCol3 = "", "", drRow(strCol3).ToString), drRow("ID").ToString)
+            End If
+        Next
+    End Sub
+#End Region
+
 #Region "   Statistic Misc Functions"
     ''' <summary>
     ''' Collapses a sorted array to its distinct non-blank values. The input must be sorted, so that
