@@ -177,7 +177,7 @@ Module modMiscellaneous
             End Select
 
 
-            'Enable Export  Print and record edit buttons when the datagridview contains records
+            'Enable Export  Print buttons when the datagridview contains records
             If MainForm.dgvMain.RowCount > 0 AndAlso Len(MainForm.dgvMain.Rows(0).Cells(0).Value) > 0 Then
                 'Export as Word or text document
                 .ExportTSMI.Enabled = True
@@ -187,11 +187,6 @@ Module modMiscellaneous
                 ' Word is offered only when installed in the required version, as start-up decides.
                 .WordDocumentTSMI.Enabled = Not (Word_Version() < dblMSOfficeVers)
                 .TextFileTSMI.Enabled = True
-                'Edit or delete the selected record
-                .tsbRecordEdit.Enabled = True
-                .EditRecordTSMI.Enabled = True
-                .tsbRecordDelete.Enabled = True
-                .DeleteRecordTSMI.Enabled = True
             End If
 
 
