@@ -254,6 +254,42 @@ Partial Public Class MainForm
 		End With
 		Me.Refresh()
 	End Sub
+	Private Sub AudioCompressedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AudioTSMI.Click
+		With Me
+			'Set to default values
+			.lblStatusRecordsMain.Text = ""
+			.lblStatusLoadMain.Text = "Loading..."
+            .lblStatusLoadMain.Image = My.Resources.status_wait_16
+			.Refresh()
+		End With
+        'Open the compressed audio index
+        DB_MP3_Open()
+		With lblStatusLoadMain
+			.Text = ""
+			.Image = Nothing
+		End With
+		Me.Refresh()
+	End Sub
+	Private Sub VideoCompressedToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VideoTSMI.Click
+		With Me
+			'Set to default values
+			.lblStatusRecordsMain.Text = ""
+			.lblStatusLoadMain.Text = "Loading..."
+            .lblStatusLoadMain.Image = My.Resources.status_wait_16
+			.Refresh()
+		End With
+        'Open the compressed video index
+        DB_Video_Open()
+		With lblStatusLoadMain
+			.Text = ""
+			.Image = Nothing
+		End With
+		Me.Refresh()
+	End Sub
+	Private Sub tsmiCompressed_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmiCompressed.Click
+		'Let the user choose the audio or video index, or the manager
+		frmCompressOption.ShowDialog()
+	End Sub
 	Private Sub CustDBCollectionTSMI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CustDBCollectionTSMI.Click
 		'Open the custom db connector
 		frmCustomDB.ShowDialog()
@@ -289,7 +325,7 @@ Partial Public Class MainForm
 		End With
 		frmListManager.ShowDialog()
 	End Sub
-	Private Sub MP3ManagerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MP3ManagerTSMI.Click
+	Private Sub MP3ManagerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MP3ManagerTSMI.Click, tsbDownloadMan.Click
 		'Open compressed media manager
 		With lblStatusLoadMain
 			.Text = "Opening Compressed Media Manager..."

@@ -2,7 +2,42 @@ Partial Public Class frmMP3Manager
     Inherits System.Windows.Forms.Form
 
 #Region " Initial Load / Form Color "
+    ''' <summary>
+    ''' Loads the lists and the rejects that the form reads (FormClosed clears them again), shows
+    ''' the compressed index loaded in the main form, video or else audio, puts back the last
+    ''' searched folder and roots the folder tree as the switch does.
+    ''' </summary>
+    Private Sub frmMP3Manager_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        blnFormOpening = True
+        FillListDataTables()
+        ConnectRejects()
 
+        If MainForm.lblLoadedDB.Text = "Compressed Format Video Index" Then
+            MP3Man_Prepare_Video()
+            tslDLMedium.Text = "Video"
+        Else
+            ' The imports save to the loaded index, so the audio index is opened when neither is.
+            If MainForm.lblLoadedDB.Text <> "Compressed Format Audio Index" Then DB_MP3_Open()
+            MP3Man_Prepare_MP3()
+            tslDLMedium.Text = "Audio"
+        End If
+
+        cbMP3Path.Text = My.Settings.LastOpenFolder
+
+        Select Case True
+            Case My.Settings.MyMusicSet = True And tslDLMedium.Text = "Audio"
+                mRootPath = Environment.GetFolderPath(Environment.SpecialFolder.MyMusic)
+                intRootImageIndex = 2
+            Case My.Settings.MyVideoSet = True And tslDLMedium.Text = "Video"
+                mRootPath = Environment.GetFolderPath(Environment.SpecialFolder.MyVideos)
+                intRootImageIndex = 3
+            Case Else
+                mRootPath = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory)
+                intRootImageIndex = 0
+        End Select
+        Initialize_TreeView()
+        blnFormOpening = False
+    End Sub
 #End Region
 
 #Region " Rejects "

@@ -512,9 +512,8 @@ Partial Public Class frmMP3Manager
 
 			Select Case ISelected > 0
 				Case True
-					' Copying starts at item 1, so item 0 of the list is never copied. CChar keeps
-					' only the first character of each item.
-					For j = 1 To IHigh - 1
+					' CChar keeps only the first character of each item.
+					For j = 0 To IHigh - 1
 						If listMP3Char.GetSelected(j) = True Then
 							strMP3CharArray(I) = CChar(listMP3Char.Items(j))
 							I += 1

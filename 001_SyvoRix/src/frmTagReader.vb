@@ -73,10 +73,10 @@ Public Class frmTagReader
             'Create temporary source path for file preview
             Dim strSource As String = cbTagReaderFiles.Text
             'Show the text of the selected selection item in the file label
-            Dim intLength As Integer = (strSource.LastIndexOf("\") + 1)
-            ' Keeps the text after the last backslash. For "C:\Music\a.mp3", LastIndexOf gives 8,
-            ' intLength 9, and Substring(9, 5) gives "a.mp3". With no backslash, intLength is 0
-            ' and the whole text is kept.
+            Dim intLength As Integer = (strSource.LastIndexOf(Path.DirectorySeparatorChar) + 1)
+            ' Keeps the text after the last path separator ("\" on Windows, "/" here). For
+            ' "C:\Music\a.mp3", LastIndexOf gives 8, intLength 9, and Substring(9, 5) gives
+            ' "a.mp3". With no separator, intLength is 0 and the whole text is kept.
             Dim strFileName As String = strSource.Substring(intLength, cbTagReaderFiles.Text.Length - intLength)
             lblTagFileName.Text = strFileName
             'Refresh the statusbar text

@@ -48,7 +48,9 @@ Module modGetMusicFiles
                 For Each extension As String In colExtensions
                     ' Empty slots in colExtensions are skipped rather than passed to GetFiles.
                     If extension IsNot Nothing Then
-                        fiFiles = diSource.GetFiles(extension, strSearch)
+                        ' Windows matches the pattern without regard to case, the file systems here do
+                        ' not: every file is listed and its name matched to the pattern in capitals.
+                        fiFiles = Array.FindAll(diSource.GetFiles("*", strSearch), Function(fi) UCase(fi.Name) Like UCase(extension))
 
                         For Each fiSingleFile In fiFiles
                             fiFilesList.Add(fiSingleFile)

@@ -92,9 +92,9 @@ Module modImport
 
                         sThisFileName = strFilePaths(iLoop1)
 
-                        ' LastIndexOf returns -1 when there is no backslash, so Substring(0) keeps
-                        ' the whole string.
-                        e1 = sThisFileName.LastIndexOf("\")
+                        ' LastIndexOf returns -1 when there is no path separator ("\" on Windows, "/"
+                        ' here), so Substring(0) keeps the whole string.
+                        e1 = sThisFileName.LastIndexOf(IO.Path.DirectorySeparatorChar)
                         sLoop3 = sThisFileName.Substring(e1 + 1).ToLower
                         ' The lowercased name before any cleaning. This is what is written to the
                         ' rejects table.

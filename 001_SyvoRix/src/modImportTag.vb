@@ -343,6 +343,13 @@ Module modImportTag
         End If
     End Sub 'ProcessPropertyValue
 
+    ''' <summary>
+    ''' Sizes every column of the tag list to the given style once the rows are in.
+    ''' </summary>
+    Public Sub ResizeListViewColumns(ByVal lv As ListView, ByVal style As ColumnHeaderAutoResizeStyle)
+        lv.AutoResizeColumns(style)
+    End Sub 'ResizeListViewColumns
+
     Private Function GetFrameworkShortVersion() As String
         ' The first three characters of the runtime version are used, so 4.0.30319 gives "4.0".
         Return Environment.Version.ToString.Substring(0, 3)

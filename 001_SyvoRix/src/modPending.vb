@@ -50,12 +50,6 @@ Module modPending
     Public Sub MainPrintStart()
     End Sub
 
-    'Issue 8: tag display
-    Public Sub ResizeListViewColumns(ByVal lv As ListView, ByVal style As ColumnHeaderAutoResizeStyle)
-    End Sub
-    Public Sub InitializeComponent()
-    End Sub
-
     'Issue 12: licence
     Public Function Main_Lic_Enc_Dec(ByVal strData As String) As String
         Return "ERROR"
