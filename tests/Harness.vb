@@ -78,7 +78,7 @@ Friend Module Harness
 
     ''' <summary>The program's globals as a new process has them: tables new, flags and texts cleared.</summary>
     Private Sub ResetGlobals()
-        For Each field As FieldInfo In GetType(SyvoRix.modPending).Assembly.GetType("SyvoRix.modDeclarations").GetFields(BindingFlags.Public Or BindingFlags.Static)
+        For Each field As FieldInfo In GetType(SyvoRix.MainForm).Assembly.GetType("SyvoRix.modDeclarations").GetFields(BindingFlags.Public Or BindingFlags.Static)
             If field.IsLiteral OrElse field.IsInitOnly Then Continue For
             If field.FieldType Is GetType(DataTable) Then
                 field.SetValue(Nothing, New DataTable)
