@@ -1,49 +1,23 @@
 ' Stands in for the mail server the program sends through (smtp.gmail.com): it takes SMTP on
 ' 127.0.0.1 and writes each message it is given, as it arrived, to a file (.eml) in its folder.
 ' No TLS and no login: the program's SmtpSsl setting is off when it sends here.
-Imports System.Net
 Imports System.Net.Sockets
 Imports System.Threading
 
 Public Class MailSink
-    Private ReadOnly listener As TcpListener
+    Inherits LoopbackServer
     Private ReadOnly strFolder As String
     Private intCount As Integer
 
     ''' <summary>Listens on 127.0.0.1 at the port given (0: a free one) and writes to the folder.</summary>
     Public Sub New(ByVal intPort As Integer, ByVal strFolder As String)
+        MyBase.New(intPort)
         Me.strFolder = strFolder
         Directory.CreateDirectory(strFolder)
-        listener = New TcpListener(IPAddress.Loopback, intPort)
-        listener.Start()
-        Dim thread As New Thread(AddressOf AcceptLoop) With {.IsBackground = True}
-        thread.Start()
-    End Sub
-
-    Public ReadOnly Property Port As Integer
-        Get
-            Return CType(listener.LocalEndpoint, IPEndPoint).Port
-        End Get
-    End Property
-
-    Public Sub [Stop]()
-        listener.Stop()
-    End Sub
-
-    Private Sub AcceptLoop()
-        Try
-            Do
-                Dim client As TcpClient = listener.AcceptTcpClient()
-                ThreadPool.QueueUserWorkItem(Sub() Answer(client))
-            Loop
-        Catch ex As SocketException
-            ' Stopped
-        Catch ex As ObjectDisposedException
-        End Try
     End Sub
 
     ''' <summary>One SMTP session: every command is taken; DATA runs to the line holding only ".".</summary>
-    Private Sub Answer(ByVal client As TcpClient)
+    Protected Overrides Sub Answer(ByVal client As TcpClient)
         Using client
             Dim reader As New StreamReader(client.GetStream(), Text.Encoding.UTF8)
             Dim writer As New StreamWriter(client.GetStream(), New Text.UTF8Encoding(False)) With {.NewLine = vbCrLf, .AutoFlush = True}

@@ -6,47 +6,20 @@
 ' folder given (www/ beside the program); a .zip is made, when it is asked for, from the folder
 ' of the same name; "/" gives index.htm.
 Imports System.IO.Compression
-Imports System.Net
 Imports System.Net.Sockets
-Imports System.Threading
 
 Public Class WebServer
-    Private ReadOnly listener As TcpListener
+    Inherits LoopbackServer
     Private ReadOnly strFolder As String
 
     ''' <summary>Listens on 127.0.0.1 at the port given (0: a free one) and answers from the folder.</summary>
     Public Sub New(ByVal intPort As Integer, ByVal strFolder As String)
+        MyBase.New(intPort)
         Me.strFolder = strFolder
-        listener = New TcpListener(IPAddress.Loopback, intPort)
-        listener.Start()
-        Dim thread As New Thread(AddressOf AcceptLoop) With {.IsBackground = True}
-        thread.Start()
-    End Sub
-
-    Public ReadOnly Property Port As Integer
-        Get
-            Return CType(listener.LocalEndpoint, IPEndPoint).Port
-        End Get
-    End Property
-
-    Public Sub [Stop]()
-        listener.Stop()
-    End Sub
-
-    Private Sub AcceptLoop()
-        Try
-            Do
-                Dim client As TcpClient = listener.AcceptTcpClient()
-                ThreadPool.QueueUserWorkItem(Sub() Answer(client))
-            Loop
-        Catch ex As SocketException
-            ' Stopped
-        Catch ex As ObjectDisposedException
-        End Try
     End Sub
 
     ''' <summary>One request ("GET http://host/path?query HTTP/1.1" and its headers), one answer.</summary>
-    Private Sub Answer(ByVal client As TcpClient)
+    Protected Overrides Sub Answer(ByVal client As TcpClient)
         Using client
             Dim stream As NetworkStream = client.GetStream()
             Dim reader As New StreamReader(stream, Text.Encoding.ASCII)
