@@ -75,18 +75,17 @@ Public Class SearchStatsTests
     End Sub
 
     <Fact>
-    Public Sub FindWithoutAPhraseAsksForOne()
+    Public Sub FindWithTheBoxUntouchedFindsNothing()
         RunProgram(Sub()
                        StartProgram()
                        Seed()
 
-                       Forms.MainForm.tstextFind.PerformClick()
-                       Assert.Equal("", Forms.MainForm.tstextFind.Text)
-                       Forms.MainForm.tstextFind.Text = "Search..."
                        Forms.MainForm.tssbFind.PerformButtonClick()
 
-                       Assert.Contains("Missing Search String: Type a search phrase.", Dialogs)
+                       Assert.Contains(Dialogs, Function(d) d.Contains("'Search...' was not found in any database."))
                        Assert.False(Forms.frmSearchResults.Visible)
+                       Forms.MainForm.tstextFind.PerformClick()
+                       Assert.Equal("", Forms.MainForm.tstextFind.Text)
                    End Sub)
     End Sub
 

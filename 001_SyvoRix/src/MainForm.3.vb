@@ -668,11 +668,6 @@ Partial Public Class MainForm
 		FindAll("Equal")
 	End Sub
 	Private Sub FindAll(ByVal strSearchType As String)
-		'The box shows its placeholder until a phrase is typed
-		If (tstextFind.Text = "" Or tstextFind.Text = "Search...") Then
-			MessageBox.Show("Type a search phrase.", "Missing Search String", MessageBoxButtons.OK, MessageBoxIcon.None)
-			Exit Sub
-		End If
 		'Clear the search results grid
 		With frmSearchResults.dgvSearchResults
 			.Rows.Clear()
