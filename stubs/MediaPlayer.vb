@@ -83,13 +83,19 @@ Namespace Global.AxWMPLib
 
         ''' <summary>
         ''' A file that is missing or that the player cannot read raises MediaError instead.
+        ''' As the player does, PlayStateChange comes once the caller is done (through the
+        ''' window's message queue when the window has one).
         ''' </summary>
         Private Sub play() Implements WMPLib.IWMPControls.play
             If mediaCurrent.tagFile Is Nothing Then
                 RaiseEvent MediaError(Me, New _WMPOCXEvents_MediaErrorEvent)
             Else
                 stateCurrent = WMPLib.WMPPlayState.wmppsPlaying
-                RaiseEvent PlayStateChange(Me, New _WMPOCXEvents_PlayStateChangeEvent)
+                If IsHandleCreated Then
+                    BeginInvoke(New Action(Sub() RaiseEvent PlayStateChange(Me, New _WMPOCXEvents_PlayStateChangeEvent)))
+                Else
+                    RaiseEvent PlayStateChange(Me, New _WMPOCXEvents_PlayStateChangeEvent)
+                End If
             End If
         End Sub
 

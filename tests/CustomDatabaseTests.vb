@@ -275,4 +275,50 @@ Public Class CustomDatabaseTests
                    End Sub)
     End Sub
 
+    <Fact>
+    Public Sub MainWindowAddAndEditOpenTheRecordsEditorOfTheLoadedDatabase()
+        RunProgram(Sub()
+                       StartWithBoardGames()
+                       Forms.MainForm.CustDBCollectionTSMI.DropDownItems(0).PerformClick()
+                       Dim intDone As Integer = 0
+                       OnDialog = Sub(f)
+                                      If TypeOf f Is frmCustDBRecords AndAlso intDone = 0 Then
+                                          intDone = 1
+                                          Fill(f, {"Carcassonne|Kosmos|2-5"}, Forms.frmCustDBRecords.btnCustDBRecAdd)
+                                      ElseIf TypeOf f Is frmCustDBRecords AndAlso intDone = 2 Then
+                                          intDone = 3
+                                          Assert.Equal("Kosmos", f.Controls("TextBox2").Text)
+                                          Fill(f, {"Catan|Filosofia|3-4"}, Forms.frmCustDBRecords.btnCustDBRecUpdate)
+                                      End If
+                                  End Sub
+
+                       Forms.MainForm.AddNewRecordTSMI.PerformClick()
+                       intDone = 2
+                       Forms.MainForm.dgvMain.CurrentCell = Forms.MainForm.dgvMain(1, 0)
+                       GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.MainForm.dgvMain, {New DataGridViewCellEventArgs(1, 0)})
+                       Forms.MainForm.EditRecordTSMI.PerformClick()
+
+                       Assert.Equal({"Catan|Filosofia", "Azul|Plan B", "Carcassonne|Kosmos"}, Query("SELECT Title, Publisher FROM board_games ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString & "|" & r(1).ToString))
+                       Assert.Equal(3, intDone)
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MainWindowDeleteRemovesTheLastRecordAndTheGridOpensAnotherCollection()
+        RunProgram(Sub()
+                       StartWithBoardGames()
+                       Forms.MainForm.CustDBCollectionTSMI.DropDownItems(0).PerformClick()
+                       Forms.MainForm.dgvMain.CurrentCell = Forms.MainForm.dgvMain(1, 1)
+                       GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.MainForm.dgvMain, {New DataGridViewCellEventArgs(1, 1)})
+                       Answer = DialogResult.Yes
+
+                       Forms.MainForm.DeleteRecordTSMI.PerformClick()
+                       Forms.MainForm.CDCollectionTSMI.PerformClick()
+
+                       Assert.Equal({"Catan"}, Query("SELECT Title FROM board_games").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
+                       Assert.True(Forms.MainForm.dgvMain.Columns.Contains("Album"))
+                       Assert.DoesNotContain(Dialogs, Function(d) d.Contains("Error"))
+                   End Sub)
+    End Sub
+
 End Class

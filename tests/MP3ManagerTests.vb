@@ -122,6 +122,13 @@ Public Class MP3ManagerTests
         Return rows
     End Function
 
+    ''' <summary>A user's click on a cell of the manager's grid (which enables Play, Add to list and Tags).</summary>
+    Private Shared Sub ClickCell(ByVal strEvent As String, ByVal intRow As Integer)
+        Dim dgv As DataGridView = Forms.frmMP3Manager.dgvMP3
+        dgv.CurrentCell = dgv.Item(0, intRow)
+        GetType(DataGridView).GetMethod(strEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {New DataGridViewCellEventArgs(0, intRow)})
+    End Sub
+
     <Fact>
     Public Sub AudioMenuOpensTheCompressedAudioIndex()
         RunProgram(Sub()
@@ -418,6 +425,112 @@ Public Class MP3ManagerTests
         Finally
             Directory.Delete(strFolder, True)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub PlayShowsTheSelectedFileNowPlayingWithItsDuration()
+        RunManager(Sub()
+                       Dim strFolder As String = MediaFolder()
+                       MakeMp3(strFolder, "song.mp3", AddressOf HighwaySong)
+                       SearchAndSelect(strFolder)
+                       ClickCell("OnCellClick", 0)
+
+                       Forms.frmMP3Manager.tsbDMPlay.PerformClick()
+                       Application.DoEvents()
+
+                       With Forms.frmPlayer
+                           Assert.True(.Visible)
+                           Assert.Equal("song", .listPlay.Items(0).SubItems(1).Text)
+                           Assert.Equal("Now playing: The Testers - Highway Song (00:03)", .tsslStatusPlayer.Text)
+                       End With
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AddToListAppendsTheSelectedFileToThePlayingList()
+        RunManager(Sub()
+                       Dim strFolder As String = MediaFolder()
+                       MakeMp3(strFolder, "a.mp3")
+                       MakeMp3(strFolder, "b.mp3")
+                       SearchAndSelect(strFolder)
+                       ClickCell("OnCellClick", 0)
+                       Forms.frmMP3Manager.tsbDMSelectAll.PerformClick()
+                       Forms.frmMP3Manager.MP3PlayTSMI.PerformClick()
+                       Forms.frmMP3Manager.dgvMP3.ClearSelection()
+                       Forms.frmMP3Manager.dgvMP3.Rows(1).Selected = True
+
+                       Forms.frmMP3Manager.tsmiMP3ContextAdd.PerformClick()
+
+                       Assert.Equal(3, Forms.frmPlayer.listPlay.Items.Count)
+                       Assert.Equal(3, Forms.frmPlayer.WMPlayer.currentPlaylist.count)
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub DoubleClickOnAFileThatIsGoneSaysSo()
+        RunManager(Sub()
+                       Dim strFolder As String = MediaFolder()
+                       MakeMp3(strFolder, "gone.mp3")
+                       SearchAndSelect(strFolder)
+                       File.Delete(Path.Combine(strFolder, "gone.mp3"))
+
+                       ClickCell("OnCellDoubleClick", 0)
+
+                       Assert.False(Forms.frmPlayer.Visible)
+                       Assert.Contains(Dialogs, Function(d) d.StartsWith("File Not Found: The media file(s) could not be found."))
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ExportWritesTheFileListThroughTheExportOptions()
+        RunManager(Sub()
+                       Dim strFolder As String = MediaFolder()
+                       MakeMp3(strFolder, "a.mp3")
+                       SearchAndSelect(strFolder)
+                       Dim strOut As String = Path.Combine(strAppData, "exports")
+                       Directory.CreateDirectory(strOut)
+                       SyvoRix.My.Settings.TextFileFolder = strOut
+                       Dim blnChosen As Boolean = False, blnWaited As Boolean = False
+                       ' The options window and the wait window do their work from the message loop, as for a user.
+                       OnDialog = Sub(f)
+                                      Answer = DialogResult.None
+                                      If TypeOf f Is frmExportOption AndAlso Not blnChosen Then
+                                          blnChosen = True
+                                          f.BeginInvoke(Sub() CType(f, frmExportOption).btnExportText.PerformClick())
+                                      ElseIf TypeOf f Is frmWait Then
+                                          If blnWaited Then Answer = DialogResult.OK Else blnWaited = True : f.BeginInvoke(Sub() Activate(f))
+                                      End If
+                                  End Sub
+                       Try
+                           Forms.frmMP3Manager.tsbDMExport.PerformClick()
+                       Finally
+                           SyvoRix.My.Settings.TextFileFolder = ""
+                       End Try
+
+                       Dim lines As String() = File.ReadAllLines(Path.Combine(strOut, "Converted Audio Search Results.txt"))
+                       Assert.Contains(lines, Function(l) l.Trim() = Path.Combine(strFolder, "a.mp3"))
+                       Assert.Contains("Total records: 1", lines)
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NewEraButtonAddsTheEraToItsList()
+        RunManager(Sub()
+                       Forms.MainForm.AudioTSMI.PerformClick()
+                       Forms.frmMP3Manager.Show()
+                       Forms.frmMP3Manager.optbtnMP3ImportFile.Checked = True
+                       OnDialog = Sub(f)
+                                      If TypeOf f Is frmUserInput Then
+                                          CType(f, frmUserInput).txtUserInput.Text = "space age"
+                                          CType(f, frmUserInput).btnUserInputOK.PerformClick()
+                                      End If
+                                  End Sub
+
+                       Forms.frmMP3Manager.btnMP3NewEra.PerformClick()
+
+                       Assert.NotEqual(-1, Forms.frmMP3Manager.cbMP3Era.FindStringExact("SPACE AGE"))
+                       Assert.Equal({"SPACE AGE"}, MainRows("SELECT Era FROM Era WHERE Era = 'SPACE AGE'"))
+                   End Sub)
     End Sub
 
 End Class

@@ -128,10 +128,9 @@ Public Class OptionsTests
                        Sql("insert into WishlistData (List_Name, Artist, Title, Media) values ('Music', 'Queen', 'Innuendo', 'Audio');" &
                            "insert into WishlistData (List_Name, Artist, Title, Media) values ('Music', 'Prince', 'Purple Rain', 'Audio');")
                        StartProgram()
-                       ' The wishlists in the main window, as Data > Wishlist Collection > All leaves them.
-                       ConnectWLDB()
-                       Forms.MainForm.dgvMain.DataSource = g_dtWishlists
-                       Forms.MainForm.lblLoadedDB.Text = "Wishlists"
+                       ' The wishlists in the main window, the last one current.
+                       Forms.MainForm.WLAllTSMI.PerformClick()
+                       Forms.MainForm.dgvMain.CurrentCell = Forms.MainForm.dgvMain(1, 1)
                        Answer = DialogResult.Yes
                        Dim waited As Boolean = False
 
@@ -145,6 +144,7 @@ Public Class OptionsTests
 
                        Assert.Empty(Sql("select ID from WishlistData"))
                        Assert.Contains(Dialogs, Function(d) d.Contains("All data has been erased from the Wishlist database."))
+                       Assert.Equal(0, Forms.MainForm.dgvMain.Columns.Count)
                    End Sub)
     End Sub
 

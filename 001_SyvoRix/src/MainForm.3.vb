@@ -773,7 +773,16 @@ Partial Public Class MainForm
 			End With
 
 			'VERIFY A COLLECTION HAS BEEN SELECTED
-			If lblLoadedDB.Text <> "Custom Audio Cassette Index" And lblLoadedDB.Text <> "Custom Video Cassette Index" Then
+			If blnCustDBOpen = True Then
+				'A custom database has its own records editor, as the Custom Database Manager's Records > Add opens it
+				blnCustRecAdd = True
+				With frmCustDBRecords
+					.btnCustDBRecAdd.Enabled = True
+					.btnCustDBRecUpdate.Enabled = False
+					.ShowDialog()
+				End With
+				blnCustRecAdd = False
+			ElseIf lblLoadedDB.Text <> "Custom Audio Cassette Index" And lblLoadedDB.Text <> "Custom Video Cassette Index" Then
 				'Set the frmDBManager Controls
 				With frmDBManager
 					.btnDBManUpdate.Enabled = False
@@ -829,7 +838,17 @@ Partial Public Class MainForm
 		Try
 
 			'**VERIFY A COLLECTION HAS BEEN SELECTED**
-			If lblLoadedDB.Text <> "Custom Audio Cassette Index" And lblLoadedDB.Text <> "Custom Video Cassette Index" And lblLoadedDB.Text <> "Compressed Format Audio Index" And lblLoadedDB.Text <> "Compressed Format Video Index" Then
+			If blnCustDBOpen = True Then
+				'A custom database record is edited in its own records editor, as Records > Edit does
+				blnCustRecEdit = True
+				With frmCustDBRecords
+					.btnCustDBRecAdd.Enabled = False
+					.btnCustDBRecUpdate.Enabled = True
+					.btnCustDBRecNote.Enabled = True
+					.ShowDialog()
+				End With
+				blnCustRecEdit = False
+			ElseIf lblLoadedDB.Text <> "Custom Audio Cassette Index" And lblLoadedDB.Text <> "Custom Video Cassette Index" And lblLoadedDB.Text <> "Compressed Format Audio Index" And lblLoadedDB.Text <> "Compressed Format Video Index" Then
 				'Set the frmDBManager Controls
 				With frmDBManager
 					.btnDBManAdd.Enabled = False
@@ -918,6 +937,9 @@ Partial Public Class MainForm
 			dcDataCol(0) = dtDelete.Columns("ID")
 			dtDelete.PrimaryKey = dcDataCol
 			drDataRow = dtDelete.Rows.Find(strRecID)
+			' The grid lets go of its current cell first: Mono's grid keeps the address of a deleted
+			' last row, and every later rebinding of the grid then fails.
+			dgvMain.CurrentCell = Nothing
 			drDataRow.Delete()
 			daDelete.Update(dtDelete)
 

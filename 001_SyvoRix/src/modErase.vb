@@ -177,6 +177,9 @@ Module modErase
         Try
             'Get data from Audio table.
             frmWait.progbarWait.Maximum = g_dtWishlists.Rows.Count - 1
+            ' The main grid may show the wishlists: it lets go of its current cell first, as
+            ' DeleteRecord does (Mono's grid keeps the address of a deleted last row).
+            MainForm.dgvMain.CurrentCell = Nothing
 
             For intLoop = g_dtWishlists.Rows.Count - 1 To 0 Step -1
                 'Get the row to be deleted.

@@ -165,7 +165,7 @@ Module modMediaPlayer
                         End If
                         If My.Computer.FileSystem.FileExists(strMediaPath) Then
                             'This adds the file to the listPlay ListView on frmPlayer
-                            intSlashLoc = strMediaPath.LastIndexOf("\") + 1
+                            intSlashLoc = strMediaPath.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1
                             strMediaName_Temp = strMediaPath.Substring(intSlashLoc)
                             intSlashLoc = strMediaName_Temp.LastIndexOf(".")
                             strMediaName_Temp = strMediaName_Temp.Substring(0, intSlashLoc)
@@ -263,7 +263,7 @@ Module modMediaPlayer
                 End If
                 If My.Computer.FileSystem.FileExists(strMediaPath) Then
                     'This adds the file to the listPlay ListView on frmPlayer
-                    intSlashLoc = strMediaPath.LastIndexOf("\") + 1
+                    intSlashLoc = strMediaPath.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1
                     strMediaName_Temp = strMediaPath.Substring(intSlashLoc)
                     intSlashLoc = strMediaName_Temp.LastIndexOf(".")
                     strMediaName_Temp = strMediaName_Temp.Substring(0, intSlashLoc)
@@ -359,7 +359,7 @@ Module modMediaPlayer
                         Exit Sub
                     End If
 
-                    Dim intSlashLoc As Integer = strMediaPath.LastIndexOf("\") + 1
+                    Dim intSlashLoc As Integer = strMediaPath.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1
                     Dim strMediaName As String = strMediaPath.Substring(intSlashLoc)
                     intSlashLoc = strMediaName.LastIndexOf(".")
                     strMediaName = strMediaName.Substring(0, intSlashLoc)
