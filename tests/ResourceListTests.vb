@@ -253,10 +253,15 @@ Public Class ResourceListTests
                        Assert.False(Forms.MainForm.dgvMain.MultiSelect)
 
                        Forms.MainForm.tsmiBatchDelActivate.PerformClick()
+                       Forms.MainForm.dgvMain.CurrentCell = Forms.MainForm.dgvMain(1, 1)
                        AnswerYesAndRunWait()
                        Forms.MainForm.tsmiBatchDelEraseAll.PerformClick()
 
                        Assert.Equal(0L, Sql("SELECT COUNT(*) FROM MP3Col"))
+                       Dialogs.Clear()
+                       Forms.MainForm.CDCollectionTSMI.PerformClick()
+                       Assert.Equal("CD Collection Index", Forms.MainForm.lblLoadedDB.Text)
+                       Assert.Empty(Dialogs)
                    End Sub)
     End Sub
 

@@ -25,6 +25,9 @@ Module modErase
         Try
             'Get data from Audio table.
             frmWait.progbarWait.Maximum = g_dtMP3.Rows.Count - 1
+            ' The main grid may show this index: it lets go of its current cell first, as
+            ' DeleteRecord does (Mono's grid keeps the address of a deleted last row).
+            MainForm.dgvMain.CurrentCell = Nothing
 
             ' Counting down from the last index keeps the remaining indices valid as each Update
             ' takes the deleted row out of Rows. With 50 rows the loop runs 49 to 0, and the bar
@@ -237,6 +240,9 @@ Module modErase
         Try
             'Get data from the Video table.
             frmWait.progbarWait.Maximum = g_dtVideoCol.Rows.Count - 1
+            ' The main grid may show this index: it lets go of its current cell first, as
+            ' DeleteRecord does (Mono's grid keeps the address of a deleted last row).
+            MainForm.dgvMain.CurrentCell = Nothing
 
             For intLoop = g_dtVideoCol.Rows.Count - 1 To 0 Step -1
                 'Get the row to be deleted.
