@@ -94,11 +94,11 @@ Public Class frmCassetteManager
 
             'Apply changes to the database; the new ID is read back into the row
             If tpCass Is tpCassAudCus Then
-                AddHandler g_daCassAudCus.RowUpdated, New OleDbRowUpdatedEventHandler(AddressOf OnRowUpdated)
+                AddHandler g_daCassAudCus.RowUpdated, New OleDbRowUpdatedEventHandler(AddressOf modImport.OnRowUpdated)
                 g_cbCassAudCus.RefreshSchema()
                 g_daCassAudCus.Update(dtCass)
             Else
-                AddHandler g_daCassVidCus.RowUpdated, New OleDbRowUpdatedEventHandler(AddressOf OnRowUpdated)
+                AddHandler g_daCassVidCus.RowUpdated, New OleDbRowUpdatedEventHandler(AddressOf modImport.OnRowUpdated)
                 g_cbCassVidCus.RefreshSchema()
                 g_daCassVidCus.Update(dtCass)
             End If
@@ -229,15 +229,6 @@ Public Class frmCassetteManager
         For Each ctlField As Control In tpCass.Controls
             If TypeOf ctlField Is TextBox Then ctlField.Text = ""
         Next
-    End Sub
-
-    Private Shared Sub OnRowUpdated(ByVal sender As Object, ByVal args As OleDbRowUpdatedEventArgs)
-        ' @@IDENTITY is per connection, so it is read on the connection that made the insert.
-        Dim cmd As New OleDbCommand("SELECT @@IDENTITY", m_cnADONetConnection)
-
-        If args.StatementType = StatementType.Insert Then
-            args.Row("ID") = CInt(cmd.ExecuteScalar())
-        End If
     End Sub
 
 End Class

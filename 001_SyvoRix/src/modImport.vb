@@ -903,7 +903,7 @@ Module modImport
 
     End Sub
 
-    Private Sub OnRowUpdated(ByVal sender As Object, ByVal args As OleDbRowUpdatedEventArgs)
+    Friend Sub OnRowUpdated(ByVal sender As Object, ByVal args As OleDbRowUpdatedEventArgs)
 
         Dim intID As Integer = 0
         Dim iCmd As New OleDbCommand("SELECT @@IDENTITY", m_cnADONetConnection)

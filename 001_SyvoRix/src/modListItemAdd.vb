@@ -175,18 +175,9 @@ Module modListItemAdd
     ''' delete of the new item straight away finds its row.
     ''' </summary>
     Private Sub Save_New_Row(ByVal dtList As DataTable, ByVal daList As OleDbDataAdapter)
-        AddHandler daList.RowUpdated, AddressOf OnRowInsert
+        AddHandler daList.RowUpdated, AddressOf modImport.OnRowUpdated
         daList.Update(dtList)
-        RemoveHandler daList.RowUpdated, AddressOf OnRowInsert
-    End Sub
-
-    Private Sub OnRowInsert(ByVal sender As Object, ByVal args As OleDbRowUpdatedEventArgs)
-        ' @@IDENTITY is per connection; the list adapters all use m_cnADONetConnection.
-        Dim cmdSelectID As New OleDbCommand("SELECT @@IDENTITY", m_cnADONetConnection)
-
-        If args.StatementType = StatementType.Insert Then
-            args.Row("ID") = CInt(cmdSelectID.ExecuteScalar())
-        End If
+        RemoveHandler daList.RowUpdated, AddressOf modImport.OnRowUpdated
     End Sub
 
 End Module
