@@ -15,7 +15,7 @@ Public Class MP3ManagerTests
     ''' A short MP3 (100 silent MPEG-1 Layer III frames, 128 Kbps, 44.1 KHz, joint stereo) with the
     ''' ID3v2.3 tag the caller fills in, or with no tag at all.
     ''' </summary>
-    Private Shared Function MakeMp3(ByVal strFolder As String, ByVal strName As String, Optional ByVal tagging As Action(Of TagLib.Id3v2.Tag) = Nothing) As String
+    Friend Shared Function MakeMp3(ByVal strFolder As String, ByVal strName As String, Optional ByVal tagging As Action(Of TagLib.Id3v2.Tag) = Nothing) As String
         Dim strPath As String = Path.Combine(strFolder, strName)
         Dim frame(416) As Byte
         frame(0) = &HFF : frame(1) = &HFB : frame(2) = &H90 : frame(3) = &H64

@@ -1,21 +1,11 @@
 Public Class PlayerTests
 
-    ''' <summary>A short MP3 (silent MPEG-1 Layer III frames) with an ID3v2 artist and title.</summary>
+    ''' <summary>A short MP3 in the scratch home with an ID3v2 artist and title.</summary>
     Private Shared Function MakeMp3(ByVal strName As String, ByVal strArtist As String, ByVal strTitle As String) As String
-        Dim strPath As String = Path.Combine(strAppData, strName)
-        Dim frame(416) As Byte
-        frame(0) = &HFF : frame(1) = &HFB : frame(2) = &H90
-        Using fs As New FileStream(strPath, FileMode.Create)
-            For i As Integer = 1 To 40
-                fs.Write(frame, 0, frame.Length)
-            Next
-        End Using
-        Using f As TagLib.File = TagLib.File.Create(strPath)
-            f.Tag.Performers = {strArtist}
-            f.Tag.Title = strTitle
-            f.Save()
-        End Using
-        Return strPath
+        Return MP3ManagerTests.MakeMp3(strAppData, strName, Sub(tag)
+                                                                tag.Performers = {strArtist}
+                                                                tag.Title = strTitle
+                                                            End Sub)
     End Function
 
     ''' <summary>Puts the files into the compressed audio index and opens it in the main grid.</summary>
