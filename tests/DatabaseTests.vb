@@ -139,6 +139,19 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub OpeningTheLoadedCollectionAgainKeepsItsRows()
+        RunProgram(Sub()
+                       Sql(Rows)
+                       StartProgram()
+
+                       ClickItem("CDCollectionTSMI")
+                       ClickItem("CDCollectionTSMI")
+
+                       Assert.Equal(2, Forms.MainForm.dgvMain.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow))
+                   End Sub)
+    End Sub
+
+    <Fact>
     Public Sub StartBuildsTwoMenuItemsPerCustomDatabase()
         RunProgram(Sub()
                        Sql("insert into cust_db_names (DB_Name) values ('Stamps'); insert into cust_db_names (DB_Name) values ('My Films');", "amm_custom_db.mdb")

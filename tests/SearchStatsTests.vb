@@ -54,6 +54,23 @@ Public Class SearchStatsTests
     End Sub
 
     <Fact>
+    Public Sub FindAfterSwitchingCollectionsListsEachHitAndRejectOnce()
+        RunProgram(Sub()
+                       StartProgram()
+                       Seed("INSERT INTO Rejects (File_Name, Import_From) VALUES ('Drake - Jumpman.mp3', 'FILE')")
+                       Forms.MainForm.CDCollectionTSMI.PerformClick()
+                       Forms.MainForm.DVDCollectionTSMI.PerformClick()
+
+                       Forms.MainForm.tstextFind.Text = "drake"
+
+                       For intFind As Integer = 1 To 2
+                           Forms.MainForm.tssbFind.PerformButtonClick()
+                           Assert.Equal({"CDCol", "CDCol", "DVDCol", "Rejects", "VACompSong"}, Column(Forms.frmSearchResults.dgvSearchResults, "Database").OrderBy(Function(s) s))
+                       Next
+                   End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CaseSensitiveAndWholeWordFindsNarrowTheMatches()
         RunProgram(Sub()
                        StartProgram()

@@ -38,6 +38,8 @@ Public Class frmStatistics
             ' setup changes.
             blnFormOpening = True
             Stats_Overview()
+            'The window is kept between openings, so its lists are emptied before they are filled
+            cbStatsArtists.Items.Clear() : cbStatsSongs.Items.Clear() : cbStatsStars.Items.Clear()
             Stats_GetAll_Artists_Albums()
             Stats_GetAllSongs()
             Stats_GetAll_Star_Title()

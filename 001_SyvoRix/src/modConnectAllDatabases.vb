@@ -4,10 +4,11 @@ Module modConnectAllDatabases
 
     ''' <summary>
     ''' Loads every collection table except the one whose index caption matches lblLoadedDB.Text.
-    ''' The captions must match the label text exactly, or that table is loaded as well. Fill does
-    ''' not clear the global tables first.
+    ''' The captions must match the label text exactly, or that table is loaded as well. The tables
+    ''' are emptied first, as Fill adds to the rows they hold.
     ''' </summary>
     Public Sub ConnectAllDB()
+        Call ClearDataConnections()
         ' One Try covers all tables. The first failure stops the remaining loads and shows a
         ' single message.
         Try
@@ -98,6 +99,7 @@ Module modConnectAllDatabases
     End Sub
 
     Public Sub ConnectRejects()
+        Call ClearRejectsDBConnections()
         Try
             ' Rejects load regardless of the loaded view, sorted by File_Name.
             g_daRejects = New OleDbDataAdapter("Select * From Rejects ORDER BY File_Name", m_cnADONetConnection)

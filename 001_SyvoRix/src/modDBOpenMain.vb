@@ -29,7 +29,6 @@ Module modDBOpenMain
                 ' Delete commands from this Select. Update and Delete need a key column such as ID
                 ' in the result.
                 g_cbCompSong = New OleDb.OleDbCommandBuilder(g_daCompSong)
-                ' Fill adds to any rows already in g_dtCompSong rather than replacing them.
                 g_daCompSong.Fill(g_dtCompSong)
             End If
             MainForm.dgvMain.DataSource = g_dtCompSong
@@ -456,9 +455,6 @@ Module modDBOpenMain
                     g_daWishlists.SelectCommand.Parameters.AddWithValue(strFilterColumn, strFilter)
                 End If
                 g_cbWishlists = New OleDb.OleDbCommandBuilder(g_daWishlists)
-                ' The wishlists may already be loaded under another filter, and ClearDataGrid keeps
-                ' the loaded table, so its rows are dropped before the new ones are added.
-                g_dtWishlists.Clear()
                 g_daWishlists.Fill(g_dtWishlists)
             End If
             MainForm.dgvMain.DataSource = g_dtWishlists

@@ -29,8 +29,9 @@ Module modMiscellaneous
                 End With
             End With
 
-            'Clear all data connections for garbage collection
-            Call ClearDataConnections()
+            'Clear all data connections for garbage collection; the loaded table too, which the
+            'open that follows fills again, unless a new record is only being rebound
+            Call ClearDataConnections(blnNewRec)
 
 
             'Clear deletes datatable
@@ -400,12 +401,12 @@ Module modMiscellaneous
 
     End Sub
 
-    Public Sub ClearDataConnections()
+    Public Sub ClearDataConnections(Optional ByVal blnKeepLoaded As Boolean = True)
 
         'Erase database referenced data tables and connections
         Dim strClearDataBaseName As String
 
-        strClearDataBaseName = MainForm.lblLoadedDB.Text
+        If blnKeepLoaded Then strClearDataBaseName = MainForm.lblLoadedDB.Text
 
         'If no database selected clear all data connections for garbage collection
         If Len(strClearDataBaseName) = 0 Then
