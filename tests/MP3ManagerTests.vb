@@ -252,7 +252,7 @@ Public Class MP3ManagerTests
     Public Sub ImportByFileNameAppliesTheChosenCharacterFilters()
         RunManager(Sub()
                        Dim strFolder As String = MediaFolder()
-                       MakeMp3(strFolder, "The_Band! - Big_Song.mp3")
+                       MakeMp3(strFolder, "The_Band! - Big_Song [Live] (1975).mp3")
                        SearchAndSelect(strFolder)
                        OnDialog = AddressOf ConfirmNotices
 
@@ -263,6 +263,8 @@ Public Class MP3ManagerTests
                            .btnMP3CharList.PerformClick()
                            .listMP3Char.SetSelected(.listMP3Char.Items.IndexOf("!"), True)
                            .btnMP3CharPnlClose.PerformClick()
+                           .checkMP3RemStr.Checked = True
+                           .txtMP3RemStr.Text = "[*] + (*)"
                            .tsbDMImport.PerformClick()
                            WaitFor(.BackgroundWorkerImportFile)
                        End With
@@ -325,6 +327,26 @@ Public Class MP3ManagerTests
                        Assert.Equal("00:03", shown("Duration (formatted)"))
                        Assert.Equal("MPEG Layer III", shown("MPEG Layer"))
                        Assert.Equal(New Size(40, 30), Forms.frmTagReader.pbImage.BackgroundImage.Size)
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FileOpenShowsTheChosenFileInTheTagReader()
+        RunManager(Sub()
+                       Dim strSong As String = MakeMp3(MediaFolder(), "song.mp3", AddressOf HighwaySong)
+                       Forms.MainForm.AudioTSMI.PerformClick()
+                       Forms.frmMP3Manager.Show()
+                       ' Mono's open-file dialog is a form: the file's path goes into its name box, then Open.
+                       OnDialog = Sub(f)
+                                      If f.Text <> "Open Media File" Then Exit Sub
+                                      f.Controls.OfType(Of ComboBox)().First(Function(b) b.Text = "").Text = strSong
+                                      f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+                                  End Sub
+
+                       Forms.frmMP3Manager.MP3OpenTSMI.PerformClick()
+
+                       Assert.Contains(Dialogs, Function(d) d.StartsWith("Rendaro MediaManager: ") AndAlso d.Contains("song.mp3"))
+                       Assert.Contains(Forms.frmTagReader.ListViewTagData.Items.Cast(Of ListViewItem), Function(i) i.Text = "Track Name" AndAlso i.SubItems(1).Text = "Highway Song")
                    End Sub)
     End Sub
 

@@ -28,13 +28,31 @@ Partial Public Class frmMP3Manager
     Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, _
                                             ByVal e As System.EventArgs) _
             Handles MP3OpenTSMI.Click
-        OpenFile()
-
+        ' The Tag Reader's file box gets the chosen file, and its selection change reads the tags.
+        Using dlgOpen As New OpenFileDialog
+            With dlgOpen
+                .Title = "Open Media File"
+                .Filter = "MP3 Files|*.mp3|WMA Files|*.wma|WMV Files|*.wmv"
+                .FilterIndex = _OpenFileFilterIndex
+                .InitialDirectory = _LastOpenFolder
+            End With
+            If dlgOpen.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
+            _LastOpenFolder = Path.GetDirectoryName(dlgOpen.FileName)
+            _OpenFileFilterIndex = dlgOpen.FilterIndex
+            With frmTagReader
+                .cbTagReaderFiles.Items.Clear()
+                .pbImage.BackgroundImage = Nothing
+                .cbTagReaderFiles.Items.Add(dlgOpen.FileName)
+                .cbTagReaderFiles.Text = dlgOpen.FileName
+                .ShowDialog()
+            End With
+        End Using
 
     End Sub
     Private Sub IndexToolStripMenuItem_Click(ByVal sender As System.Object, _
                                              ByVal e As System.EventArgs) _
             Handles MP3HelpTSMI.Click
+        frmHelp.Owner = Me
         ShowHelp()
     End Sub
 

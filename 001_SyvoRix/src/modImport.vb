@@ -189,13 +189,12 @@ Module modImport
                                 For iLoop3 = 0 To arrRemString.Length - 1
                                     If IsDBNull(arrRemString(iLoop3)) = False Then
                                         e1 = arrRemString(iLoop3)
-                                        arrExcept(iLoop3) = strRemString.Substring(iLoop2, e1 - iLoop2 - 1)
+                                        arrExcept(iLoop3) = Microsoft.VisualBasic.Trim(strRemString.Substring(iLoop2, e1 - iLoop2 - 1))
                                         iLoop2 = e1
                                     End If
                                 Next
                                 ' After the For, iLoop3 equals arrRemString.Length, the last slot
-                                ' of arrExcept. Only this final item is trimmed; earlier items
-                                ' keep any spaces around the "+".
+                                ' of arrExcept. Each item is trimmed of the spaces around the "+".
                                 arrExcept(iLoop3) = Microsoft.VisualBasic.Trim(strRemString.Substring(iLoop2, strRemString.Length - iLoop2))
 
                             Else

@@ -46,9 +46,8 @@ Friend Module modMP3ManTreeView
         ' Flags is &H101.
         Flags = SHGFI_ICON Or SHGFI_SMALLICON
 
-        SHGetFileInfo(argPath, 0, GetIconInfo, Marshal.SizeOf(GetIconInfo), Flags)
-
         Try
+            SHGetFileInfo(argPath, 0, GetIconInfo, Marshal.SizeOf(GetIconInfo), Flags)
             myIcon = System.Drawing.Icon.FromHandle(GetIconInfo.hIcon)
             bmp = myIcon.ToBitmap()
         Catch ex As Exception
@@ -73,9 +72,8 @@ Friend Module modMP3ManTreeView
         ' &H103 here: adding SHGFI_OPENICON asks for the open-state icon, such as an open folder.
         Flags = SHGFI_ICON Or SHGFI_OPENICON Or SHGFI_SMALLICON
 
-        SHGetFileInfo(argPath, 0, GetIconInfo, Marshal.SizeOf(GetIconInfo), Flags)
-
         Try
+            SHGetFileInfo(argPath, 0, GetIconInfo, Marshal.SizeOf(GetIconInfo), Flags)
             myIcon = System.Drawing.Icon.FromHandle(GetIconInfo.hIcon)
             bmp = myIcon.ToBitmap()
         Catch ex As Exception

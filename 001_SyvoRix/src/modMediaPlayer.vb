@@ -191,7 +191,7 @@ Module modMediaPlayer
 
                     ' A hidden player is only shown here; no play call is made on that path.
                     If .Visible = False Then
-                        .Show()
+                        .Show(dgvDataGrid.FindForm())
                     Else
                         intListPlayItemCount = .listPlay.Items.Count()
 
@@ -304,7 +304,7 @@ Module modMediaPlayer
                     End If
                 End With
             Else
-                frmPlayer.Show()
+                frmPlayer.Show(dgvDataGrid.FindForm())
             End If
 
         Catch ex As Exception
@@ -370,7 +370,7 @@ Module modMediaPlayer
                     .listPlay.Items.Add(lvItemTest)
 
                     If .Visible = False Then
-                        .Show()
+                        .Show(dgvDataGrid.FindForm())
                     Else
                         'Load the media file
                         sMediaURL = .listPlay.Items(0).Text
