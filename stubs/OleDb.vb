@@ -60,9 +60,11 @@ Namespace Global.System.Data.OleDb
         End Function
 
         ' Jet SQL the program writes, in SQLite's words: @@IDENTITY is last_insert_rowid(), and
-        ' ORDER BY sorts text as Jet does (the JETTEXT collation below).
+        ' ORDER BY sorts and comparisons with a value (=, <>, <, >) compare text as Jet does (the
+        ' JETTEXT collation below), without regard to case.
         Friend Shared Function ToSqlite(ByVal sql As String) As String
             sql = Regex.Replace(sql, "@@IDENTITY", "last_insert_rowid()", RegexOptions.IgnoreCase)
+            sql = Regex.Replace(sql, "([=<>]\s*\?)", "$1 COLLATE JETTEXT")
             Return Regex.Replace(sql, "(ORDER BY \S+)", "$1 COLLATE JETTEXT", RegexOptions.IgnoreCase)
         End Function
     End Class

@@ -213,6 +213,11 @@ Public Class DatabaseTests
                            Forms.MainForm.Close()
 
                            Assert.Equal({"amm_custom_db.mdb", "amm_main_db.mdb"}, Directory.GetFiles(folder).Select(Function(p) Path.GetFileName(p)).OrderBy(Function(n) n))
+                           ' The backup starts the next period, so the next exit the same day makes none.
+                           Array.ForEach(Directory.GetFiles(folder), AddressOf File.Delete)
+                           StartProgram()
+                           Forms.MainForm.Close()
+                           Assert.Empty(Directory.GetFiles(folder))
                        Finally
                            DefaultSettings()
                        End Try

@@ -202,6 +202,26 @@ Public Class HelpTests
                               End Sub)
     End Sub
 
+    <Fact>
+    Public Sub FeedbackAfterARefusedActivationSendsTheUsersMessage()
+        RunWithStandIns(True, Sub()
+                                  StartProgram()
+                                  Forms.frmActivation.Show()
+                                  Forms.frmActivation.txtActivateKey.Text = WellFormedKey
+                                  Forms.frmActivation.btnActivate.PerformClick()
+
+                                  Forms.frmContact.Show()
+                                  Forms.frmContact.cbContactSubject.Text = "Bug report"
+                                  Forms.frmContact.txtContactMessage.Text = "The grid stays empty."
+                                  Forms.frmContact.txtContactEmailAdr.Text = "jan@example.org"
+                                  Forms.frmContact.btnContactSend.PerformClick()
+
+                                  Dim strMail As String = Assert.Single(Mails())
+                                  Assert.Contains("Subject: Bug report", strMail)
+                                  Assert.Contains("<message body start> The grid stays empty. <message body end>", strMail)
+                              End Sub)
+    End Sub
+
     ''' <summary>A stored licence key that decrypts to another key than the activated one is refused.</summary>
     <Fact>
     Public Sub StartRefusesALicenceKeyOfAnotherKey()

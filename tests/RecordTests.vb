@@ -105,6 +105,27 @@ Public Class RecordTests
     End Sub
 
     <Fact>
+    Public Sub ANewFilmStartsWithoutTheSelectedFilmsReview()
+        RunProgram(Sub()
+                       StartProgram()
+                       Sql("INSERT INTO DVDCol (Starring, Title, Review, Summary, Stars) VALUES ('Tom Hanks', 'Big', 'A boy wakes up grown.', 'Language,', 4)")
+                       Forms.MainForm.tsmiDVD.PerformClick()
+                       SelectRow(0)
+                       AddHandler Forms.frmFilmReview.Shown, Sub() Forms.frmFilmReview.btnReviewCancel.PerformClick()
+                       WorkDialog(Of frmDBManager)(Sub(f)
+                                                       f.txtDVDStar.Text = "Daryl Hannah"
+                                                       f.txtDVDTitle.Text = "Splash"
+                                                       f.btnDVDReview.PerformClick()
+                                                       f.btnDBManAdd.PerformClick()
+                                                   End Sub)
+
+                       Forms.MainForm.tsbRecordAdd.PerformClick()
+
+                       Assert.Equal("||0", Sql("SELECT ifnull(Review, '') || '|' || ifnull(Summary, '') || '|' || Stars FROM DVDCol WHERE Title = 'Splash'"))
+                   End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EditOpensTheRecordsPageFilledAndUpdateSavesIt()
         RunProgram(Sub()
                        StartProgram()
@@ -153,12 +174,13 @@ Public Class RecordTests
     End Sub
 
     <Fact>
-    Public Sub DeleteRemovesTheRecordOnlyWhenConfirmed()
+    Public Sub DeleteRemovesTheRecordOnlyWhenConfirmedAndLeavesNothingToEdit()
         RunProgram(Sub()
                        StartProgram()
                        Sql("INSERT INTO DVDCol (Starring, Title) VALUES ('Tom Hanks', 'Big')")
                        Forms.MainForm.tsmiDVD.PerformClick()
                        SelectRow(0)
+                       GetType(DataGridView).GetMethod("OnCellClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Forms.MainForm.dgvMain, {New DataGridViewCellEventArgs(1, 0)})
 
                        Answer = DialogResult.No
                        Forms.MainForm.tsbRecordDelete.PerformClick()
@@ -169,15 +191,19 @@ Public Class RecordTests
                        Assert.Equal(0L, Sql("SELECT COUNT(*) FROM DVDCol"))
                        Assert.Contains(Dialogs, Function(d) d.StartsWith("Delete Record: Do you really want to delete this record?"))
                        Assert.Equal("0 record(s) total.", Forms.MainForm.lblStatusRecordsMain.Text)
+                       ' No record is chosen now, so Edit has nothing to open.
+                       Forms.MainForm.EditRecordTSMI.PerformClick()
+                       Assert.DoesNotContain(Dialogs, Function(d) d.Contains("Error"))
                    End Sub)
     End Sub
 
     <Fact>
     Public Sub WishlistsOpenAllByMediaAndByListAndKeepTheListAfterAnEdit()
         RunProgram(Sub()
-                       Sql("INSERT INTO Wishlists (Wishlists, Media) VALUES ('CHRISTMAS', 'Audio'), ('FILMS TO BUY', 'Video')")
-                       Sql("INSERT INTO WishlistData (List_Name, Artist, Title, Media) VALUES ('CHRISTMAS', 'Bing Crosby', 'White Christmas', 'Audio'), " &
-                           "('CHRISTMAS', 'Mariah Carey', 'All I Want', 'Audio'), ('FILMS TO BUY', 'Tom Hanks', 'Cast Away', 'Video')")
+                       ' Media as the lists' window stores it (frmUserInput): in capitals.
+                       Sql("INSERT INTO Wishlists (Wishlists, Media) VALUES ('CHRISTMAS', 'AUDIO'), ('FILMS TO BUY', 'VIDEO')")
+                       Sql("INSERT INTO WishlistData (List_Name, Artist, Title, Media) VALUES ('CHRISTMAS', 'Bing Crosby', 'White Christmas', 'AUDIO'), " &
+                           "('CHRISTMAS', 'Mariah Carey', 'All I Want', 'AUDIO'), ('FILMS TO BUY', 'Tom Hanks', 'Cast Away', 'VIDEO')")
                        StartProgram()
                        With Forms.MainForm
                            .WLAllTSMI.PerformClick()

@@ -158,6 +158,25 @@ Public Class ResourceListTests
     End Sub
 
     <Fact>
+    Public Sub RenamingADistributorChangesTheCDsAndLPsBesideCompressedAudio()
+        RunProgram(Sub()
+                       Start()
+                       Sql("INSERT INTO Distributors (Distributors) VALUES ('EMI')")
+                       Sql("INSERT INTO CDCol (Artist, Album, Distributor) VALUES ('QUEEN', 'INNUENDO', 'EMI')")
+                       Sql("INSERT INTO LPCol (Artist, Album, Distributor) VALUES ('PINK FLOYD', 'ANIMALS', 'EMI')")
+                       AddMP3("TEARDROP", "MASSIVE ATTACK")
+                       ShowListManager()
+                       Forms.frmListManager.radbtnListDistributor.Checked = True
+                       Forms.frmListManager.lbListEditor.SelectedIndex = Forms.frmListManager.lbListEditor.FindStringExact("EMI")
+
+                       TypeIn("parlophone")
+                       Forms.frmListManager.ListRenameTSMI.PerformClick()
+
+                       Assert.Contains(Dialogs, Function(d) d.StartsWith("List Manager Change Results: [EMI] was replaced by [PARLOPHONE] at the following 2 occurrence(s)"))
+                   End Sub)
+    End Sub
+
+    <Fact>
     Public Sub DeletingAGenreMarksTheCDsUsingItDeleted()
         RunProgram(Sub()
                        Start()
@@ -283,25 +302,27 @@ Public Class ResourceListTests
     End Sub
 
     <Fact>
-    Public Sub DeleteDuplicatesRemovesTheSelectedOne()
+    Public Sub DeleteDuplicatesRemovesOnlyTheSelectedOne()
         RunProgram(Sub()
                        Start()
                        Registry.SetValue(KeyName, "DupDelete", "NoShow")
-                       AddMP3("TEARDROP", "MASSIVE ATTACK", "ANGEL", "MASSIVE ATTACK", "TEARDROP", "MASSIVE ATTACK")
+                       AddMP3("TEARDROP", "MASSIVE ATTACK", "ANGEL", "MASSIVE ATTACK", "TEARDROP", "MASSIVE ATTACK", "TEARDROP", "MASSIVE ATTACK")
                        Dim strID As String = "", intLeft As Integer = -1
                        OnDialog = Sub(f)
                                       Dim frm As frmSearchResults = TryCast(f, frmSearchResults)
                                       If frm Is Nothing OrElse strID <> "" Then Return
-                                      strID = frm.dgvSearchResults.Rows(0).Cells("ID").Value
+                                      Dim rowLast As DataGridViewRow = frm.dgvSearchResults.Rows(frm.dgvSearchResults.RowCount - 1)
+                                      frm.dgvSearchResults.CurrentCell = rowLast.Cells("Title")
+                                      strID = rowLast.Cells("ID").Value
                                       frm.tsbSearchResDupDelete.PerformClick()
                                       intLeft = frm.dgvSearchResults.RowCount
                                   End Sub
                        Forms.MainForm.DupCheckTSMI.PerformClick()
 
-                       Assert.Equal(0, intLeft)
+                       Assert.Equal(1, intLeft)
                        Assert.Equal(0L, Sql("SELECT COUNT(*) FROM MP3Col WHERE ID = " & strID))
-                       Assert.Equal(1L, Sql("SELECT COUNT(*) FROM MP3Col WHERE TrackTitle = 'TEARDROP'"))
-                       Assert.Equal(2, Forms.MainForm.dgvMain.RowCount - 1)
+                       Assert.Equal(2L, Sql("SELECT COUNT(*) FROM MP3Col WHERE TrackTitle = 'TEARDROP'"))
+                       Assert.Equal(3, Forms.MainForm.dgvMain.RowCount - 1)
                    End Sub)
     End Sub
 

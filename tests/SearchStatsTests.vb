@@ -123,6 +123,21 @@ Public Class SearchStatsTests
     End Sub
 
     <Fact>
+    Public Sub AdvancedSearchOfAllDatabasesLeavesOutTheRejectsOnly()
+        RunProgram(Sub()
+                       StartProgram()
+                       Seed("INSERT INTO VideoCol (VideoTitle) VALUES ('Moon Landing')", "INSERT INTO Rejects (File_Name) VALUES ('moon.mp3')",
+                            "INSERT INTO WishlistData (List_Name, Artist, Title, Media) VALUES ('FOLK', 'Nick Drake', 'Moon Songs', 'AUDIO')")
+
+                       Forms.MainForm.tsmiAdvSearch.PerformClick()
+                       Forms.frmAdvancedSearch.txtAdvSearchPhrase.Text = "moon"
+                       Forms.frmAdvancedSearch.btnAdvSearchFind.PerformClick()
+
+                       Assert.Equal({"CDCol", "VideoCol", "Wishlists"}, Column(Forms.frmSearchResults.dgvSearchResults, "Database").OrderBy(Function(s) s))
+                   End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ListCompilationContentsListsTheTracksOfTheSelectedAlbum()
         RunProgram(Sub()
                        StartProgram()

@@ -937,6 +937,11 @@ Partial Public Class MainForm
 			dgvMain.CurrentCell = Nothing
 			drDataRow.Delete()
 			daDelete.Update(dtDelete)
+			'No row is current now, so the record buttons wait for the next chosen record
+			tsbRecordEdit.Enabled = False
+			EditRecordTSMI.Enabled = False
+			tsbRecordDelete.Enabled = False
+			DeleteRecordTSMI.Enabled = False
 
 			'Display the main record count
 			lblStatusRecordsMain.Text = CStr(dgvMain.Rows.Count - 1) & " record(s) total."

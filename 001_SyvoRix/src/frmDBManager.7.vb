@@ -505,8 +505,9 @@ Partial Public Class frmDBManager
             .ShowDialog()
         End With
 
-        'Empty cbFilmRating and fill with new list.
+        'Empty both rating lists and fill them with the new list.
         Me.cbDVDFilmRating.Items.Clear()
+        Me.cbCassViOrRating.Items.Clear()
         Call Film_Rating_Setup()
     End Sub
 
@@ -518,7 +519,8 @@ Partial Public Class frmDBManager
             .ShowDialog()
         End With
 
-        'Empty cbFilmRating and fill with new list.
+        'Empty both rating lists and fill them with the new list.
+        Me.cbDVDFilmRating.Items.Clear()
         Me.cbCassViOrRating.Items.Clear()
         Call Film_Rating_Setup()
     End Sub

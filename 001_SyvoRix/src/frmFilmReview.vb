@@ -17,9 +17,9 @@ Public Class frmFilmReview
             If MainForm.lblLoadedDB.Text = "Video Disc Index" Then lblReviewName.Text = StrConv(frmDBManager.txtDVDTitle.Text, VbStrConv.ProperCase)
             If MainForm.lblLoadedDB.Text = "Original Video Cassette Index" Then lblReviewName.Text = StrConv(frmDBManager.txtCassViOrTitle.Text, VbStrConv.ProperCase)
 
-            ' With no selected row, nothing is loaded and every star keeps its designer "off"
-            ' image.
-            If MainForm.dgvMain.SelectedRows.Count = 0 Then Exit Sub
+            ' With no selected row, or for a new record (the editor's accept button is then Add),
+            ' nothing is loaded and every star keeps its designer "off" image.
+            If MainForm.dgvMain.SelectedRows.Count = 0 Or frmDBManager.AcceptButton Is frmDBManager.btnDBManAdd Then Exit Sub
             FilmReview_Variable_Reset()
 
             intDGVRow = MainForm.dgvMain.CurrentRow.Index

@@ -162,8 +162,10 @@ Public Class frmSearchResults
         Dim i As Integer
         Try
             With Me.dgvSearchResults
+                ' The selection is taken first: the grid moves it to the row above a removed one.
+                Dim blnSelected() As Boolean = .Rows.Cast(Of DataGridViewRow).Select(Function(r) r.Selected).ToArray()
                 For i = .Rows.Count - 1 To 0 Step -1
-                    If .Rows(i).Selected Then
+                    If blnSelected(i) Then
                         strRecID = .Rows(i).Cells("ID").Value
                         If .Rows(i).Cells("Database").Value = "MP3Col" Then
                             dcDataCol(0) = g_dtMP3.Columns("ID")

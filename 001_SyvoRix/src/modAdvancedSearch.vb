@@ -53,10 +53,11 @@ Module modAdvancedSearch
             ' used directly as a position in this array. The loop below assumes exactly 12
             ' entries.
             arrDatabases = {"VACompSong", "CDCol", "DVDCol", "LPCol", "Cassette_Audio_Original", "Cassette_Video_Original", _
-            "Cassette_Audio_Custom", "Cassette_Video_Custom", "MP3Col", "Rejects", "VideoCol", "Wishlists"}
+            "Cassette_Audio_Custom", "Cassette_Video_Custom", "MP3Col", "VideoCol", "Rejects", "Wishlists"}
 
             Call ConnectAllDB()
             Call ConnectRejects()
+            Call ConnectWLDB()
 
             sSearchPhrase = frmAdvancedSearch.txtAdvSearchPhrase.Text
             Call Prepare_DGV_AdvancedSearch()

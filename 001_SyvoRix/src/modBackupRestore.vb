@@ -1,6 +1,7 @@
 Imports System.IO
 
 Module modBackupRestore
+    Private Const c_strKeyName As String = "HKEY_CURRENT_USER\Software\Rendaro\MediaManager\"
     Private FolderBrowserDialog As FolderBrowserDialog
 
     ''' <summary>
@@ -108,9 +109,13 @@ Module modBackupRestore
                     End If
                     strFile = strCustomDB
                 Next
-                ' Reported once, after both files have been copied.
+                ' Reported once, after both files have been copied. An automatic backup starts the
+                ' next backup period from today instead, as saving the option does.
                 If blnAutoBackupActive = False Then
                     MessageBox.Show("The database files were successfully copied to " & strBkupDB_Path & ".", "Database Backup", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Else
+                    My.Computer.Registry.SetValue(c_strKeyName, "BackupPeriodStart", Today)
+                    File.WriteAllText(strApplicationPath & "\autbckupstrt.txt", Today.ToLongDateString & vbNewLine)
                 End If
             End If
         Catch ex As Exception

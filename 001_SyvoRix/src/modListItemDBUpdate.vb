@@ -17,8 +17,8 @@ Module modListItemDBUpdate
         Try
             strMessage = ""
 
-            ' Maps the list type to the column name that the CD, LP, cassette and MP3 tables all
-            ' share.
+            ' Maps the list type to its column name in the CD and LP tables; the cassette and MP3
+            ' tables have only the genre column.
             Select Case strListType
                 Case "Genre_Audio"
                     strColumn = "Genre"
@@ -85,20 +85,23 @@ Module modListItemDBUpdate
                 g_daCassAudOri.Update(g_dtCassAudOri)
             End If
 
-            'MP3 Collection
-            For i As Integer = 0 To g_dtMP3.Rows.Count - 1
-                If Len(g_dtMP3.Rows(i).Item(strColumn).ToString) > 0 Then
-                    If UCase(g_dtMP3.Rows(i).Item(strColumn)) = UCase(strOldName) Then
-                        g_dtMP3.Rows(i).Item(strColumn) = strNewName
-                        strDBName = "CD Collection"
-                        intMsgDBIndex += 1
-                        strMessage += intMsgDBIndex & ". Database: " & strDBName & vbNewLine & _
-                                "Data 1: " & g_dtMP3.Rows(i).Item(1).ToString & vbNewLine & _
-                                "Data 2: " & g_dtMP3.Rows(i).Item(2).ToString & vbNewLine & vbNewLine
+            ' Only genre renames reach the compressed audio files, which have no distributor.
+            If strColumn = "Genre" Then
+                'MP3 Collection
+                For i As Integer = 0 To g_dtMP3.Rows.Count - 1
+                    If Len(g_dtMP3.Rows(i).Item(strColumn).ToString) > 0 Then
+                        If UCase(g_dtMP3.Rows(i).Item(strColumn)) = UCase(strOldName) Then
+                            g_dtMP3.Rows(i).Item(strColumn) = strNewName
+                            strDBName = "CD Collection"
+                            intMsgDBIndex += 1
+                            strMessage += intMsgDBIndex & ". Database: " & strDBName & vbNewLine & _
+                                    "Data 1: " & g_dtMP3.Rows(i).Item(1).ToString & vbNewLine & _
+                                    "Data 2: " & g_dtMP3.Rows(i).Item(2).ToString & vbNewLine & vbNewLine
+                        End If
                     End If
-                End If
-            Next
-            g_daMP3.Update(g_dtMP3)
+                Next
+                g_daMP3.Update(g_dtMP3)
+            End If
 
             ' If no record matched, no results dialog is shown.
             If intMsgDBIndex > 0 Then

@@ -82,7 +82,6 @@ Module modRegister
                         Exit Sub
                     End If
                 ElseIf blnValidKey = False Then
-                    strValidationErrorKey = strActivateKey
                     ' Erase the Activation key from the Textbox
                     frmActivation.txtActivateKey.Clear()
 
@@ -109,6 +108,7 @@ Module modRegister
                         intActivAttempt = 0
 
                         ' Autosend email to notify of Activation key not valild and email details
+                        strValidationErrorKey = strActivateKey
                         SendMail()
 
                     End If

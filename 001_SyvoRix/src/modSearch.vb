@@ -632,7 +632,7 @@ Module modSearch
                         If .Text = "CD Collection Index" Or .Text = "Vinyl Record Collection Index" _
                         Or .Text = "Original Audio Cassette Index" Then
                             ' Only get compilation album if the ledtVACompAlbum is not empty:
-                            If IsDBNull(MainForm.dgvMain.CurrentRow.Cells("VA_Compilation").Value) = False Then
+                            If MainForm.dgvMain.CurrentRow.Cells("VA_Compilation").Value.ToString <> "" Then
                                 ' This function does not check if the Album x.Crow.Cells.Value = "VAComp"
                                 ' Put the album name in ledtVACompAlbum when release is saved:
                                 strCompAlbum = MainForm.dgvMain.CurrentRow.Cells("Album").Value

@@ -111,15 +111,16 @@ Module modSendMail
             smtp.Send(Mail)
 
             ' Only contact and error-log sends get a confirmation; validation-failure mails go out
-            ' silently.
+            ' silently, and only they clear the keys of the failed attempts they list.
             If strValidationErrorKey = "" Then
                 MessageBox.Show("Message sending is complete.", "Contact", MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
+            Else
+                strKeysUsed = ""
             End If
 
-            ' Clearing these after a successful send makes the next call take the contact branch
+            ' Clearing this after a successful send makes the next call take the contact branch
             ' again.
             strValidationErrorKey = ""
-            strKeysUsed = ""
         Catch ex As Exception
             ' On failure the mode flags are cleared so the next call is not stuck in auto-mail
             ' mode; strKeysUsed is kept.
