@@ -12,6 +12,10 @@ APP="$HOME/.config/SyvoRix"
 STANDINS_EXE=stubs/StandIns/bin/Debug/net48/StandIns.exe
 WEB_PORT=${WEB_PORT:-8480}
 MAIL_PORT=${MAIL_PORT:-2525}
+# A Windows profile always has Desktop, Documents, Music and Videos; Mono takes them from the XDG
+# user folders (user-dirs.dirs, else ~/Desktop, ~/Music, ~/Videos; its Documents is $HOME).
+[ -f "${XDG_CONFIG_HOME:-$HOME/.config}/user-dirs.dirs" ] && . "${XDG_CONFIG_HOME:-$HOME/.config}/user-dirs.dirs"
+mkdir -p "${XDG_DESKTOP_DIR:-$HOME/Desktop}" "${XDG_MUSIC_DIR:-$HOME/Music}" "${XDG_VIDEOS_DIR:-$HOME/Videos}"
 if [ ! -d "$APP" ]; then
   mkdir -p "$APP/Notes" "$APP/Lyrics" "$APP/Custom DB User Icons" "$APP/amm_help_files"
   cp "$BIN/AMM Installation/amm_main_db.mdb" "$BIN/AMM Installation/amm_custom_db.mdb" "$BIN/AMM Installation/amm_help.htm" "$APP/"

@@ -2,7 +2,7 @@
 ' (CreateObject by ProgId and the Microsoft.Office.Interop types). Excel and Word, when shown or
 ' printed, write what the program put into them as plain text to a file in the user's Documents
 ' folder and print that file's path; shown, they also open a window with that text, which takes
-' the focus as Office's own window does.
+' the focus as Office's own window does; printed, the file also goes to the printer (CUPS).
 Imports System.Runtime.InteropServices
 
 Namespace Global.Microsoft.Office.Interop
@@ -18,7 +18,7 @@ Namespace Global.Microsoft.Office.Interop
         ''' </summary>
         Friend Const Version As String = "14.0"
 
-        Friend Shared Sub WriteOut(ByVal strApp As String, ByVal strText As String)
+        Friend Shared Function WriteOut(ByVal strApp As String, ByVal strText As String) As String
             Dim strName As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "SyvoRix " & strApp & " " & Now.ToString("yyyyMMdd-HHmmss-fff"))
             Dim strFile As String = strName & ".txt"
             ' A second file in the same millisecond gets a number rather than replacing the first.
@@ -28,7 +28,8 @@ Namespace Global.Microsoft.Office.Interop
             Next
             IO.File.WriteAllText(strFile, strText)
             Console.WriteLine(strFile)
-        End Sub
+            Return strFile
+        End Function
 
         ''' <summary>
         ''' Writes the text out and shows it in a window of its own, as Office shows a workbook or
@@ -271,10 +272,11 @@ Namespace Global.Microsoft.Office.Interop.Word
         End Function
 
         ''' <summary>
-        ''' Printing writes the document's text.
+        ''' Printing writes the document's text and prints it on the active printer, the default
+        ''' one the program chose.
         ''' </summary>
         Public Sub PrintOut()
-            OfficeStandIn.WriteOut("Word", ToText())
+            SyvoRix.RunCups("lp", "-d " & New Drawing.Printing.PrinterSettings().PrinterName & " """ & OfficeStandIn.WriteOut("Word", ToText()) & """")
         End Sub
 
         ''' <summary>

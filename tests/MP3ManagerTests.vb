@@ -328,15 +328,20 @@ Public Class MP3ManagerTests
                    End Sub)
     End Sub
 
+    ''' <summary>Two rejected files, b.mp3 and a.mp3, in the rejects table.</summary>
+    Private Shared Sub AddRejects()
+        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & strApplicationPath & "/amm_main_db.mdb")
+            cn.Open()
+            Using cmd As New Mono.Data.Sqlite.SqliteCommand("INSERT INTO Rejects (File_Name, Import_From) VALUES ('b.mp3', 'FILE'), ('a.mp3', 'FILE')", cn)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
     <Fact>
     Public Sub RejectsViewListsTheRejectedFiles()
         RunManager(Sub()
-                       Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & strApplicationPath & "/amm_main_db.mdb")
-                           cn.Open()
-                           Using cmd As New Mono.Data.Sqlite.SqliteCommand("INSERT INTO Rejects (File_Name, Import_From) VALUES ('b.mp3', 'FILE'), ('a.mp3', 'FILE')", cn)
-                               cmd.ExecuteNonQuery()
-                           End Using
-                       End Using
+                       AddRejects()
                        Forms.MainForm.AudioTSMI.PerformClick()
                        Forms.frmMP3Manager.Show()
 
@@ -348,6 +353,30 @@ Public Class MP3ManagerTests
                            Assert.Equal("[Reject files]", .lblStatusMP3BarDataType.Text)
                            Assert.False(.tsbDMImport.Enabled)
                        End With
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ManagerOpensAgainAfterSelectAll()
+        RunManager(Sub()
+                       AddRejects()
+                       Forms.MainForm.AudioTSMI.PerformClick()
+                       Dim intOpened As Integer = 0
+                       OnDialog = Sub(f)
+                                      If f IsNot Forms.frmMP3Manager Then Return
+                                      intOpened += 1
+                                      If intOpened = 1 Then
+                                          Forms.frmMP3Manager.MP3AudioRejectsTSMI.PerformClick()
+                                          Forms.frmMP3Manager.tsbDMSelectAll.PerformClick()
+                                      End If
+                                      f.Refresh()
+                                  End Sub
+
+                       Forms.MainForm.tsbDownloadMan.PerformClick()
+                       Forms.MainForm.tsbDownloadMan.PerformClick()
+
+                       Assert.Equal(2, intOpened)
+                       Assert.DoesNotContain(Dialogs, Function(d) d.StartsWith("Rendaro MediaManager Error: "))
                    End Sub)
     End Sub
 
@@ -367,6 +396,37 @@ Public Class MP3ManagerTests
 
                        Assert.Equal("Compressed Format Audio Index", Forms.MainForm.lblLoadedDB.Text)
                        Assert.Equal("Audio", Forms.frmMP3Manager.tslDLMedium.Text)
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ResetAndSwitchLeaveEraAndGenreEmptySoTheImportStoresNone()
+        RunManager(Sub()
+                       Dim strFolder As String = MediaFolder()
+                       MakeMp3(strFolder, "01 - Rolling Band - Summer Rain.mp3")
+                       SearchAndSelect(strFolder)
+                       OnDialog = AddressOf ConfirmNotices
+
+                       With Forms.frmMP3Manager
+                           .cbMP3Era.SelectedIndex = 3
+                           .cbMP3Genre.SelectedIndex = 3
+                           .tsbDMReset.PerformClick()
+                           Assert.Equal("|", .cbMP3Era.Text & "|" & .cbMP3Genre.Text)
+
+                           .cbMP3Era.SelectedIndex = 3
+                           .cbMP3Genre.SelectedIndex = 3
+                           .tssbDMSwitch.PerformButtonClick()
+                           Assert.Equal("|", .cbMP3Era.Text & "|" & .cbMP3Genre.Text)
+                           .tssbDMSwitch.PerformButtonClick()
+                           Assert.Equal("|", .cbMP3Era.Text & "|" & .cbMP3Genre.Text)
+
+                           .optbtnMP3ImportFile.Checked = True
+                           .tsbDMSelectAll.PerformClick()
+                           .tsbDMImport.PerformClick()
+                           WaitFor(.BackgroundWorkerImportFile)
+                       End With
+
+                       Assert.Equal({"Summer Rain||"}, MainRows("SELECT TrackTitle || '|' || IFNULL(Era, '') || '|' || IFNULL(Genre, '') FROM MP3Col"))
                    End Sub)
     End Sub
 

@@ -105,6 +105,36 @@ Public Class RecordTests
     End Sub
 
     <Fact>
+    Public Sub AddLeavesNoChoiceInTheListsForTheNextRecord()
+        RunProgram(Sub()
+                       StartProgram()
+                       Forms.MainForm.tsmiCD.PerformClick()
+                       Dim strDescription As String = Nothing
+                       WorkDialog(Of frmDBManager)(Sub(f)
+                                                       f.txtCDArtist.Text = "Nick Drake"
+                                                       f.txtCDAlbum.Text = "Pink Moon"
+                                                       f.txtCDCatalogNr.Text = "ILPS 9184"
+                                                       f.cbCDGenre.Text = "FOLK"
+                                                       f.cbCDDistributor.SelectedIndex = 3
+                                                       f.cbCDCountry.SelectedIndex = 3
+                                                       f.txtCassViOrDesc.Text = "a film"
+                                                       f.btnDBManAdd.PerformClick()
+                                                       strDescription = f.txtCassViOrDesc.Text
+                                                       f.txtCDArtist.Text = "Vashti Bunyan"
+                                                       f.txtCDAlbum.Text = "Diamond Day"
+                                                       f.txtCDCatalogNr.Text = "SHVL 777"
+                                                       f.btnDBManAdd.PerformClick()
+                                                   End Sub)
+
+                       Forms.MainForm.tsbRecordAdd.PerformClick()
+
+                       Assert.Equal("Nick Drake|FOLK", Sql("SELECT Artist || '|' || Genre FROM CDCol WHERE Genre <> ''"))
+                       Assert.Equal("||", Sql("SELECT IFNULL(Genre, '') || '|' || IFNULL(Distributor, '') || '|' || IFNULL(Country, '') FROM CDCol WHERE Album = 'Diamond Day'"))
+                       Assert.Equal("", strDescription)
+                   End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EditOpensTheRecordsPageFilledAndUpdateSavesIt()
         RunProgram(Sub()
                        StartProgram()

@@ -613,7 +613,7 @@ Partial Public Class frmDBManager
             ClearTextBoxes()
 
             'Clear all the combo boxes
-            ClearComboBoxes()
+            ClearBoundLists(AddressOf ClearComboBoxes)
 
             'Give the first text box focus
             SetFocusToControl()

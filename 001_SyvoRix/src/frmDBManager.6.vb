@@ -118,7 +118,7 @@ Partial Public Class frmDBManager
 
                 ' Kept after the bindings, since assigning a DataSource selects the first row and
                 ' would override an earlier reset.
-                ClearComboBoxes()
+                ClearBoundLists(AddressOf ClearComboBoxes)
 
                 ' Binding set this list to its first row; -1 leaves no media type chosen.
                 .cbDVDMediaType.SelectedIndex = -1

@@ -156,7 +156,7 @@ Partial Public Class frmDBManager
                 .pbImageViewer.BackgroundImage = myImage
 
                 myFileStream.Dispose()
-                .Show()
+                .Show(Me)
             End With
         End If
     End Sub
@@ -233,7 +233,7 @@ Partial Public Class frmDBManager
             ' The search text is escaped so spaces and symbols in names stay inside the query. For
             ' example, "Tom Hanks Big genre" is sent as "Tom%20Hanks%20Big%20genre".
             .WebBrowserHelp.Navigate(GOOGLE_SEARCH & Uri.EscapeDataString(strSearch))
-            .Show()
+            .Show(Me)
         End With
     End Sub
 
@@ -303,7 +303,7 @@ Partial Public Class frmDBManager
         With frmHelp
             .Text = "Webbrowser"
             .WebBrowserHelp.Navigate(GOOGLE_SEARCH & Uri.EscapeDataString(strSearch))
-            .Show()
+            .Show(Me)
         End With
     End Sub
 
@@ -469,7 +469,7 @@ Partial Public Class frmDBManager
         With frmHelp
             .Text = "Webbrowser"
             .WebBrowserHelp.Navigate(GOOGLE_SEARCH & Uri.EscapeDataString(strSearch))
-            .Show()
+            .Show(Me)
         End With
     End Sub
 
@@ -480,7 +480,7 @@ Partial Public Class frmDBManager
         With frmHelp
             .Text = "Webbrowser"
             .WebBrowserHelp.Navigate(GOOGLE_SEARCH & Uri.EscapeDataString(strSearch))
-            .Show()
+            .Show(Me)
         End With
     End Sub
 
@@ -491,7 +491,7 @@ Partial Public Class frmDBManager
         With frmHelp
             .Text = "Webbrowser"
             .WebBrowserHelp.Navigate(GOOGLE_SEARCH & Uri.EscapeDataString(strSearch))
-            .Show()
+            .Show(Me)
         End With
     End Sub
 

@@ -173,7 +173,14 @@ Partial Public Class frmMP3Manager
 
         With Me
 
-            ' Clear the datagridview
+            ' Clear the datagridview. Mono's grid keeps the index of its first shown column when
+            ' the columns go (1 in the rejects view, whose ID column is hidden, once a cell is
+            ' current, as after Select All) and fails painting the empty grid when the manager
+            ' opens again; a current cell in a shown first column sets it back to 0 first.
+            If .dgvMP3.RowCount > 0 Then
+                .dgvMP3.Columns(0).Visible = True
+                .dgvMP3.CurrentCell = .dgvMP3(0, 0)
+            End If
             .dgvMP3.DataSource = Nothing
             .dgvMP3.Rows.Clear()
             .dgvMP3.Columns.Clear()
@@ -304,8 +311,10 @@ Partial Public Class frmMP3Manager
             Next
 
             ' Set the dropbox list to blank.
-            .cbMP3Genre.SelectedIndex = -1
-            .cbMP3Era.SelectedIndex = -1
+            ClearBoundLists(Sub()
+                                .cbMP3Genre.SelectedIndex = -1
+                                .cbMP3Era.SelectedIndex = -1
+                            End Sub)
             .cbMP3Year.SelectedIndex = -1
 
             .cbMP3UseArtist.SelectedIndex = -1
@@ -427,8 +436,10 @@ Partial Public Class frmMP3Manager
             End If
 
             ' Set the dropbox list to blank.
-            .cbMP3Genre.SelectedIndex = -1
-            .cbMP3Era.SelectedIndex = -1
+            ClearBoundLists(Sub()
+                                .cbMP3Genre.SelectedIndex = -1
+                                .cbMP3Era.SelectedIndex = -1
+                            End Sub)
             .cbMP3Year.SelectedIndex = -1
 
             .cbMP3UseArtist.SelectedIndex = -1

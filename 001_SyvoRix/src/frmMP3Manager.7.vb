@@ -302,8 +302,10 @@ Partial Public Class frmMP3Manager
 	Private Sub tsbDMReset_Click(sender As Object, e As EventArgs) Handles tsbDMReset.Click
 		With Me
 			' Reset clears only era, genre and year. Format and extension filters are kept.
-			.cbMP3Era.SelectedIndex = -1
-			.cbMP3Genre.SelectedIndex = -1
+			ClearBoundLists(Sub()
+								.cbMP3Era.SelectedIndex = -1
+								.cbMP3Genre.SelectedIndex = -1
+							End Sub)
 			.cbMP3Year.SelectedIndex = -1
 		End With
 	End Sub

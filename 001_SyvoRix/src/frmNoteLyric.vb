@@ -88,7 +88,7 @@ Public Class frmNoteLyric
             ' Escaping keeps characters such as & or # in a title from cutting off or splitting
             ' the query.
             frmFind.WebBrowserHelp.Navigate(GOOGLE_SEARCH & Uri.EscapeDataString(strIMDBSearch))
-            frmFind.Show()
+            frmFind.Show(Me)
             frmFind = Nothing
         Catch exErr As Exception
             MessageBox.Show("Error: " & exErr.Message, "Lyric Search Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -96,7 +96,11 @@ Public Class frmStatsResults
 
         strExpLocation = "StatRes"
 
+        ' Under Mono a dialog without an owner stays behind a TopMost window, so the folder
+        ' dialog and the messages of the export would open behind this one.
+        Me.TopMost = False
         Call modExport.Export_Text(strExpLocation)
+        Me.TopMost = True
     End Sub
 
     Private Sub tsbStatResultGoto_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsbStatResultGoto.Click

@@ -560,6 +560,9 @@ Module modExport
                     If (fbdExportToText.ShowDialog() = DialogResult.OK) Then
                         strFolderLoc = fbdExportToText.SelectedPath
                     Else
+                        ' Mono raises no Activated when the dialog closes, which closes the wait
+                        ' window on Windows, so its Close button is enabled here.
+                        frmWait.btnWaitClose.Enabled = True
                         Exit Sub
                     End If
                 End If

@@ -582,6 +582,7 @@ Module modMiscellaneous
             .txtCassViOrStar.Clear()
             .txtCassViOrTitle.Clear()
             .txtCassViOrDirProd.Clear()
+            .txtCassViOrDesc.Clear()
 
             'WL Lookup
             .txtWLArtist.Clear()
@@ -664,6 +665,21 @@ Module modMiscellaneous
 
         End With
 
+    End Sub
+
+    ''' <summary>
+    ''' Runs a clearing that sets lists bound to tables to -1, so that they show no choice as on
+    ''' Windows. Under Mono -1 moves the table's position to its first row ("<deleted>"), where the
+    ''' lists on that table land and their skip handlers move them on: a first run with the
+    ''' skipping held off leaves the positions there, and a second, with it as it was, leaves the
+    ''' lists empty.
+    ''' </summary>
+    Public Sub ClearBoundLists(ByVal clearing As Action)
+        Dim blnOpening As Boolean = blnFormOpening
+        blnFormOpening = True
+        clearing()
+        blnFormOpening = blnOpening
+        clearing()
     End Sub
 
     Public Sub ShowHelp()

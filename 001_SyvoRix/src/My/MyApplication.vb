@@ -55,6 +55,9 @@ Partial Class MyApplication
                 objStreamWriter.Dispose()
             End If
         End Try
+        ' The framework ends the program after this handler on Windows; under Mono it does not when
+        ' the error came from a modal window's loop, so the program ends here.
+        If e.ExitApplication Then End
 
     End Sub
 
