@@ -332,12 +332,7 @@ Public Class MP3ManagerTests
 
     ''' <summary>Two rejected files, b.mp3 and a.mp3, in the rejects table.</summary>
     Private Shared Sub AddRejects()
-        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & strApplicationPath & "/amm_main_db.mdb")
-            cn.Open()
-            Using cmd As New Mono.Data.Sqlite.SqliteCommand("INSERT INTO Rejects (File_Name, Import_From) VALUES ('b.mp3', 'FILE'), ('a.mp3', 'FILE')", cn)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
+        MainRows("INSERT INTO Rejects (File_Name, Import_From) VALUES ('b.mp3', 'FILE'), ('a.mp3', 'FILE')")
     End Sub
 
     <Fact>
