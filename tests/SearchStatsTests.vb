@@ -317,6 +317,12 @@ Public Class SearchStatsTests
                        Forms.MainForm.CDCollectionTSMI.PerformClick()
                        Dim dgv As DataGridView = Forms.MainForm.dgvMain
                        Assert.False(Forms.MainForm.EditRecordTSMI.Enabled)
+                       Dim rectNew As Rectangle = dgv.GetCellDisplayRectangle(1, dgv.NewRowIndex, False)
+                       Raise(dgv, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, rectNew.X + 2, rectNew.Y + 2, 0))
+                       Raise(dgv, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, rectNew.X + 2, rectNew.Y + 2, 0))
+                       Raise(dgv, "OnCellClick", New DataGridViewCellEventArgs(1, dgv.NewRowIndex))
+                       Assert.False(Forms.MainForm.EditRecordTSMI.Enabled)
+                       Assert.Equal(3, g_dtCDCol.DefaultView.Count)
 
                        blnBatchDeleteSet = True
                        Raise(dgv, "OnCellClick", New DataGridViewCellEventArgs(1, 1))
@@ -327,6 +333,8 @@ Public Class SearchStatsTests
 
                        Dim lstOpened As New List(Of String)
                        OnDialog = Sub(f) lstOpened.Add(f.Name)
+                       Raise(dgv, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, dgv.NewRowIndex))
+                       Assert.Empty(lstOpened)
                        Raise(dgv, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 1))
                        Assert.Contains("frmDBManager", lstOpened)
                    End Sub)
@@ -366,7 +374,7 @@ Public Class SearchStatsTests
     Public Sub CopyPutsTheRowsTitleOrAlbumOnTheClipboard()
         RunProgram(Sub()
                        StartProgram()
-                       Seed()
+                       Seed("INSERT INTO WishlistData (List_Name, Artist, Title, Media) VALUES ('Birthday', 'Abba', 'Waterloo', 'Audio')")
                        Forms.MainForm.CDCollectionTSMI.PerformClick()
                        Forms.MainForm.dgvMain.CurrentCell = RowOf(Forms.MainForm.dgvMain, "Artist", "Nick Drake").Cells("Genre")
 
@@ -374,6 +382,11 @@ Public Class SearchStatsTests
                        Assert.Equal("Nick Drake - Pink Moon", Clipboard.GetText())
                        Forms.MainForm.cmnuMainDGVCopyAlbum.PerformClick()
                        Assert.Equal("Pink Moon", Clipboard.GetText())
+
+                       Forms.MainForm.WLAllTSMI.PerformClick()
+                       Forms.MainForm.dgvMain.CurrentCell = RowOf(Forms.MainForm.dgvMain, "Title", "Waterloo").Cells("Media")
+                       Forms.MainForm.cmnuMainDGVCopyTitle.PerformClick()
+                       Assert.Equal("Abba - Waterloo", Clipboard.GetText())
                    End Sub)
     End Sub
 

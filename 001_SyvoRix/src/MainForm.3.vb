@@ -690,8 +690,8 @@ Partial Public Class MainForm
 	Private Sub dgvMain_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvMain.CellClick
 		' A chosen record enables the single-record actions, which stay off in batch delete mode.
 		' Opening the same collection again disables them without changing lblLoadedDB, so the
-		' collection's own record buttons are set again here too.
-		If (e.RowIndex > -1 And blnBatchDeleteSet = False) Then
+		' collection's own record buttons are set again here too. The empty new row holds no record.
+		If (e.RowIndex > -1 AndAlso dgvMain.Rows(e.RowIndex).IsNewRow = False And blnBatchDeleteSet = False) Then
 			tsbRecordEdit.Enabled = True
 			EditRecordTSMI.Enabled = True
 			tsbRecordDelete.Enabled = True
@@ -701,7 +701,12 @@ Partial Public Class MainForm
 	End Sub
 	Private Sub dgvMain_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvMain.CellDoubleClick
 		'Open the record in its editor, as Edit Record does
-		If (e.RowIndex > -1 And EditRecordTSMI.Enabled = True) Then EditExistingRecord()
+		If (e.RowIndex > -1 AndAlso dgvMain.Rows(e.RowIndex).IsNewRow = False And EditRecordTSMI.Enabled = True) Then EditExistingRecord()
+	End Sub
+	Private Sub dgvMain_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgvMain.MouseDown
+		' Mono's grid begins a blank record in the table when its empty new row becomes current, though
+		' the grid is read-only; the new row is held off while the mouse is down on it, so the press hits no row.
+		If (dgvMain.NewRowIndex > -1 AndAlso dgvMain.HitTest(e.X, e.Y).RowIndex = dgvMain.NewRowIndex) Then dgvMain.AllowUserToAddRows = False
 	End Sub
 	Private Sub dgvMain_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dgvMain.MouseUp
 		' A right click on a cell of a row that is not selected makes it the current cell, so the
@@ -712,6 +717,7 @@ Partial Public Class MainForm
 				dgvMain.CurrentCell = dgvMain(htiMouse.ColumnIndex, htiMouse.RowIndex)
 			End If
 		End If
+		dgvMain.AllowUserToAddRows = True
 	End Sub
 	Private Sub lblLoadedDB_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblLoadedDB.TextChanged
 		'Wishlist lookup serves the wishlists; compilation contents the CD, record and audio cassette albums
@@ -747,9 +753,10 @@ Partial Public Class MainForm
 		End With
 	End Sub
 	Private Function Main_Row_Title() As String
-		'The first two shown columns of the current row, for example "Title - Artist"
+		'The first two shown columns of the current row, for example "Title - Artist"; in the wishlists those after the list name
 		Dim colShown() As DataGridViewColumn = dgvMain.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).ToArray()
-		Return Convert.ToString(dgvMain.CurrentRow.Cells(colShown(0).Index).Value) & " - " & Convert.ToString(dgvMain.CurrentRow.Cells(colShown(1).Index).Value)
+		Dim intFirst As Integer = If(lblLoadedDB.Text = "Wishlists", 1, 0)
+		Return Convert.ToString(dgvMain.CurrentRow.Cells(colShown(intFirst).Index).Value) & " - " & Convert.ToString(dgvMain.CurrentRow.Cells(colShown(intFirst + 1).Index).Value)
 	End Function
 #End Region
 
