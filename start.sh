@@ -30,9 +30,9 @@ if [ "${STANDINS:-1}" != 0 ]; then
   trap 'kill $STANDINS_PID' EXIT
   trap 'exit 1' INT TERM
 fi
-# It runs in its own folder, as from its Windows shortcut (the update check writes version.txt
-# there). Without a display: a virtual one, with a window manager, which gives the program's
-# forms the focus (their Activated events drive the start-up).
+# It runs in its own folder, as from its Windows shortcut. Without a display: a virtual one, with
+# a window manager, which gives the program's forms the focus (their Activated events drive the
+# start-up).
 cd "$BIN"
 if [ -z "$DISPLAY" ]; then
   xvfb-run -a -s "-screen 0 1280x1024x24" sh -c 'metacity >/dev/null 2>&1 & sleep 1; mono "$0" "$@"' SyvoRix.exe "$@"

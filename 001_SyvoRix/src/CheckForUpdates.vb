@@ -42,29 +42,36 @@ Public Class CheckForUpdates
             len = data.Length
             offset = 0
 
-            Do While len > 0
-                result = resFileReader.Read(data, offset, len)
-                If result = 0 Then
-                    Exit Do
-                End If
+            Using responseWeb
+                Using resFileReader
+                    Do While len > 0
+                        result = resFileReader.Read(data, offset, len)
+                        If result = 0 Then
+                            Exit Do
+                        End If
 
-                offset = offset + result
-                len = len - result
-            Loop
+                        offset = offset + result
+                        len = len - result
+                    Loop
+                End Using
+            End Using
 
-            fs = New FileStream("version.txt", FileMode.Create, FileAccess.Write)
-            fs.Write(data, 0, offset)
+            fs = New FileStream(Path.Combine(Path.GetTempPath(), "version.txt"), FileMode.Create, FileAccess.Write)
+            Using fs
+                fs.Write(data, 0, offset)
+            End Using
 
             resFileReader.Close()
             fs.Close()
 
             'use first line to compare
             'read in values from file
-            Dim objReader As New StreamReader("version.txt")
+            Using objReader As New StreamReader(Path.Combine(Path.GetTempPath(), "version.txt"))
 
-            fileReader = objReader.ReadLine()
+                fileReader = objReader.ReadLine()
 
-            objReader.Close()
+                objReader.Close()
+            End Using
 
             'Code to read and write file size of download
 
@@ -72,8 +79,10 @@ Public Class CheckForUpdates
             Dim res As WebHeaderCollection = New WebHeaderCollection()
             Dim st As Stream = wc.OpenRead(Downuri)
 
-            res = wc.ResponseHeaders()
-            leng = res.Get("Content-Length")
+            Using st
+                res = wc.ResponseHeaders()
+                leng = res.Get("Content-Length")
+            End Using
 
             Dim update_size As Double = Math.Round(leng / 1048576, 2)
 
