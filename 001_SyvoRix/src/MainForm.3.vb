@@ -27,7 +27,7 @@ Partial Public Class MainForm
             'Set Title Bar
             Dim strTitle As String = "Rendaro MediaManager Version {0}.{1}.{2}.{3}"
             With My.Application.Info
-                strTitle = String.Format(strTitle, .Version.Major, .Version.MajorRevision, .Version.Minor, .Version.MinorRevision)
+                strTitle = String.Format(strTitle, .Version.Major, .Version.Minor, .Version.Build, .Version.Revision)
             End With
             ' A missing value falls back to "", so only the exact value "Trial" adds the suffix.
             If (My.Computer.Registry.GetValue(c_strKeyName, "ActivationStatus", "") = "Trial") Then
@@ -108,10 +108,12 @@ Partial Public Class MainForm
             schemaRestrictions(3) = "Table"
             ' Only the fourth restriction slot, table type, is set, so every table of that type is
             ' counted. If the custom database file was missing, this connection was never opened,
-            ' so this call throws and the Catch skips the rest of the load, including
-            ' Add_DB_Columns.
-            schemaTable = c_cnADONetConnection.GetSchema("Tables", schemaRestrictions)
-            Dim intTableCount As Integer = schemaTable.Rows.Count
+            ' so the call is skipped and the table count stays zero.
+            Dim intTableCount As Integer = 0
+            If (blnCustDBExist = True) Then
+                schemaTable = c_cnADONetConnection.GetSchema("Tables", schemaRestrictions)
+                intTableCount = schemaTable.Rows.Count
+            End If
             ' Search stays disabled unless the custom database holds at least two tables. A
             ' database with a single table is not enough.
             If (intTableCount > 1) Then
