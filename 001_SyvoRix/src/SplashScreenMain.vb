@@ -227,7 +227,7 @@ Public NotInheritable Class SplashScreenMain
                 Else
                     If blnAccessInstalled Then
                         ' The version is read from a late-bound Access.Application COM object.
-                        ver = CreateObject("Access.Application").Version
+                        ver = Val(CStr(CreateObject("Access.Application").Version))
                         If ver < dblMSOfficeVers Then
                             blnStartupMessage = True
                             MessageBox.Show("Microsoft Access version " & ver & " is currently installed on your computer. Rendaro MediaManager requires version " & dblMSOfficeVers & "." & vbCrLf & vbCrLf & _
@@ -269,10 +269,14 @@ Public NotInheritable Class SplashScreenMain
                 End If
 
                 'Windows Media Player
-                Dim objWMP8 As Object = CreateObject("WMPlayer.OCX")
+                Dim objWMP8 As Object = Nothing
+                Try
+                    objWMP8 = CreateObject("WMPlayer.OCX")
+                Catch
+                End Try
                 ' Only the text before the first dot is kept, so "12.0.7601.17514" is stored as
                 ' "12". If there is no dot, the setting is left unchanged.
-                If Not IsDBNull(objWMP8.versionInfo) Then
+                If objWMP8 IsNot Nothing AndAlso Not IsDBNull(objWMP8.versionInfo) Then
                     Dim strWMPvers As String = objWMP8.versionInfo.ToString
                     Dim intver As Integer = InStr(strWMPvers, ".")
                     If intver > 0 Then
@@ -340,10 +344,12 @@ Public NotInheritable Class SplashScreenMain
                         c_cnADONetConnection.Close()
                     Catch ex As Exception
                         blnStartupMessage = True
+                        c_cnADONetConnection.Close()
                         MessageBox.Show("Error: " & ex.Message, "Custom Database Search Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Try
                 Else
                     'Missing custom db
+                    blnStartupMessage = True
                     MessageBox.Show("Custom database file could not be found.", "Missing Database", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     ' Without the custom database file, every menu, toolbar and backup entry that
                     ' uses it is disabled.
