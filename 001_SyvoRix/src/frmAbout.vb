@@ -26,9 +26,9 @@ Public Class frmAbout
             '   the version label as the format string.
             lblAboutVersion.Text = "Rendaro MediaManager " & String.Format(lblAboutVersion.Text, _
                                     My.Application.Info.Version.Major, _
-                                    My.Application.Info.Version.MajorRevision, _
                                     My.Application.Info.Version.Minor, _
-                                    My.Application.Info.Version.MinorRevision) & " for Microsoft Windows®"
+                                    My.Application.Info.Version.Build, _
+                                    My.Application.Info.Version.Revision) & " for Microsoft Windows®"
 
 
             lblAboutCopyright.Text = My.Application.Info.Copyright
