@@ -190,7 +190,7 @@ Public Class frmAdvancedSearch
             MessageBox.Show("No database is currently selected or open.", "Advanced Search", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
-        If txtAdvSearchPhrase.Text = "" Then
+        If txtAdvSearchPhrase.Text = "" Or txtAdvSearchPhrase.Text = "Type phrase here..." Then
             MessageBox.Show("Type a word or phrase, or select from one of the dropdown lists.", "Advanced Search", MessageBoxButtons.OK, MessageBoxIcon.Information)
             With txtAdvSearchPhrase
                 .Text = "Type phrase here..."
@@ -315,7 +315,9 @@ Public Class frmAdvancedSearch
             .cbAdvSearchSubRating.Enabled = False
             ' Film ratings default to whole-word matching; sub-ratings, below, default to phrase
             ' matching.
-            .checkAdvSearchWhole.CheckState = CheckState.Checked
+            If .radbtnAdvSearchFilmRating.Checked Then
+                .checkAdvSearchWhole.CheckState = CheckState.Checked
+            End If
         End With
     End Sub
 
