@@ -429,7 +429,7 @@ Partial Public Class frmBatchEdit
                                   "All the records to be edited at the same time, must be in the same column of the open database."
             ' The label's own text is used as the format string, so it must contain placeholders
             ' {0} to {3} for the four version parts passed here.
-            .lblAboutOthersVersion.Text = String.Format(.lblAboutOthersVersion.Text, My.Application.Info.Version.Major, My.Application.Info.Version.MajorRevision, My.Application.Info.Version.Minor, My.Application.Info.Version.MinorRevision)
+            .lblAboutOthersVersion.Text = String.Format(.lblAboutOthersVersion.Text, My.Application.Info.Version.Major, My.Application.Info.Version.Minor, My.Application.Info.Version.Build, My.Application.Info.Version.Revision)
             .lblAboutOthersCopyright.Text = My.Application.Info.Copyright
             .lblAboutOthersMP3Link.Visible = False
             .ShowDialog()
