@@ -456,6 +456,7 @@ Partial Public Class frmBatchEdit
             ' loaded table, ends up here. Rows added before the failure stay in the grid.
             MessageBox.Show("Error: " & ex.Message, "Batch Editor Search Error", _
                             MessageBoxButtons.OK, MessageBoxIcon.Error)
+            tsbBatchSearch.Enabled = True
             '
         End Try
         '
