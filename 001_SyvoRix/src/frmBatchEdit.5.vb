@@ -152,36 +152,44 @@ Partial Public Class frmBatchEdit
                 Select Case strLoadedTable
 
                     Case "Various Artists CD Collection Track Index"
+                        RemoveHandler g_daCompSong.RowUpdated, AddressOf OnRowUpdated
                         AddHandler g_daCompSong.RowUpdated, AddressOf OnRowUpdated
                         ' RefreshSchema makes the command builder regenerate its commands before
                         ' the adapter's Update call below writes the changes.
                         g_cbCompSong.RefreshSchema()
 
                     Case "CD Collection Index"
+                        RemoveHandler g_daCDCol.RowUpdated, AddressOf OnRowUpdated
                         AddHandler g_daCDCol.RowUpdated, AddressOf OnRowUpdated
                         g_cbCDCol.RefreshSchema()
 
                     Case "Video Disc Index"
+                        RemoveHandler g_daDVDCol.RowUpdated, AddressOf OnRowUpdated
                         AddHandler g_daDVDCol.RowUpdated, AddressOf OnRowUpdated
                         g_cbDVDCol.RefreshSchema()
 
                     Case "Vinyl Record Collection Index"
+                        RemoveHandler g_daLPCol.RowUpdated, AddressOf OnRowUpdated
                         AddHandler g_daLPCol.RowUpdated, AddressOf OnRowUpdated
                         g_cbLPCol.RefreshSchema()
 
                     Case "Compressed Format Audio Index"
+                        RemoveHandler g_daMP3.RowUpdated, AddressOf OnRowUpdated
                         AddHandler g_daMP3.RowUpdated, AddressOf OnRowUpdated
                         g_cbMP3.RefreshSchema()
 
                     Case "Compressed Format Video Index"
+                        RemoveHandler g_daVideoCol.RowUpdated, AddressOf OnRowUpdated
                         AddHandler g_daVideoCol.RowUpdated, AddressOf OnRowUpdated
                         g_cbVideoCol.RefreshSchema()
 
                     Case "Original Audio Cassette Index"
+                        RemoveHandler g_daCassAudOri.RowUpdated, AddressOf OnRowUpdated
                         AddHandler g_daCassAudOri.RowUpdated, AddressOf OnRowUpdated
                         g_cbCassAudOri.RefreshSchema()
 
                     Case "Original Video Cassette Index"
+                        RemoveHandler g_daCassVidOri.RowUpdated, AddressOf OnRowUpdated
                         AddHandler g_daCassVidOri.RowUpdated, AddressOf OnRowUpdated
                         g_cbCassVidOri.RefreshSchema()
 
