@@ -49,7 +49,12 @@ Public Class frmCassetteOption
                 Dim strCassDBCaption As String = "Select Option"
 
                 MessageBox.Show(strCassDBMessage, strCassDBCaption, MessageBoxButtons.OK, MessageBoxIcon.Information)
-                ' Returning here skips the status reset and Close below, so the dialog stays open
+                With MainForm
+                    .lblStatusLoadMain.Text = ""
+                    .lblStatusLoadMain.Image = Nothing
+                    .Refresh()
+                End With
+                ' Returning here skips the Close below, so the dialog stays open
                 ' for another choice.
                 Exit Sub
             End If
