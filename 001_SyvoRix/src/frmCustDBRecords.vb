@@ -9,13 +9,21 @@ Public Class frmCustDBRecords
     Private Sub frmCustDBRecords_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ''Remove dynamically created form controls.
-        For Each ctlCustDBRec As Control In Controls
+        Dim ctlCustDBRecs(Controls.Count - 1) As Control
+        Controls.CopyTo(ctlCustDBRecs, 0)
+        For Each ctlCustDBRec As Control In ctlCustDBRecs
 
             If TypeOf ctlCustDBRec Is System.Windows.Forms.Label _
             Or TypeOf ctlCustDBRec Is System.Windows.Forms.TextBox Then
 
                 ''Remove dynamically created controls
-                If ctlCustDBRec.Top > 180 Then Controls.Remove(ctlCustDBRec)
+                If ctlCustDBRec.Top > 180 Then
+                    Dim fntCtl As System.Drawing.Font = ctlCustDBRec.Font
+                    Controls.Remove(ctlCustDBRec)
+                    ctlCustDBRec.Dispose()
+                    ''A textbox font is shared by a row of added textboxes, so it goes with the last of them
+                    If TypeOf ctlCustDBRec Is System.Windows.Forms.TextBox AndAlso Not Controls.Cast(Of Control).Any(Function(c) c.Font Is fntCtl) Then fntCtl.Dispose()
+                End If
 
             End If
 
@@ -138,7 +146,7 @@ Public Class frmCustDBRecords
 
                 ''If the difference is not divis then it must be reomved 
                 ''as it is unnecessary and has not been used
-                If InStr(intFldCnt / 2, ".") > 0 Then
+                If intFldCnt Mod 2 <> 0 Then
 
                     Dim strDelLabelName As String = "Label" & intFldCnt + 1
                     Dim strDelTextName As String = "Textbox" & intFldCnt + 1
@@ -147,7 +155,7 @@ Public Class frmCustDBRecords
                     For Each ctlCustDBRec As Control In Controls
 
                         ''Remove unused labels
-                        If ctlCustDBRec.Name = strDelLabelName Then Controls.RemoveByKey(strDelLabelName)
+                        If ctlCustDBRec.Name = strDelLabelName Then Controls.RemoveByKey(strDelLabelName) : ctlCustDBRec.Dispose()
 
                     Next
 
@@ -155,7 +163,7 @@ Public Class frmCustDBRecords
                     For Each ctlCustDBRec As Control In Controls
 
                         ''Remove unused textboxes
-                        If ctlCustDBRec.Name = strDelTextName Then Controls.RemoveByKey(strDelTextName)
+                        If ctlCustDBRec.Name = strDelTextName Then Controls.RemoveByKey(strDelTextName) : ctlCustDBRec.Dispose()
 
                     Next
 
@@ -189,7 +197,7 @@ Public Class frmCustDBRecords
             If blnCustRecEdit = True Then
 
                 ''Retrieve the selected row's index
-                Dim intCurrentRow As Integer = MainForm.dgvMain.CurrentRow.Index
+                Dim intCurrentRow As Integer = c_dtCustomDB.Rows.IndexOf(CType(MainForm.dgvMain.CurrentRow.DataBoundItem, DataRowView).Row)
 
                 ''Enter data into the textboxes based on the database field
                 For intFldNbr As Integer = 1 To intFldCnt
@@ -266,7 +274,7 @@ Public Class frmCustDBRecords
                 For Each ctlCustDBRec As Control In Controls
 
                     ''Remove unused labels
-                    If ctlCustDBRec.Name = strLblName Then Controls.RemoveByKey(strLblName)
+                    If ctlCustDBRec.Name = strLblName Then Controls.RemoveByKey(strLblName) : ctlCustDBRec.Dispose()
 
                 Next
 
@@ -274,7 +282,12 @@ Public Class frmCustDBRecords
                 For Each ctlCustDBRec As Control In Controls
 
                     ''Remove unused textboxes
-                    If ctlCustDBRec.Name = strTxtName Then Controls.RemoveByKey(strTxtName)
+                    If ctlCustDBRec.Name = strTxtName Then
+                        Dim fntTxt As System.Drawing.Font = ctlCustDBRec.Font
+                        Controls.RemoveByKey(strTxtName)
+                        ctlCustDBRec.Dispose()
+                        If Not Controls.Cast(Of Control).Any(Function(c) c.Font Is fntTxt) Then fntTxt.Dispose()
+                    End If
 
                 Next
 
@@ -330,13 +343,14 @@ Public Class frmCustDBRecords
             End If
 
             ''If the number of records exist, check for duplication
-            If c_dtCustomDB.Rows.Count > 1 And intFldCnt > 1 Then
+            If c_dtCustomDB.Rows.Count > 0 And intFldCnt > 1 Then
 
                 For intIndex As Integer = 0 To c_dtCustomDB.Rows.Count - 1
 
                     ''If duplication exist then pose option to save or not
-                    If c_dtCustomDB.Rows(intIndex)(1) = Trim(StrConv(TextBox1.Text, VbStrConv.ProperCase)) _
-                    And c_dtCustomDB.Rows(intIndex)(2) = Trim(StrConv(TextBox2.Text, VbStrConv.ProperCase)) Then
+                    If Not IsDBNull(c_dtCustomDB.Rows(intIndex)(1)) AndAlso Not IsDBNull(c_dtCustomDB.Rows(intIndex)(2)) _
+                    AndAlso c_dtCustomDB.Rows(intIndex)(1) = Trim(StrConv(TextBox1.Text, VbStrConv.ProperCase)) _
+                    AndAlso c_dtCustomDB.Rows(intIndex)(2) = Trim(StrConv(TextBox2.Text, VbStrConv.ProperCase)) Then
 
                         If MessageBox.Show("A duplication exist in the database. Would you " & _
                         "like to continue?", "Duplication", MessageBoxButtons.YesNo, _
@@ -395,6 +409,7 @@ SaveRecord:
             c_dtCustomDB.Rows.Add(drAddRow)
 
             ''Add the handler to retrieve the identity of the inserted record
+            RemoveHandler c_daCustomDB.RowUpdated, AddressOf OnRowUpdatedCDB
             AddHandler c_daCustomDB.RowUpdated, AddressOf OnRowUpdatedCDB
 
             ''Rebuild table schema
@@ -516,8 +531,10 @@ SaveRecord:
                 For intIndex As Integer = 0 To c_dtCustomDB.Rows.Count - 1
 
                     ''If duplication exist then pose option to save or not
-                    If c_dtCustomDB.Rows(intIndex)(1) = Trim(StrConv(TextBox1.Text, VbStrConv.ProperCase)) _
-                    And c_dtCustomDB.Rows(intIndex)(2) = Trim(StrConv(TextBox2.Text, VbStrConv.ProperCase)) Then
+                    If c_dtCustomDB.Rows(intIndex) IsNot drAddRow _
+                    AndAlso Not IsDBNull(c_dtCustomDB.Rows(intIndex)(1)) AndAlso Not IsDBNull(c_dtCustomDB.Rows(intIndex)(2)) _
+                    AndAlso c_dtCustomDB.Rows(intIndex)(1) = Trim(StrConv(TextBox1.Text, VbStrConv.ProperCase)) _
+                    AndAlso c_dtCustomDB.Rows(intIndex)(2) = Trim(StrConv(TextBox2.Text, VbStrConv.ProperCase)) Then
 
                         If MessageBox.Show("A duplication exist in the database. Would you " & _
                         "like to continue?", "Duplication", MessageBoxButtons.YesNo, _
