@@ -12,6 +12,9 @@ Partial Public Class frmDBManager
 
         '*** Collect the data row number from the form for later use in the code
 
+        If MainForm.dgvMain.CurrentRow Is Nothing Then
+            Exit Sub
+        End If
         intDGVRow = MainForm.dgvMain.CurrentRow.Index
         ' This is read before any branch so the duplicate checks can skip the record being edited.
         strRecID = MainForm.dgvMain.Item("ID", intDGVRow).Value
@@ -128,13 +131,13 @@ Partial Public Class frmDBManager
                 '*** Set the Compilation state for the collection based on the Text in the Artist text box
 
                 '*** Automatically check the Compilation box
-                If txtCDArtist.Text = "Various Artists" And checkCDCompilation.CheckState = CheckState.Unchecked Then
-                    ' The test uses the raw artist text, before proper-casing. The checkbox state
+                If Trim(StrConv(txtCDArtist.Text, VbStrConv.ProperCase)) = "Various Artists" And checkCDCompilation.CheckState = CheckState.Unchecked Then
+                    ' The test uses the artist text as it will be saved. The checkbox state
                     ' set here decides VA_Compilation further down.
                     checkCDCompilation.CheckState = CheckState.Checked
 
                     '*** Automatically uncheck the Compilation box
-                ElseIf txtCDArtist.Text <> "Various Artists" And checkCDCompilation.CheckState = CheckState.Checked Then
+                ElseIf Trim(StrConv(txtCDArtist.Text, VbStrConv.ProperCase)) <> "Various Artists" And checkCDCompilation.CheckState = CheckState.Checked Then
                     checkCDCompilation.CheckState = CheckState.Unchecked
                 End If
 
@@ -187,10 +190,10 @@ Partial Public Class frmDBManager
                 CopyImage(strPicPath)
 
                 With Me
-                    ' These values are proper-cased but not trimmed, while the duplicate check
+                    ' Artist and album are proper-cased and trimmed, as the duplicate check
                     ' compares against trimmed input.
-                    drDataRow.Item("Artist") = StrConv(txtCDArtist.Text, VbStrConv.ProperCase)
-                    drDataRow.Item("Album") = StrConv(txtCDAlbum.Text, VbStrConv.ProperCase)
+                    drDataRow.Item("Artist") = Trim(StrConv(txtCDArtist.Text, VbStrConv.ProperCase))
+                    drDataRow.Item("Album") = Trim(StrConv(txtCDAlbum.Text, VbStrConv.ProperCase))
                     drDataRow.Item("Composer") = StrConv(txtCDComposer.Text, VbStrConv.ProperCase)
                     ' Catalog numbers are stored in upper case; the combo box columns keep their
                     ' text exactly.
@@ -277,7 +280,7 @@ Partial Public Class frmDBManager
 
                 With Me
                     drDataRow.Item("Starring") = StrConv(txtDVDStar.Text, VbStrConv.ProperCase)
-                    drDataRow.Item("Title") = StrConv(txtDVDTitle.Text, VbStrConv.ProperCase)
+                    drDataRow.Item("Title") = Trim(StrConv(txtDVDTitle.Text, VbStrConv.ProperCase))
                     drDataRow.Item("Director_Producer") = StrConv(txtDVDDirProd.Text, VbStrConv.ProperCase)
                     drDataRow.Item("Catalog_Number") = UCase(txtDVDCatalogNr.Text)
                     drDataRow.Item("Label") = cbDVDLabel.Text
@@ -324,11 +327,11 @@ Partial Public Class frmDBManager
                 '*** Set the Compilation state for the collection based on the Text in the Artist text box
 
                 '*** Automatically check the Compilation box
-                If txtLPArtist.Text = "Various Artists" And checkLPCompilation.CheckState = CheckState.Unchecked Then
+                If Trim(StrConv(txtLPArtist.Text, VbStrConv.ProperCase)) = "Various Artists" And checkLPCompilation.CheckState = CheckState.Unchecked Then
                     checkLPCompilation.CheckState = CheckState.Checked
 
                     '*** Automatically uncheck the Compilation box
-                ElseIf txtLPArtist.Text <> "Various Artists" And checkLPCompilation.CheckState = CheckState.Checked Then
+                ElseIf Trim(StrConv(txtLPArtist.Text, VbStrConv.ProperCase)) <> "Various Artists" And checkLPCompilation.CheckState = CheckState.Checked Then
                     checkLPCompilation.CheckState = CheckState.Unchecked
                 End If
 
@@ -374,8 +377,8 @@ Partial Public Class frmDBManager
                 CopyImage(strPicPath)
 
                 With Me
-                    drDataRow.Item("Artist") = StrConv(txtLPArtist.Text, VbStrConv.ProperCase)
-                    drDataRow.Item("Album") = StrConv(txtLPAlbum.Text, VbStrConv.ProperCase)
+                    drDataRow.Item("Artist") = Trim(StrConv(txtLPArtist.Text, VbStrConv.ProperCase))
+                    drDataRow.Item("Album") = Trim(StrConv(txtLPAlbum.Text, VbStrConv.ProperCase))
                     drDataRow.Item("Composer") = StrConv(txtLPComposer.Text, VbStrConv.ProperCase)
                     drDataRow.Item("Catalog_Number") = UCase(txtLPCatalogNr.Text)
                     drDataRow.Item("Distributor") = cbLPDistributor.Text
@@ -417,11 +420,11 @@ Partial Public Class frmDBManager
                 '*** Set the Compilation state for the collection based on the Text in the Artist text box
 
                 '*** Automatically check the Compilation box
-                If txtCassAuOrArtist.Text = "Various Artists" And checkCTCompilation.CheckState = CheckState.Unchecked Then
+                If Trim(StrConv(txtCassAuOrArtist.Text, VbStrConv.ProperCase)) = "Various Artists" And checkCTCompilation.CheckState = CheckState.Unchecked Then
                     checkCTCompilation.CheckState = CheckState.Checked
 
                     '*** Automatically uncheck the Compilation box
-                ElseIf txtCassAuOrArtist.Text <> "Various Artists" And checkCTCompilation.CheckState = CheckState.Checked Then
+                ElseIf Trim(StrConv(txtCassAuOrArtist.Text, VbStrConv.ProperCase)) <> "Various Artists" And checkCTCompilation.CheckState = CheckState.Checked Then
                     checkCTCompilation.CheckState = CheckState.Unchecked
                 End If
 
@@ -451,8 +454,8 @@ Partial Public Class frmDBManager
                 CopyImage(strPicPath)
 
                 With Me
-                    drDataRow.Item("Artist") = StrConv(txtCassAuOrArtist.Text, VbStrConv.ProperCase)
-                    drDataRow.Item("Album") = StrConv(txtCassAuOrAlbum.Text, VbStrConv.ProperCase)
+                    drDataRow.Item("Artist") = Trim(StrConv(txtCassAuOrArtist.Text, VbStrConv.ProperCase))
+                    drDataRow.Item("Album") = Trim(StrConv(txtCassAuOrAlbum.Text, VbStrConv.ProperCase))
                     drDataRow.Item("Composer") = StrConv(txtCassAuOrComposer.Text, VbStrConv.ProperCase)
                     drDataRow.Item("Genre") = cbCassAuOrGenre.Text
                     drDataRow.Item("Tape_Count") = cbCassAuOrQty.Text
@@ -519,7 +522,7 @@ Partial Public Class frmDBManager
 
                 With Me
                     drDataRow.Item("Starring") = StrConv(txtCassViOrStar.Text, VbStrConv.ProperCase)
-                    drDataRow.Item("Title") = StrConv(txtCassViOrTitle.Text, VbStrConv.ProperCase)
+                    drDataRow.Item("Title") = Trim(StrConv(txtCassViOrTitle.Text, VbStrConv.ProperCase))
                     drDataRow.Item("Director_Producer") = StrConv(txtCassViOrDirProd.Text, VbStrConv.ProperCase)
                     drDataRow.Item("Description") = txtCassViOrDesc.Text
                     drDataRow.Item("Label") = cbCassViOrLabel.Text
@@ -592,8 +595,8 @@ Partial Public Class frmDBManager
 
                 With Me
                     drDataRow.Item("List_Name") = cbWLList.Text
-                    drDataRow.Item("Artist") = StrConv(txtWLArtist.Text, VbStrConv.ProperCase)
-                    drDataRow.Item("Title") = StrConv(txtWLTitle.Text, VbStrConv.ProperCase)
+                    drDataRow.Item("Artist") = Trim(StrConv(txtWLArtist.Text, VbStrConv.ProperCase))
+                    drDataRow.Item("Title") = Trim(StrConv(txtWLTitle.Text, VbStrConv.ProperCase))
                     ' The wishlist Info column is filled from the album text box.
                     drDataRow.Item("Info") = txtWLAlbum.Text
                     drDataRow.Item("Media") = lblWLMedia.Text
