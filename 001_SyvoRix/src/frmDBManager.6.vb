@@ -440,8 +440,13 @@ Partial Public Class frmDBManager
             If lblDBManPicPath.Text <> "" AndAlso File.Exists(lblDBManPicPath.Text) Then
                 fsImageFile = New FileStream(lblDBManPicPath.Text, FileMode.Open, FileAccess.Read)
                 pbDBManager.BackgroundImageLayout = ImageLayout.Zoom
-                pbDBManager.BackgroundImage = Image.FromStream(fsImageFile)
-                fsImageFile.Dispose()
+                Try
+                    Using imgStreamImage As Image = Image.FromStream(fsImageFile)
+                        pbDBManager.BackgroundImage = New Bitmap(imgStreamImage)
+                    End Using
+                Finally
+                    fsImageFile.Dispose()
+                End Try
                 ' Image_Zoom opens the image from the dialog's file name.
                 OpenFileDialogDBMan.FileName = lblDBManPicPath.Text
             End If
@@ -522,6 +527,12 @@ Partial Public Class frmDBManager
                     My.Computer.FileSystem.CreateDirectory(strAppData & strImageFolder)
                 End If
 
+                ' A source that already lies at the destination needs no copy.
+                If String.Equals(Path.GetFullPath(strImageSource), Path.GetFullPath(strImageDestination), StringComparison.OrdinalIgnoreCase) Then
+                    lblDBManPicPath.Text = strImageDestination
+                    Exit Sub
+                End If
+
                 ' Replacing deletes the existing file first, because File.Copy without an
                 ' overwrite flag fails when the destination exists.
                 If My.Computer.FileSystem.FileExists(strImageDestination) Then
@@ -568,13 +579,17 @@ Partial Public Class frmDBManager
                 '-----(1.3.9.0)
                 If OpenFileDialogDBMan.ShowDialog() <> Windows.Forms.DialogResult.Cancel Then
                     fsImageFile = New FileStream(OpenFileDialogDBMan.FileName, FileMode.Open, FileAccess.Read)
-                    imgLocalImage = Image.FromStream(fsImageFile)
+                    Try
+                        Using imgStreamImage As Image = Image.FromStream(fsImageFile)
+                            imgLocalImage = New Bitmap(imgStreamImage)
+                        End Using
+                    Finally
+                        fsImageFile.Dispose()
+                    End Try
 
                     .pbDBManager.BackgroundImageLayout = ImageLayout.Zoom
 
                     .pbDBManager.BackgroundImage = imgLocalImage
-
-                    fsImageFile.Dispose()
 
                     .lblDBManPicPath.Text = OpenFileDialogDBMan.FileName
                 Else
@@ -613,7 +628,7 @@ Partial Public Class frmDBManager
         End If
 
         If cbWLList.Items.Count > 1 Then
-            If cbWLList.Text = "<deleted>" Then
+            If cbWLList.Text = "<deleted>" AndAlso cbWLList.SelectedIndex < cbWLList.Items.Count - 1 Then
                 ' Assigning SelectedIndex raises this event again, so a run of consecutive
                 ' "<deleted>" entries is stepped over one at a time. With a single item nothing is
                 ' skipped.
@@ -645,7 +660,7 @@ Partial Public Class frmDBManager
         If cbCDDistributor.Items.Count > 1 Then
             ' Same rule as the wishlist: a "<deleted>" entry is passed over by moving to the next
             ' one, and the nested event repeats the check.
-            If cbCDDistributor.Text = "<deleted>" Then cbCDDistributor.SelectedIndex += 1
+            If cbCDDistributor.Text = "<deleted>" AndAlso cbCDDistributor.SelectedIndex < cbCDDistributor.Items.Count - 1 Then cbCDDistributor.SelectedIndex += 1
         End If
     End Sub
     Private Sub cbCDGenre_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbCDGenre.SelectedIndexChanged
@@ -654,7 +669,7 @@ Partial Public Class frmDBManager
         End If
 
         If cbCDGenre.Items.Count > 1 Then
-            If cbCDGenre.Text = "<deleted>" Then cbCDGenre.SelectedIndex += 1
+            If cbCDGenre.Text = "<deleted>" AndAlso cbCDGenre.SelectedIndex < cbCDGenre.Items.Count - 1 Then cbCDGenre.SelectedIndex += 1
         End If
     End Sub
     Private Sub cbDVDLabel_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbDVDLabel.SelectedIndexChanged
@@ -663,7 +678,7 @@ Partial Public Class frmDBManager
         End If
 
         If cbDVDLabel.Items.Count > 1 Then
-            If cbDVDLabel.Text = "<deleted>" Then cbDVDLabel.SelectedIndex += 1
+            If cbDVDLabel.Text = "<deleted>" AndAlso cbDVDLabel.SelectedIndex < cbDVDLabel.Items.Count - 1 Then cbDVDLabel.SelectedIndex += 1
         End If
     End Sub
     Private Sub cbDVDGenre_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbDVDGenre.SelectedIndexChanged
@@ -672,7 +687,7 @@ Partial Public Class frmDBManager
         End If
 
         If cbDVDGenre.Items.Count > 1 Then
-            If cbDVDGenre.Text = "<deleted>" Then cbDVDGenre.SelectedIndex += 1
+            If cbDVDGenre.Text = "<deleted>" AndAlso cbDVDGenre.SelectedIndex < cbDVDGenre.Items.Count - 1 Then cbDVDGenre.SelectedIndex += 1
         End If
     End Sub
     Private Sub cbLPDistributor_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbLPDistributor.SelectedIndexChanged
@@ -681,7 +696,7 @@ Partial Public Class frmDBManager
         End If
 
         If cbLPDistributor.Items.Count > 1 Then
-            If cbLPDistributor.Text = "<deleted>" Then cbLPDistributor.SelectedIndex += 1
+            If cbLPDistributor.Text = "<deleted>" AndAlso cbLPDistributor.SelectedIndex < cbLPDistributor.Items.Count - 1 Then cbLPDistributor.SelectedIndex += 1
         End If
     End Sub
     Private Sub cbLPGenre_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbLPGenre.SelectedIndexChanged
@@ -690,7 +705,7 @@ Partial Public Class frmDBManager
         End If
 
         If cbLPGenre.Items.Count > 1 Then
-            If cbLPGenre.Text = "<deleted>" Then cbLPGenre.SelectedIndex += 1
+            If cbLPGenre.Text = "<deleted>" AndAlso cbLPGenre.SelectedIndex < cbLPGenre.Items.Count - 1 Then cbLPGenre.SelectedIndex += 1
         End If
     End Sub
     Private Sub cbDBManCassAuOrGenre_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbCassAuOrGenre.SelectedIndexChanged
@@ -699,7 +714,7 @@ Partial Public Class frmDBManager
         End If
 
         If cbCassAuOrGenre.Items.Count > 1 Then
-            If cbCassAuOrGenre.Text = "<deleted>" Then cbCassAuOrGenre.SelectedIndex += 1
+            If cbCassAuOrGenre.Text = "<deleted>" AndAlso cbCassAuOrGenre.SelectedIndex < cbCassAuOrGenre.Items.Count - 1 Then cbCassAuOrGenre.SelectedIndex += 1
         End If
     End Sub
     Private Sub cbDBManCassViOrGenre_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbCassViOrGenre.SelectedIndexChanged
@@ -708,7 +723,7 @@ Partial Public Class frmDBManager
         End If
 
         If cbCassViOrGenre.Items.Count > 1 Then
-            If cbCassViOrGenre.Text = "<deleted>" Then cbCassViOrGenre.SelectedIndex += 1
+            If cbCassViOrGenre.Text = "<deleted>" AndAlso cbCassViOrGenre.SelectedIndex < cbCassViOrGenre.Items.Count - 1 Then cbCassViOrGenre.SelectedIndex += 1
         End If
     End Sub
     Private Sub cbDBManCassViOrLabel_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbCassViOrLabel.SelectedIndexChanged
@@ -717,7 +732,7 @@ Partial Public Class frmDBManager
         End If
 
         If cbCassViOrLabel.Items.Count > 1 Then
-            If cbCassViOrLabel.Text = "<deleted>" Then cbCassViOrLabel.SelectedIndex += 1
+            If cbCassViOrLabel.Text = "<deleted>" AndAlso cbCassViOrLabel.SelectedIndex < cbCassViOrLabel.Items.Count - 1 Then cbCassViOrLabel.SelectedIndex += 1
         End If
     End Sub
 
