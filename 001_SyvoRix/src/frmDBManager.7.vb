@@ -147,7 +147,13 @@ Partial Public Class frmDBManager
             ' The image is read from the file last chosen in the dialog, not from the label text,
             ' opened read-only.
             myFileStream = New FileStream(OpenFileDialogDBMan.FileName, FileMode.Open, FileAccess.Read)
-            myImage = Bitmap.FromStream(myFileStream)
+            Try
+                Using imgSource As Image = Bitmap.FromStream(myFileStream)
+                    myImage = New Bitmap(imgSource)
+                End Using
+            Finally
+                myFileStream.Dispose()
+            End Try
 
             With frmImageView
                 ' Focus starts on the zoom button of the image viewer.
@@ -155,7 +161,6 @@ Partial Public Class frmDBManager
                 .pbImageViewer.BackgroundImageLayout = ImageLayout.Zoom
                 .pbImageViewer.BackgroundImage = myImage
 
-                myFileStream.Dispose()
                 .Show(Me)
             End With
         End If
@@ -179,7 +184,11 @@ Partial Public Class frmDBManager
             ' Setting SelectedIndex raises this event again, so several "<deleted>" entries in a
             ' row are stepped over one by one.
             If cbDVDMediaType.Text = "<deleted>" Then
-                cbDVDMediaType.SelectedIndex += 1
+                If cbDVDMediaType.SelectedIndex < cbDVDMediaType.Items.Count - 1 Then
+                    cbDVDMediaType.SelectedIndex += 1
+                Else
+                    cbDVDMediaType.SelectedIndex = -1
+                End If
                 Exit Sub
             End If
         End If
@@ -192,7 +201,11 @@ Partial Public Class frmDBManager
             ' Same rule as the media type list: "<deleted>" entries are stepped over to the next
             ' item.
             If cbDVDFilmRating.Text = "<deleted>" Then
-                cbDVDFilmRating.SelectedIndex += 1
+                If cbDVDFilmRating.SelectedIndex < cbDVDFilmRating.Items.Count - 1 Then
+                    cbDVDFilmRating.SelectedIndex += 1
+                Else
+                    cbDVDFilmRating.SelectedIndex = -1
+                End If
                 Exit Sub
             End If
         End If
