@@ -991,6 +991,7 @@ Public Class frmListManager
                 'Finish deleting the music genre.
                 g_dtGenreAudio.Rows(g_rowPositionList).Delete()
                 'Receive notification from database and save the ID for remove from other files.
+                RemoveHandler g_daGenreAudio.RowUpdated, AddressOf OnRowChange
                 AddHandler g_daGenreAudio.RowUpdated, AddressOf OnRowChange
                 'Update the combobox used in the MP3 manager
                 g_cbGenreAudio.RefreshSchema()
@@ -1030,6 +1031,7 @@ Public Class frmListManager
                 'Finish deleting the video genre.
                 g_dtGenreVideo.Rows(g_rowPositionList).Delete()
                 'Receive notification from database and save the ID for remove from other files.
+                RemoveHandler g_daGenreVideo.RowUpdated, AddressOf OnRowChange
                 AddHandler g_daGenreVideo.RowUpdated, AddressOf OnRowChange
                 'Update the combobox used in the MP3 manager
                 g_cbGenreVideo.RefreshSchema()
@@ -1066,6 +1068,7 @@ Public Class frmListManager
                 'Finish deleting the distributor.
                 g_dtDistributors.Rows(g_rowPositionList).Delete()
                 'Receive notification from database and save the ID for remove from other files.
+                RemoveHandler g_daDistributors.RowUpdated, AddressOf OnRowChange
                 AddHandler g_daDistributors.RowUpdated, AddressOf OnRowChange
                 'Update the combobox used in the MP3 manager
                 g_cbDistributors.RefreshSchema()
@@ -1102,6 +1105,7 @@ Public Class frmListManager
                 'Finish deleting the label.
                 g_dtLabels.Rows(g_rowPositionList).Delete()
                 'Receive notification from database and save the ID for remove from other files.
+                RemoveHandler g_daLabels.RowUpdated, AddressOf OnRowChange
                 AddHandler g_daLabels.RowUpdated, AddressOf OnRowChange
                 'Update the combobox used in the MP3 manager
                 g_cbLabels.RefreshSchema()
@@ -1140,6 +1144,7 @@ Public Class frmListManager
                 'Finish deleting the item.
                 g_dtExcept.Rows(g_rowPositionList).Delete()
                 'Receive notification from database and save the ID for remove from other files.
+                RemoveHandler g_daExcept.RowUpdated, AddressOf OnRowChange
                 AddHandler g_daExcept.RowUpdated, AddressOf OnRowChange
                 'Update the combobox used in the MP3 manager
                 g_cbExcept.RefreshSchema()
@@ -1175,6 +1180,7 @@ Public Class frmListManager
                 'Finish deleting the era.
                 g_dtEra.Rows(g_rowPositionList).Delete()
                 'Receive notification from database and save the ID for remove from other files.
+                RemoveHandler g_daEra.RowUpdated, AddressOf OnRowChange
                 AddHandler g_daEra.RowUpdated, AddressOf OnRowChange
                 'Update the combobox used in the MP3 manager
                 g_cbEra.RefreshSchema()
@@ -1216,6 +1222,7 @@ Public Class frmListManager
                 'Finish deleting the wishlist.
                 g_dtWLList.Rows(g_rowPositionList).Delete()
                 'Update the database
+                RemoveHandler g_daWLList.RowUpdated, AddressOf OnRowChange
                 AddHandler g_daWLList.RowUpdated, AddressOf OnRowChange
                 g_cbWLList.RefreshSchema()
             Else
@@ -1263,6 +1270,7 @@ Public Class frmListManager
                 'Finish deleting the media type.
                 g_dtMediaType.Rows(g_rowPositionList).Delete()
                 'Update the database.
+                RemoveHandler g_daMediaType.RowUpdated, AddressOf OnRowChange
                 AddHandler g_daMediaType.RowUpdated, AddressOf OnRowChange
                 'Update the combobox used in the MP3 manager
                 g_cbMediaType.RefreshSchema()
@@ -1299,6 +1307,7 @@ Public Class frmListManager
                 'Finish deleting the film rating.
                 g_dtFilmRating.Rows(g_rowPositionList).Delete()
                 'Update the database.
+                RemoveHandler g_daFilmRating.RowUpdated, AddressOf OnRowChange
                 AddHandler g_daFilmRating.RowUpdated, AddressOf OnRowChange
                 'Update the combobox used in the MP3 manager
                 g_cbFilmRating.RefreshSchema()
