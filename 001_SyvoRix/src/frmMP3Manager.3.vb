@@ -75,8 +75,8 @@ Partial Public Class frmMP3Manager
                                         "formats created for consumer storage, transfer and playback purposes."
 
             .lblAboutOthersVersion.Text = String.Format(.lblAboutOthersVersion.Text, My.Application.Info.Version.Major, _
-                                                        My.Application.Info.Version.MajorRevision, My.Application.Info.Version.Minor, _
-                                                        My.Application.Info.Version.MinorRevision)
+                                                        My.Application.Info.Version.Minor, My.Application.Info.Version.Build, _
+                                                        My.Application.Info.Version.Revision)
             .lblAboutOthersCopyright.Text = My.Application.Info.Copyright
             .lblAboutOthersMP3Link.Visible = True
             .ShowDialog()
