@@ -520,6 +520,11 @@ Partial Public Class frmMP3Manager
                 MessageBox.Show("Reject files are excluded from this function.", "Tag Reader", _
                 MessageBoxButtons.OK, MessageBoxIcon.Information)
 
+                With Me.lblStatusMP3General
+                    .Text = ""
+                    .Image = Nothing
+                End With
+
                 Exit Sub
 
             End If
@@ -811,9 +816,9 @@ Partial Public Class frmMP3Manager
             ' End of routine.
 
         Catch ex As Exception
-            ' Because the exception is caught here, the worker ends normally. RunWorkerCompleted
-            ' then sees e.Error as Nothing and takes the success path.
-            MessageBox.Show("Error: " & ex.Message, "File Import Worker Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ' The exception is passed on, so RunWorkerCompleted receives it in e.Error and
+            ' reports it instead of taking the success path.
+            Throw
         End Try
 
     End Sub
