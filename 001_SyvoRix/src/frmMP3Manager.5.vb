@@ -385,10 +385,7 @@ Partial Public Class frmMP3Manager
             End If
 
         Catch ex As Exception
-            MessageBox.Show("Error: " & ex.Message,
-                            "Compressed Media Manager File Search Worker Error",
-                            MessageBoxButtons.OK,
-                            MessageBoxIcon.Error)
+            Throw
         End Try
     End Sub
 
@@ -469,16 +466,18 @@ Partial Public Class frmMP3Manager
         Try
             '   Check for error.
             If Not (e.Error Is Nothing) Then
+                frmProgress.Close()
                 MessageBox.Show(e.Error.Message,
                                 "Download Search Error",
                                 MessageBoxButtons.OK,
                                 MessageBoxIcon.Warning)
+                tsbDMSearch.Enabled = True
                 Exit Sub
             End If
 
             '   Check for cancel.
             If e.Cancelled Then
-                ' The progress window is closed on the cancel and no-result paths; the success
+                ' The progress window is closed on the error, cancel and no-result paths; the success
                 ' path closes it in AddResultsToDGV.
                 frmProgress.Close()
                 MessageBox.Show("The process was cancelled.",
