@@ -330,6 +330,7 @@ Partial Public Class frmMP3Manager
 
         Catch ex As Exception
             MessageBox.Show("Error: " & ex.Message, "Start Import Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Enable_MP3Man_Buttons()
 
         End Try
 
@@ -390,6 +391,7 @@ Partial Public Class frmMP3Manager
 
         Catch ex As Exception
             MessageBox.Show("Error: " & ex.Message, "Tag Reader Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Enable_MP3Man_Buttons()
 
         End Try
 
@@ -426,8 +428,8 @@ Partial Public Class frmMP3Manager
             If worker.CancellationPending Then e.Cancel = True
 
         Catch ex As Exception
-            ' Exceptions caught here do not reach e.Error in RunWorkerCompleted.
-            MessageBox.Show("Error: " & ex.Message, "Tag Import Worker Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ' Exceptions are rethrown so they reach e.Error in RunWorkerCompleted.
+            Throw
 
         End Try
 
