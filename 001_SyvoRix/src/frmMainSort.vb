@@ -198,10 +198,13 @@ Public Class frmMainSort
                 'Reinsert possible saved sort item to hide dublicate selection
                 If Len(strSort2) > 0 Then
                     ' The previous pick goes back at its old index. cbSort1 loses no items, so its
-                    ' index matches cbSort2 and cbSort3. Example: "Year" taken from index 2
-                    ' returns to index 2.
+                    ' index matches cbSort2; cbSort3 may also lack the second pick, which shifts
+                    ' the index down by one when that pick lies before it. Example: "Year" taken
+                    ' from index 2 returns to index 2.
                     .cbSort2.Items.Insert(intSort2Pos, strSort2)
-                    .cbSort3.Items.Insert(intSort2Pos, strSort2)
+                    Dim intPos3 As Integer = intSort2Pos
+                    If Len(strSort3) > 0 AndAlso Not .cbSort3.Items.Contains(strSort3) AndAlso .cbSort1.Items.IndexOf(strSort3) < intSort2Pos Then intPos3 -= 1
+                    .cbSort3.Items.Insert(intPos3, strSort2)
                 End If
                 strSort2 = CStr(.cbSort1.SelectedItem)
                 'Determine position of selected item
