@@ -261,13 +261,27 @@ Public Class frmNoteLyric
         Dim strHTML As String = "<HTML>" & vbCrLf
         strHTML &= "  <HEAD>The Quick Brown Fox</HEAD>" & vbCrLf
         strHTML &= "  <BODY>" & vbCrLf
-        strHTML &= rtxtNoteLyric.SelectedText & vbCrLf
+        strHTML &= "<!--StartFragment-->" & HTML_Escape(rtxtNoteLyric.SelectedText) & "<!--EndFragment-->" & vbCrLf
         strHTML &= "  </BODY>" & vbCrLf & "</HTML>"
-        dtoCopy.SetData(DataFormats.Html, strHTML)
+        dtoCopy.SetData(DataFormats.Html, HTML_Clipboard_Format(strHTML))
         ' Without the copy flag, this data is not kept on the clipboard after the application
         ' exits.
         Clipboard.SetDataObject(dtoCopy)
     End Sub
+    Private Function HTML_Escape(ByVal strText As String) As String
+        Return strText.Replace("&", "&amp;").Replace("<", "&lt;").Replace(">", "&gt;")
+    End Function
+    Private Function HTML_Clipboard_Format(ByVal strHTML As String) As String
+        Const HEADER As String = "Version:0.9" & vbCrLf & "StartHTML:{0:D10}" & vbCrLf & "EndHTML:{1:D10}" & vbCrLf & _
+                                 "StartFragment:{2:D10}" & vbCrLf & "EndFragment:{3:D10}" & vbCrLf
+        Dim intHeaderLen As Integer = System.Text.Encoding.UTF8.GetByteCount(String.Format(HEADER, 0, 0, 0, 0))
+        Dim intStart As Integer = strHTML.IndexOf("<!--StartFragment-->", StringComparison.Ordinal) + "<!--StartFragment-->".Length
+        Dim intEnd As Integer = strHTML.IndexOf("<!--EndFragment-->", StringComparison.Ordinal)
+        Dim intStartFrag As Integer = intHeaderLen + System.Text.Encoding.UTF8.GetByteCount(strHTML.Substring(0, intStart))
+        Dim intEndFrag As Integer = intHeaderLen + System.Text.Encoding.UTF8.GetByteCount(strHTML.Substring(0, intEnd))
+        Dim intEndHTML As Integer = intHeaderLen + System.Text.Encoding.UTF8.GetByteCount(strHTML)
+        Return String.Format(HEADER, intHeaderLen, intEndHTML, intStartFrag, intEndFrag) & strHTML
+    End Function
     Private Sub tsmiNoteLyricPaste_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmiNoteLyricPaste.Click
         NoteLyric_Paste()
     End Sub
@@ -461,7 +475,7 @@ Public Class frmNoteLyric
     Private Sub tsmiNoteLyricCopyFile_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmiNoteLyricCopyFile.Click
         '=== Pipe the contents of the control to a text file
         Dim strRecDetail As String = lblNoteLyricRecordDetails.Text
-        Dim objWriter As StreamWriter
+        Dim objWriter As StreamWriter = Nothing
         Dim strFileName As String
         Dim strFilePath As String
         Dim strFileNameFix As String
@@ -492,13 +506,18 @@ Public Class frmNoteLyric
 
         End If
         ' An existing file with this name is overwritten. WriteLine adds a trailing line break.
-        objWriter = New StreamWriter(strFilePath & "\" & strFileName & ".txt")
-        With objWriter
-            objWriter.WriteLine(rtxtNoteLyric.Text)
-        End With
-        objWriter.Close()
-        objWriter.Dispose()
-        MessageBox.Show(strFileName & " was saved at " & strFilePath & ".", "Text File Saved", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Try
+            objWriter = New StreamWriter(strFilePath & "\" & strFileName & ".txt")
+            With objWriter
+                objWriter.WriteLine(rtxtNoteLyric.Text)
+            End With
+            objWriter.Close()
+            MessageBox.Show(strFileName & " was saved at " & strFilePath & ".", "Text File Saved", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Catch exErr As Exception
+            MessageBox.Show("Error: " & exErr.Message, "Text File Save Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If objWriter IsNot Nothing Then objWriter.Dispose()
+        End Try
     End Sub
 #End Region
 
