@@ -119,7 +119,7 @@ Partial Public Class frmOptions
                 ' No undoes the live preview by reapplying the stored settings to the sample
                 ' labels and the main grid.
                 With Me
-                    .lblOptAppGridSample.BackColor = My.Settings.HeadBackColor
+                    .lblOptAppGridSample.BackColor = My.Settings.GridBackColor
                     .lblOptAppHeadSample.ForeColor = My.Settings.HeadFontColor
                     .lblOptAppHeadSample.BackColor = My.Settings.HeadBackColor
                     .lblOptAppRowSampleA.BackColor = My.Settings.RowBackColor
@@ -576,7 +576,7 @@ Partial Public Class frmOptions
                             l_intTotalWidth = l_intTotalWidth + .Columns(lColIndex).Width
                         Next
 
-                        .Columns(intColCount - 1).AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+                        .Columns(intColCount - 2).AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
                     End With
 
                     With Me
