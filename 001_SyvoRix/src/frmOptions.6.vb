@@ -201,6 +201,7 @@ Partial Public Class frmOptions
                 drDataRow.Delete()
 
                 'delete the record
+                RemoveHandler g_daWishlists.RowUpdated, AddressOf OnRowDelete
                 AddHandler g_daWishlists.RowUpdated, AddressOf OnRowDelete
                 g_cbWishlists.RefreshSchema()
             Next
