@@ -19,8 +19,8 @@ Partial Public Class frmOptions
         Dim intEachCol As Integer
         Dim intEachChar As Integer
         ' This holds the width of up to four visible columns, filled in display order by
-        ' Determine_Tools_Data_Length. The bar is written only after the first three, so the
-        ' fourth column closes the line with no bar.
+        ' Determine_Tools_Data_Length. The bar is written after every visible column but the
+        ' last, so the last column closes the line with no bar.
         Dim strDataLength(3) As String
         Dim strEachCol As String
         Dim objEachRow As Object
@@ -38,6 +38,7 @@ Partial Public Class frmOptions
         End If
         ' The writer creates the file or overwrites one of the same name in the chosen folder.
         oWrite = New System.IO.StreamWriter(strDirectory & "\" & strFilename & ".txt")
+        Try
 
         'Determine which grid (DGV) to be used
         If modDeclarations.blnOptionsCatNr = True Then
@@ -91,7 +92,7 @@ Partial Public Class frmOptions
                     ' then writes 20 characters.
                     intCutLine = intCutLine + (strDataLength(intCounter) + 3)
                     intCounter = intCounter + 1
-                    If intCounter < strDataLength.Length Then
+                    If intCounter < intNrColsToShow Then
                         .Write("|")
                     End If
                 End If
@@ -119,8 +120,8 @@ Partial Public Class frmOptions
                         End If
                         .Write("{0,-" & strDataLength(intCounter) + 2 & "}", strCellValue) 'Write the data on a column
                         intCounter = intCounter + 1
-                        ' Past the fourth visible column no bar is written.
-                        If intCounter < strDataLength.Length Then 'stop so that the last | won't be written on the last column
+                        ' After the last visible column no bar is written.
+                        If intCounter < intNrColsToShow Then 'stop so that the last | won't be written on the last column
                             .Write("|")
                         End If
                         strCellValue = ""
@@ -143,8 +144,13 @@ Partial Public Class frmOptions
         oWrite.WriteLine("Total records: " & intNrRowsToShow)
         oWrite.WriteLine("")
         oWrite.WriteLine("----End of Report----")
+        Catch ex As Exception
+            MessageBox.Show("Error: " & ex.Message, "Text File Save Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        Finally
         oWrite.Close()
         oWrite.Dispose()
+        End Try
         MessageBox.Show("'" & strFilename & "' was saved at " & strDirectory & ".", "Text File Saved", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
@@ -205,7 +211,7 @@ Partial Public Class frmOptions
                             End If
                             intEachDataLength = 0 'reset this variable to 0 for the next loop
                         ElseIf strCellValue = "" Then
-                            intMaxDataLength = strFormToolsDGV.Columns(intGridColCounter).Name.Length
+                            intMaxDataLength = Math.Max(intMaxDataLength, CInt(strFormToolsDGV.Columns(intGridColCounter).Name.Length))
                         End If
                     Next intGridRowCounter
                     ' The width is stored in the array as a whole number. The caller adds two to
@@ -217,6 +223,7 @@ Partial Public Class frmOptions
             Next intGridColCounter
         Catch ex As System.Exception
             MessageBox.Show("Error: " & ex.Message, "Determine Tools Data Length Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Throw
         End Try
 
     End Sub
