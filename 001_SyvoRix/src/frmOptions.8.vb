@@ -99,15 +99,15 @@ Partial Public Class frmOptions
                     ' name in arrTableMatch, so a file with the right tables listed in a different
                     ' order does not count as a match. Column 2 of the OLE DB Tables schema is
                     ' TABLE_NAME.
-                    For i = 0 To dtRestoreSchema.Rows.Count - 1
+                    For i = 0 To Math.Min(dtRestoreSchema.Rows.Count, arrTableMatch.Length) - 1
                         If arrTableMatch(i).ToString = dtRestoreSchema.Rows(i).Item(2).ToString Then
                             intTableMatch += 1
                         End If
                     Next i
 
                     ' 23 is the number of names in arrTableMatch, so the main database is accepted
-                    ' only when every expected name matched at its own position.
-                    If intTableMatch = 23 Then
+                    ' only when it has these tables and no others, each at its own position.
+                    If intTableMatch = 23 And dtRestoreSchema.Rows.Count = 23 Then
                         blnRestoreOK = True
                     End If
 
@@ -233,6 +233,19 @@ Partial Public Class frmOptions
         ' If either table is empty, there is nothing to compare and the search stops here.
         If g_dtCompSong.Rows.Count = 0 Or g_dtCDCol.Rows.Count = 0 Then
             tsslStatusCompSong.Text = "The databases contain no records."
+
+            If Not boolCompSongOpen Then
+                g_daCompSong = Nothing
+                g_cbCompSong = Nothing
+                g_dtCompSong.Clear()
+            End If
+
+            If Not boolCDColOpen Then
+                g_daCDCol = Nothing
+                g_cbCDCol = Nothing
+                g_dtCDCol.Clear()
+            End If
+
             Exit Sub
         Else
             With Me
