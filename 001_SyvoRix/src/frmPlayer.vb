@@ -16,6 +16,7 @@ Public Class frmPlayer
             If My.Computer.FileSystem.FileExists(sProgramFiles32 & "\Windows Media Player\wmplayer.exe") = False Then
                 MessageBox.Show("Windows Media Player could not be found.", "WMP Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Me.Close()
+                Exit Sub
             End If
 
             With WMPlayer
