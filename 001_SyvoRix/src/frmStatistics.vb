@@ -105,19 +105,19 @@ Public Class frmStatistics
                 DGV_Alignment(dgvAlignment)
             End With
 
-            ' The main window's loading status is cleared once the statistics are ready. Refresh
-            ' repaints it at once instead of waiting for the next paint.
+        Catch ex As ArgumentOutOfRangeException
+            'DO NOTHING - PATCH FOR LOADING MAIN WINDOW
+        Catch ex As Exception
+            MessageBox.Show("Error: " & ex.Message, "Statistics Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            ' The main window's loading status is cleared once the statistics are ready, or have
+            ' failed. Refresh repaints it at once instead of waiting for the next paint.
             With MainForm
                 .lblStatusLoadMain.Text = ""
                 .lblStatusLoadMain.Image = Nothing
                 .Refresh()
             End With
             blnFormOpening = False
-
-        Catch ex As ArgumentOutOfRangeException
-            'DO NOTHING - PATCH FOR LOADING MAIN WINDOW
-        Catch ex As Exception
-            MessageBox.Show("Error: " & ex.Message, "Statistics Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -644,8 +644,12 @@ Public Class frmStatistics
             If cbStatsListSelect.Text = "<deleted>" Then
                 ' The "<deleted>" placeholder is skipped by moving to the next item. Setting
                 ' SelectedIndex raises this event again, so a run of placeholders is passed over
-                ' one by one.
-                cbStatsListSelect.SelectedIndex += 1
+                ' one by one. A placeholder in the last place clears the selection instead.
+                If cbStatsListSelect.SelectedIndex < cbStatsListSelect.Items.Count - 1 Then
+                    cbStatsListSelect.SelectedIndex += 1
+                Else
+                    cbStatsListSelect.SelectedIndex = -1
+                End If
             End If
         End If
     End Sub
