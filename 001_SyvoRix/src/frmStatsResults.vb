@@ -28,6 +28,9 @@ Public Class frmStatsResults
     End Sub
 
     Private Sub dgvStatsResults_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvStatsResults.CellDoubleClick
+        If e.RowIndex < 0 Then
+            Exit Sub
+        End If
         Call GoToLocation_Stats()
     End Sub
 
@@ -38,7 +41,7 @@ Public Class frmStatsResults
             With Me.dgvStatsResults
                 ' Exit when nothing is selected or the grid is empty; the Activated handler also
                 ' disables this button for an empty grid.
-                If .CurrentRow.Index = -1 Or .RowCount = 0 Then
+                If .RowCount = 0 OrElse .CurrentRow Is Nothing OrElse .CurrentRow.Index = -1 Then
                     Exit Sub
                 End If
             End With
@@ -68,6 +71,10 @@ Public Class frmStatsResults
             ' instead.
             If strDB = "Rejects" Then
                 MessageBox.Show("Rejects can not be accessed using this method. Open Reject records from the Compressed Media Manager.", "Rejects", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                With Me.lblStatusStatisticsResults
+                    .Text = ""
+                    .Image = Nothing
+                End With
                 Exit Sub
             End If
 
@@ -85,6 +92,10 @@ Public Class frmStatsResults
             Me.Close()
 
         Catch ex As Exception
+            With Me.lblStatusStatisticsResults
+                .Text = ""
+                .Image = Nothing
+            End With
             MessageBox.Show("Error: " & ex.Message, "Statistics Transfer Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
