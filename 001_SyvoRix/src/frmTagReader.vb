@@ -133,9 +133,9 @@ Public Class frmTagReader
             ElseIf File.Exists(_FileName) = True AndAlso _FileType <> "id3" AndAlso _FileType <> "wma" AndAlso _FileType <> "wmv" Then
                 'If the file type is not MP3, WMA or WMV then inform the user that the file type is not supported for tag reading
                 With tsslStatusTagMessage
-                    ' Uses the last three characters of the path, so "clip.avi" gives "AVI file
+                    ' Uses the extension of the path, so "clip.avi" gives "AVI file
                     ' type not supported."
-                    .Text = Strings.Right(cbTagReaderFiles.Text, 3).ToUpper & " file type not supported."
+                    .Text = Path.GetExtension(cbTagReaderFiles.Text).TrimStart("."c).ToUpper & " file type not supported."
                     .Image = My.Resources.about_16
                 End With
             Else
@@ -145,13 +145,16 @@ Public Class frmTagReader
         Catch nex As NullReferenceException
             'If there is an error obtaining the file information show a warning
             With tsslStatusTagWarning
-                ' Only a null reference error produces a message. Any other exception is
-                ' swallowed, and the progress label is still cleared below.
+                ' A null reference error produces this message. Any other exception shows its own
+                ' message, and the progress label is still cleared below.
                 .Text = "Error obtaining file information."
                 .Image = My.Resources.warning_16
             End With
         Catch ex As Exception
-
+            With tsslStatusTagWarning
+                .Text = "Error obtaining file information: " & ex.Message
+                .Image = My.Resources.warning_16
+            End With
         End Try
         'Clear the statusbar progress
         With tsslStatusTagProgress
