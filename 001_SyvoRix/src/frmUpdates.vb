@@ -129,7 +129,7 @@ Public Class frmUpdates
          reader = request.GetResponse.GetResponseStream
 
          'Specify the length of the response and transfer the response to the stream
-         pProgress.Maximum = CInt(response.ContentLength)
+         If response.ContentLength > 0 Then pProgress.Maximum = CInt(response.ContentLength)
 
 
          'Begin reading and writing the file to the filesystem
@@ -164,7 +164,7 @@ Public Class frmUpdates
          reader = request.GetResponse.GetResponseStream
 
          'Specify the length of the response and transfer the response to the stream
-         pProgress.Maximum = CInt(response.ContentLength)
+         If response.ContentLength > 0 Then pProgress.Maximum = CInt(response.ContentLength)
          pProgress.Text = "Downloading help file..."
          pProgress.Value = pProgress.Minimum
 
@@ -244,6 +244,7 @@ Public Class frmUpdates
       Dim buffer() As Byte
 
       s = New ZipInputStream(New IO.FileStream(strZipFileName, IO.FileMode.Open, IO.FileAccess.Read))
+      Try
       theEntry = s.GetNextEntry()
 
       Do While theEntry IsNot Nothing
@@ -258,7 +259,7 @@ Public Class frmUpdates
             If Not System.IO.Directory.Exists(strExtractDir & "\" & System.IO.Path.GetDirectoryName(theEntry.Name)) Then _
                System.IO.Directory.CreateDirectory(strExtractDir & "\" & System.IO.Path.GetDirectoryName(theEntry.Name))
 
-            fs = New IO.FileStream(strExtractDir & "\" & theEntry.Name, IO.FileMode.OpenOrCreate, IO.FileAccess.Write)
+            fs = New IO.FileStream(strExtractDir & "\" & theEntry.Name, IO.FileMode.Create, IO.FileAccess.Write)
             'This is a BIG buffer to read the files from the zip to the file
             ReDim buffer(4096)
             'Unzip in 4096 byte chunks
@@ -269,16 +270,14 @@ Public Class frmUpdates
             Loop
             fs.Close()
          End If
-         Try
-            theEntry = s.GetNextEntry()
-         Catch x2 As Exception
-            theEntry = Nothing
-         End Try
+         theEntry = s.GetNextEntry()
       Loop
 
+      Finally
       'Close the zip stream
       If s IsNot Nothing Then s.Close()
       If fs IsNot Nothing Then fs.Close()
+      End Try
    End Sub
 
 
