@@ -1,5 +1,8 @@
 Public Class frmWishlistOption
 
+    ' True once the wishlist table and dropdown have been set up for this opening.
+    Private m_bListLoaded As Boolean = False
+
     ''' <summary>
     ''' Sets strUserSelect (and strUserList for a named wishlist), then reloads the main grid.
     ''' selectAns is True, so each test below means "this option is checked".
@@ -72,6 +75,9 @@ Public Class frmWishlistOption
 
     Private Sub frmWishlistOption_Activated(sender As Object, e As EventArgs) Handles Me.Activated
 
+        If m_bListLoaded Then Exit Sub
+        m_bListLoaded = True
+
         g_daWLList = New OleDb.OleDbDataAdapter("Select * From Wishlists", m_cnADONetConnection)
         g_cbWLList = New OleDb.OleDbCommandBuilder(g_daWLList)
         g_daWLList.Fill(g_dtWLList)
@@ -97,6 +103,7 @@ Public Class frmWishlistOption
     End Sub
 
     Private Sub frmWishlistOption_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        m_bListLoaded = False
         g_daWLList = Nothing
         g_cbWLList = Nothing
         ' Fill adds rows to the table, so it is emptied here to keep the next opening from
@@ -128,7 +135,7 @@ Public Class frmWishlistOption
         ' With one item or none there is nothing to step to.
         If cbWishlistDBSelChoose.Items.Count > 1 Then
             ' Moves past entries shown as "<deleted>" to the next one.
-            If cbWishlistDBSelChoose.Text = "<deleted>" Then
+            If cbWishlistDBSelChoose.Text = "<deleted>" AndAlso cbWishlistDBSelChoose.SelectedIndex < cbWishlistDBSelChoose.Items.Count - 1 Then
                 cbWishlistDBSelChoose.SelectedIndex += 1
             End If
         Else
