@@ -134,8 +134,8 @@ Partial Public Class MainForm
 		Dim ts As TimeSpan
 
 		Try
-			' The forms are closed in the same Try as the backup, so an error in any Close skips
-			' the backup.
+			' The forms are closed in their own Try, so an error in any Close does not skip the
+			' backup.
 			If frmImageView.Visible = True Then frmImageView.Close()
 			If frmHelp.Visible = True Then frmHelp.Close()
 			If frmCustDialogMessage.Visible = True Then frmCustDialogMessage.Close()
@@ -145,15 +145,20 @@ Partial Public Class MainForm
 			If frmStatsResults.Visible = True Then frmStatsResults.Close()
 			If frmSearchResults.Visible = True Then frmSearchResults.Close()
 			If frmPlayer.Visible = True Then frmPlayer.Close()
+		Catch ex As Exception
+		End Try
+
+		Try
 
 			If My.Settings.AutoBackup = True Then		'not read in db backup options screen as left after window is closed
 				blnPerformBackup = False
 
-				' An empty or unparsable BackupPeriodStart makes CDate throw, and the Catch below
-				' swallows it, so no backup runs, not even for the close-every-time option. Today
+				' An empty or unparsable BackupPeriodStart leaves ts at zero, so no periodic backup
+				' runs, but the close-every-time option still does. Today
 				' has no time part, so a start of the 1st seen on the 8th gives 7 days, enough for
 				' Weekly.
-				ts = Today - CDate(My.Computer.Registry.GetValue(c_strKeyName, "BackupPeriodStart", ""))		' number of full days min 1 to be counted
+				Dim objPeriodStart As Object = My.Computer.Registry.GetValue(c_strKeyName, "BackupPeriodStart", "")
+				If IsDate(objPeriodStart) Then ts = Today - CDate(objPeriodStart)		' number of full days min 1 to be counted
 				' Each interval must match the settings text exactly; any other value means no
 				' backup.
 				If My.Settings.BackupInterval = "Daily" And ts.TotalDays >= 1 Then blnPerformBackup = True
