@@ -15,7 +15,6 @@ Module modAdvancedSearch
         Dim iRecordCount As Integer
         Dim iCardinal As Integer
         Dim iTotalRecordFound As Integer = 0
-        Dim iTotalRecordCount As Integer = 0
         Dim bCaseInsensitive As Boolean = True
         Dim bWholeWord As Boolean = False
         Dim bFound As Boolean = False
@@ -99,7 +98,10 @@ Module modAdvancedSearch
 
                     ' The rating options search one fixed column. DVDCol uses 10, 13 and 12, and
                     ' Cassette_Video_Original uses 9, 12 and 11, for film, star and sub-rating.
-                    ' Other collections get no new iStart here.
+                    ' The other collections of this loop are not searched by these options.
+                    If (frmAdvancedSearch.radbtnAdvSearchFilmRating.Checked OrElse frmAdvancedSearch.radbtnAdvSearchStar.Checked _
+                    OrElse frmAdvancedSearch.radbtnAdvSearchSubRating.Checked) AndAlso sDatabaseName <> "DVDCol" _
+                    AndAlso sDatabaseName <> "Cassette_Video_Original" Then GoTo StartSelect
                     If frmAdvancedSearch.radbtnAdvSearchFilmRating.Checked = True Then
                         If sDatabaseName = "DVDCol" Then
                             iStart = 10
@@ -182,10 +184,9 @@ Module modAdvancedSearch
                                 ' unmatched.
                                 If bFound = True Then
                                     With SyvoRix.frmSearchResults.dgvSearchResults
-                                        ' iTotalRecordFound is used as the new row's index. This
-                                        ' holds only while every row of the grid is added through
-                                        ' this block in sequence.
-                                        .Rows.Add(1)
+                                        ' iTotalRecordFound takes the index that Rows.Add gives the
+                                        ' new row.
+                                        iTotalRecordFound = .Rows.Add(1)
                                         .Rows(iTotalRecordFound).Cells(0).Value = sDatabaseName
                                         .Rows(iTotalRecordFound).Cells(1).Value = dtTemp.Columns(iColumnCount).ColumnName
                                         .Rows(iTotalRecordFound).Cells(2).Value = drDataRow(iColumnCount).ToString
@@ -238,10 +239,6 @@ Module modAdvancedSearch
                                         End If
                                     End With
 
-                                    ' Both counters always rise together, so the status count
-                                    ' equals the rows added in this loop.
-                                    iTotalRecordFound += 1
-                                    iTotalRecordCount += 1
                                     bFound = False
                                 End If
                             End If
@@ -259,7 +256,7 @@ StartSelect:
                 End With
 
                 SyvoRix.frmSearchResults.lblStatusRecordsSR.Text = _
-                iTotalRecordCount & " record(s) total."
+                SyvoRix.frmSearchResults.dgvSearchResults.Rows.Count & " record(s) total."
                 SyvoRix.frmSearchResults.lblStatusPhraseSR.Text = _
                 "Search phrase: " & sSearchPhrase
 
@@ -335,6 +332,7 @@ StartSelect:
         Catch ex As Exception
             MessageBox.Show("Error: " & ex.Message, "Advanced Search Error", MessageBoxButtons.OK, _
             MessageBoxIcon.Error)
+            ClearDataConnections()
         End Try
     End Sub
 
