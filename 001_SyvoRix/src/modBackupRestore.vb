@@ -33,6 +33,7 @@ Module modBackupRestore
                         My.Computer.FileSystem.CreateDirectory(My.Settings.BackupFolder)
                     Else
                         ' Declining to create the folder ends the backup without copying anything.
+                        FolderBrowserDialog.Dispose()
                         Exit Sub
                     End If
                 End If
@@ -77,6 +78,7 @@ Module modBackupRestore
                         If blnAutoBackupActive = False Then
                             MessageBox.Show("The database file '" & strFile & "' could not be found. Make sure the file name is " & strFile & ".", "File Not Found", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                         End If
+                        FolderBrowserDialog.Dispose()
                         Exit Sub
                     End If
                     If My.Settings.BackupTimeStamp = True Then
@@ -100,6 +102,7 @@ Module modBackupRestore
                         If My.Computer.FileSystem.FileExists(strSrc_DB) = True Then
                             If blnAutoBackupActive = False Then
                                 If MessageBox.Show("The file '" & strFile & "' exist in the destination folder. Do you want to replace it?", "File Exist", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.No Then
+                                    FolderBrowserDialog.Dispose()
                                     Exit Sub
                                 End If
                                 System.IO.File.Delete(strSrc_DB)
@@ -157,6 +160,7 @@ Module modBackupRestore
                 If MessageBox.Show("The default folder does not exist. Do you want MediaManager to create the folder?", "Missing Folder", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
                     My.Computer.FileSystem.CreateDirectory(My.Settings.BackupFolder)
                 Else
+                    FolderBrowserDialog.Dispose()
                     Exit Sub
                 End If
             End If
@@ -178,6 +182,7 @@ Module modBackupRestore
                 strDest_DB = strBkupDB_Path & "\" & strMainDB
                 If My.Computer.FileSystem.FileExists(strSrc_DB) = False Then
                     MessageBox.Show("The file could not be found. Make sure the file name is " & strMainDB & ".", "File Not Found", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    FolderBrowserDialog.Dispose()
                     Exit Sub
                 End If
                 ' The timestamped name never matches the plain name, so no replace prompt is
@@ -191,6 +196,7 @@ Module modBackupRestore
                     ' Answering No ends the backup and leaves the existing file untouched.
                     If My.Computer.FileSystem.FileExists(strDest_DB) = True Then
                         If MessageBox.Show("The file exist in the destination folder. Do you want to replace it?", "File Exist", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.No Then
+                            FolderBrowserDialog.Dispose()
                             Exit Sub
                         End If
                         System.IO.File.Delete(strDest_DB)
@@ -231,6 +237,7 @@ Module modBackupRestore
                 If MessageBox.Show("The default folder does not exist. Do you want MediaManager to create the folder?", "Missing Folder", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
                     My.Computer.FileSystem.CreateDirectory(My.Settings.BackupFolder)
                 Else
+                    FolderBrowserDialog.Dispose()
                     Exit Sub
                 End If
             End If
@@ -252,6 +259,7 @@ Module modBackupRestore
                 strDest_DB = strBkupDB_Path & "\" & strCustomDB
                 If My.Computer.FileSystem.FileExists(strSrc_DB) = False Then
                     MessageBox.Show("The file could not be found. Make sure the file name is " & strCustomDB & ".", "File Not Found", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    FolderBrowserDialog.Dispose()
                     Exit Sub
                 End If
                 ' The timestamped name never matches the plain name, so no replace prompt is
@@ -264,6 +272,7 @@ Module modBackupRestore
                 ElseIf My.Settings.BackupTimeStamp = False Then
                     If My.Computer.FileSystem.FileExists(strDest_DB) = True Then
                         If MessageBox.Show("The file exist in the destination folder. Do you want to replace it?", "File Exist", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.No Then
+                            FolderBrowserDialog.Dispose()
                             Exit Sub
                         End If
                         System.IO.File.Delete(strDest_DB)
