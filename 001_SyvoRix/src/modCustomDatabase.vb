@@ -230,6 +230,7 @@ Module modCustomDatabase
             End If
 
         Catch ex As Exception
+            MessageBox.Show("Error: " & ex.Message, "Custom Database Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             With MainForm.lblLoadedDB
                 .Text = ""
                 .Image = My.Resources.AMM_main_watermark_48 'Reset the watermark image.
@@ -348,7 +349,7 @@ Module modCustomDatabase
         Dim strIconPath As String
         Dim strDBName As String
         Dim drDataRow As DataRow
-        Dim stmImage As FileStream
+        Dim stmImage As FileStream = Nothing
         Dim imgIcon As Image
 
         Try
@@ -500,6 +501,7 @@ Module modCustomDatabase
             blnCustDBIconError = True
         Catch ex As Exception
             'Don't need a message to display.
+            If stmImage IsNot Nothing Then stmImage.Dispose()
         End Try
 
     End Sub
