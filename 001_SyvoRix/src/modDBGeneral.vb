@@ -14,7 +14,7 @@ Module modDBGeneral
             ' This starts as Nothing, so the release check below skips Dispose when no ALTER
             ' command was built.
             Dim cmdColAdd As OleDbCommand = Nothing
-            Dim cnDB As OleDbConnection
+            Dim cnDB As OleDbConnection = Nothing
             Dim strColAdd As String
             Dim x, y As Integer
             Dim ch() As String
@@ -220,6 +220,11 @@ Module modDBGeneral
                 ' Any error in opening, filling or releasing lands here and skips the steps after
                 ' it. Rename_DB_Columns still runs afterwards.
                 MessageBox.Show("Error: " & EX.Message, "Database ColumnAdd Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                If cnDB IsNot Nothing Then
+                    cnDB.Close()
+                    cnDB.Dispose()
+                    cnDB = Nothing
+                End If
             End Try
 
             ' Check and rename necessary columns
@@ -234,7 +239,7 @@ Module modDBGeneral
     ' ****************************
     Private Sub Rename_DB_Columns()
 
-        Dim adoxCat As ADOX.Catalog
+        Dim adoxCat As ADOX.Catalog = Nothing
         Dim adoxTable As ADOX.Table
         Dim adoxColumn As ADOX.Column
         Dim adoxCon As ADODB.Connection
@@ -287,6 +292,10 @@ Module modDBGeneral
             adoxCat.ActiveConnection = Nothing
         Catch ex As Exception
             MessageBox.Show("Error: " & ex.Message, "Database ColumnRename Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ' ActiveConnection is set only once the connection has opened.
+            If adoxCat IsNot Nothing AndAlso adoxCat.ActiveConnection IsNot Nothing Then
+                adoxCat.ActiveConnection.Close()
+            End If
         End Try
     End Sub
 
