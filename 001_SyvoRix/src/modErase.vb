@@ -38,6 +38,7 @@ Module modErase
                 'Delete it locally.
                 drDataRow.Delete()
                 'Add a RoeUpdated event handler delegate on the data adapter object.
+                RemoveHandler g_daMP3.RowUpdated, AddressOf OnRowDelete
                 AddHandler g_daMP3.RowUpdated, AddressOf OnRowDelete
                 'Refresh the command builder.
                 g_cbMP3.RefreshSchema()
@@ -113,6 +114,7 @@ Module modErase
                 'Delete it locally.
                 drDataRow.Delete()
                 'Add a RoeUpdated event handler delegate on the data adapter object.
+                RemoveHandler g_daRejects.RowUpdated, AddressOf OnRowDelete
                 AddHandler g_daRejects.RowUpdated, AddressOf OnRowDelete
                 'Refresh the command builder.
                 g_cbRejects.RefreshSchema()
@@ -190,6 +192,7 @@ Module modErase
                 'Delete it locally.
                 drDataRow.Delete()
                 'Add a RoeUpdated event handler delegate on the data adapter object.
+                RemoveHandler g_daWishlists.RowUpdated, AddressOf OnRowDelete
                 AddHandler g_daWishlists.RowUpdated, AddressOf OnRowDelete
                 'Refresh the command builder.
                 g_cbWishlists.RefreshSchema()
@@ -250,6 +253,7 @@ Module modErase
                 'Delete it locally.
                 drDataRow.Delete()
                 'Add a RoeUpdated event handler delegate on the data adapter object.
+                RemoveHandler g_daVideoCol.RowUpdated, AddressOf OnRowDelete
                 AddHandler g_daVideoCol.RowUpdated, AddressOf OnRowDelete
                 'Refresh the command builder.
                 g_cbVideoCol.RefreshSchema()
@@ -619,6 +623,7 @@ Module modErase
                         'Delete it locally.
                         drDataRow.Delete()
                         'Add a RoeUpdated event handler delegate on the data adapter object.
+                        RemoveHandler g_daMP3.RowUpdated, AddressOf OnRowDelete
                         AddHandler g_daMP3.RowUpdated, AddressOf OnRowDelete
                         'Refresh the command builder.
                         g_cbMP3.RefreshSchema()
@@ -631,6 +636,7 @@ Module modErase
                         'Delete it locally.
                         drDataRow.Delete()
                         'Add a RoeUpdated event handler delegate on the data adapter object.
+                        RemoveHandler g_daVideoCol.RowUpdated, AddressOf OnRowDelete
                         AddHandler g_daVideoCol.RowUpdated, AddressOf OnRowDelete
                         'Refresh the command builder.
                         g_cbVideoCol.RefreshSchema()
