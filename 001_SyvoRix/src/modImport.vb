@@ -228,10 +228,10 @@ Module modImport
                                     For iLoop4 = 1 To iSubStringCtr
 
                                         iCnt = InStr(sLoop3, strFirstChar, CompareMethod.Text)
-                                        iCnt2 = InStr(sLoop3, strLastChar, CompareMethod.Text)
+                                        iCnt2 = InStr(Math.Max(iCnt, 1), sLoop3, strLastChar, CompareMethod.Text)
 
 
-                                        If iCnt2 > 0 Then
+                                        If iCnt > 0 AndAlso iCnt2 > 0 Then
 
                                             strExceptCombine = sLoop3.Substring(iCnt - 1, iCnt2 - (iCnt - 1))
                                             sLoop3 = Replace(sLoop3, strExceptCombine, "").Trim()
@@ -278,7 +278,7 @@ Module modImport
 
                                 strLeadPart = Microsoft.VisualBasic.Left(sLoop3, lngExceptStart)
 
-                                ' Starts at 1, so row 0 of g_dtExcept is never compared. A match
+                                ' Starts at 1, as row 0 of g_dtExcept is the "<deleted>" entry. A match
                                 ' means the lead part is an exception name, and its leading
                                 ' characters are kept.
                                 For iLoop3 = 1 To g_dtExcept.Rows.Count - 1
@@ -413,7 +413,8 @@ Module modImport
 
                         ' Get Track Title based on "." position
                         e1 = InStrRev(sLoop3, ".")
-                        iLoop3 = InStrRev(sLoop3, "-")
+                        iLoop3 = InStrRev(sLoop3, " - ") + 1
+                        If iLoop3 = 1 Then iLoop3 = InStrRev(sLoop3, "-")
 
                         If iLoop3 > 0 Then
 
@@ -431,7 +432,7 @@ Module modImport
 
                             sLoop5 = Microsoft.VisualBasic.Right(sLoop3, Len(sLoop3) - (lngExceptStart))
                             e1 = InStrRev(sLoop5, ".")
-                            sLoop5 = Microsoft.VisualBasic.Left(sLoop5, e1 - 1)
+                            If e1 > 0 Then sLoop5 = Microsoft.VisualBasic.Left(sLoop5, e1 - 1)
 
 
                         Else
@@ -699,6 +700,7 @@ Module modImport
 
             g_dtMP3.Rows.Add(drAddRow)
 
+            RemoveHandler g_daMP3.RowUpdated, AddressOf OnRowUpdated
             AddHandler g_daMP3.RowUpdated, AddressOf OnRowUpdated
 
             g_cbMP3.RefreshSchema()
@@ -726,6 +728,7 @@ Module modImport
 
             g_dtRejects.Rows.Add(drAddRow)
 
+            RemoveHandler g_daRejects.RowUpdated, AddressOf OnRowUpdated
             AddHandler g_daRejects.RowUpdated, AddressOf OnRowUpdated
 
             g_cbRejects.RefreshSchema()
@@ -890,6 +893,7 @@ Module modImport
 
             g_dtVideoCol.Rows.Add(drAddRow)
 
+            RemoveHandler g_daVideoCol.RowUpdated, AddressOf OnRowUpdated
             AddHandler g_daVideoCol.RowUpdated, AddressOf OnRowUpdated
 
             g_cbVideoCol.RefreshSchema()
