@@ -229,10 +229,11 @@ Module modImportTag
     End Sub 'DisplayWmaTagData
 
     Public Function DisplayMP3FileInfo() As String
+        Dim reader As MP3InfoLibrary.MP3FileInfoReader = Nothing
         Try
             Dim strErrorList As String = ""
             Dim strTemp As String
-            Dim reader As New MP3InfoLibrary.MP3FileInfoReader(_FileName)
+            reader = New MP3InfoLibrary.MP3FileInfoReader(_FileName)
 
             If String.IsNullOrEmpty(strErrorList) Then
                 With frmTagReader.ListViewTagData
@@ -305,6 +306,13 @@ Module modImportTag
             End If
 
         Catch ex As Exception
+            frmTagReader.ListViewTagData.EndUpdate()
+            If reader IsNot Nothing Then reader.Dispose()
+            With frmTagReader.tsslStatusTagWarning
+                .Text = "Error reading tag: " & ex.Message
+                .Image = My.Resources.warning_16
+            End With
+            Return ex.Message
         End Try
 
     End Function 'DisplayMP3FileInfo
@@ -883,7 +891,7 @@ Module modImportTag
                         ' each lookup.
                         g_dtGenreOfficial.PrimaryKey = dcDataCol
                         drDataRow = g_dtGenreOfficial.Rows.Find(strGenreNumAlphaNum)
-                        strGenre = drDataRow("Genre_Name").ToString
+                        If drDataRow IsNot Nothing Then strGenre = drDataRow("Genre_Name").ToString
                     End If
                 End If
 
@@ -902,8 +910,8 @@ Module modImportTag
                 Catch ex As Exception
                     strYear = ""
                 End Try
-                reader.Dispose()
             End If
+            reader.Dispose()
 
             ' Bitrate and duration come from the audio frames, not the tag. They are read even
             ' when the tag read failed, but in that case the title and artist stay empty and
@@ -911,6 +919,7 @@ Module modImportTag
             Dim mp3 As New MP3InfoLibrary.MP3FileInfoReader(_FileName)
             strBitrate = FormatBitsPerSecond(mp3.Bitrate)
             strDuration = mp3.DurationString
+            mp3.Dispose()
 
         Catch ex As Exception
         End Try
@@ -928,7 +937,6 @@ Module modImportTag
                         If (LCase(g_dtMP3.Rows(recCntr)("TrackTitle")) = LCase(strTrackName)) AndAlso _
                         (LCase(g_dtMP3.Rows(recCntr)("TrackArtist")) = LCase(strTrackArtist)) Then
                             drDataRow = g_dtMP3.Rows(recCntr)
-                            drDataRow("ID") = -1
                             drDataRow("TrackTitle") = strTrackName
                             drDataRow("TrackArtist") = strTrackArtist
                             drDataRow("AlbumTitle") = strAlbumTitle
@@ -1003,7 +1011,7 @@ Module modImportTag
                 dcDataCol(0) = g_dtGenreOfficial.Columns("Genre_Number")
                 g_dtGenreOfficial.PrimaryKey = dcDataCol
                 drDataRow = g_dtGenreOfficial.Rows.Find(strGenreNumAlphaNum)
-                strGenre = drDataRow("Genre_Name").ToString
+                If drDataRow IsNot Nothing Then strGenre = drDataRow("Genre_Name").ToString
             End If
         End If
         strYear = _WmaData.Year
@@ -1036,7 +1044,6 @@ Module modImportTag
                         If (LCase(g_dtMP3.Rows(recCntr)("TrackTitle")) = LCase(strTrackName)) AndAlso _
                         (LCase(g_dtMP3.Rows(recCntr)("TrackArtist")) = LCase(strTrackArtist)) Then
                             drDataRow = g_dtMP3.Rows(recCntr)
-                            drDataRow("ID") = -1
                             drDataRow("TrackTitle") = strTrackName
                             drDataRow("TrackArtist") = strTrackArtist
                             drDataRow("AlbumTitle") = strAlbumTitle
@@ -1141,7 +1148,6 @@ Module modImportTag
                         If (LCase(g_dtVideoCol.Rows(recCntr)("VideoTitle")) = LCase(strVideoTitle)) AndAlso _
                         (LCase(g_dtVideoCol.Rows(recCntr)("VideoArtist")) = LCase(strVideoArtist)) Then
                             drDataRow = g_dtVideoCol.Rows(recCntr)
-                            drDataRow("ID") = -1
                             drDataRow("VideoTitle") = strVideoTitle
                             drDataRow("VideoArtist") = strVideoArtist
                             drDataRow("Genre") = strGenre
@@ -1223,6 +1229,7 @@ Module modImportTag
             g_dtMP3.Rows.Add(drNewMP3)
             ' OnRowUpdated must be attached before Update runs. Otherwise the inserted row keeps
             ' ID -1 in g_dtMP3.
+            RemoveHandler g_daMP3.RowUpdated, New OleDb.OleDbRowUpdatedEventHandler(AddressOf OnRowUpdated)
             AddHandler g_daMP3.RowUpdated, New OleDb.OleDbRowUpdatedEventHandler(AddressOf OnRowUpdated)
             ' RefreshSchema makes the command builder build its INSERT and UPDATE commands again
             ' from the table's current schema on the next Update.
@@ -1273,6 +1280,7 @@ Module modImportTag
             g_dtVideoCol.Rows.Add(drNewWMV)
             ' OnRowUpdated must be attached before Update runs. Otherwise the inserted row keeps
             ' ID -1 in g_dtVideoCol.
+            RemoveHandler g_daVideoCol.RowUpdated, New OleDb.OleDbRowUpdatedEventHandler(AddressOf OnRowUpdated)
             AddHandler g_daVideoCol.RowUpdated, New OleDb.OleDbRowUpdatedEventHandler(AddressOf OnRowUpdated)
             g_cbVideoCol.RefreshSchema()
             g_daVideoCol.Update(g_dtVideoCol)
