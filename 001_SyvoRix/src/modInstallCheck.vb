@@ -31,6 +31,7 @@ Module modInstallCheck
         ' The program counts as installed if its ProgID key exists under HKEY_CLASSES_ROOT.
         rkMSAPP = rkClasses.OpenSubKey(strProgID)
         isInstalled = (rkMSAPP IsNot Nothing)
+        If rkMSAPP IsNot Nothing Then rkMSAPP.Close()
         Exit Function
 
     End Function
