@@ -168,7 +168,7 @@ Module modMediaPlayer
                             intSlashLoc = strMediaPath.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1
                             strMediaName_Temp = strMediaPath.Substring(intSlashLoc)
                             intSlashLoc = strMediaName_Temp.LastIndexOf(".")
-                            strMediaName_Temp = strMediaName_Temp.Substring(0, intSlashLoc)
+                            If intSlashLoc > -1 Then strMediaName_Temp = strMediaName_Temp.Substring(0, intSlashLoc)
                             ' Column 0 holds the full path, and Items(i).Text reads it back for
                             ' playback.
                             arrLVItem(0) = strMediaPath
@@ -184,6 +184,7 @@ Module modMediaPlayer
                         Else
                             MessageBox.Show("The media file(s) could not be found.", "File Not Found", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                         End If
+                        If MainForm.Visible = True And MainForm.dgvMain.MultiSelect = True Then MainForm.dgvMain.MultiSelect = False
                         Exit Sub
                     Else
                         frmPlayer.tsslStatusPlayerError.Text = ""
@@ -266,7 +267,7 @@ Module modMediaPlayer
                     intSlashLoc = strMediaPath.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1
                     strMediaName_Temp = strMediaPath.Substring(intSlashLoc)
                     intSlashLoc = strMediaName_Temp.LastIndexOf(".")
-                    strMediaName_Temp = strMediaName_Temp.Substring(0, intSlashLoc)
+                    If intSlashLoc > -1 Then strMediaName_Temp = strMediaName_Temp.Substring(0, intSlashLoc)
                     arrLVItem(0) = strMediaPath
                     arrLVItem(1) = strMediaName_Temp
                     lvItemPlay = New ListViewItem(arrLVItem)
@@ -290,9 +291,9 @@ Module modMediaPlayer
                     ' An active playlist gets the new items appended without restarting playback.
                     ' Otherwise the playlist is rebuilt and starts from its first item.
                     If blnPlaylistActive = True Then
-                        ' Assumes every selected row was added. With 5 items after adding 2, items
+                        ' Starts after the items present before adding. With 5 items after adding 2, items
                         ' 3 and 4 are appended to the playing list.
-                        Dim intLastTrack As Integer = .listPlay.Items.Count - intSelectedRowCount
+                        Dim intLastTrack As Integer = intCurrentListPlayCount
                         For intLoopCount As Integer = intLastTrack To .listPlay.Items.Count - 1
                             sMedia = .WMPlayer.mediaCollection.add(.listPlay.Items(intLoopCount).Text)
                             .WMPlayer.currentPlaylist.insertItem(.WMPlayer.currentPlaylist.count, sMedia)
@@ -362,7 +363,7 @@ Module modMediaPlayer
                     Dim intSlashLoc As Integer = strMediaPath.LastIndexOf(IO.Path.DirectorySeparatorChar) + 1
                     Dim strMediaName As String = strMediaPath.Substring(intSlashLoc)
                     intSlashLoc = strMediaName.LastIndexOf(".")
-                    strMediaName = strMediaName.Substring(0, intSlashLoc)
+                    If intSlashLoc > -1 Then strMediaName = strMediaName.Substring(0, intSlashLoc)
                     Dim arrLVItem(1) As String
                     arrLVItem(0) = strMediaPath
                     arrLVItem(1) = strMediaName
