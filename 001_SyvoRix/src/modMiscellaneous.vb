@@ -1189,17 +1189,17 @@ Module modMiscellaneous
             intOldPos(Wind) = Trim(strCurrVers.Substring(intEnd, strCurrVers.Length - intEnd))
 
             'Compare arrays for new version
-            If intOldPos(0) > intNew(0) Then
-                blnNewAvailable = True
+            If intOldPos(0) <> intNew(0) Then
+                blnNewAvailable = intOldPos(0) > intNew(0)
 
-            ElseIf intOldPos(1) > intNew(1) Then
-                blnNewAvailable = True
+            ElseIf intOldPos(1) <> intNew(1) Then
+                blnNewAvailable = intOldPos(1) > intNew(1)
 
-            ElseIf intOldPos(2) > intNew(2) Then
-                blnNewAvailable = True
+            ElseIf intOldPos(2) <> intNew(2) Then
+                blnNewAvailable = intOldPos(2) > intNew(2)
 
-            ElseIf intOldPos(3) > intNew(3) Then
-                blnNewAvailable = True
+            ElseIf intOldPos(3) <> intNew(3) Then
+                blnNewAvailable = intOldPos(3) > intNew(3)
 
             Else
                 blnNewAvailable = False
