@@ -275,7 +275,12 @@ Module modRegSettings
             RowBackColor = System.Drawing.ColorTranslator.FromHtml(My.Computer.Registry.GetValue(c_strKeyName, "RowBackColor", col4))
             RowBackAltColor = System.Drawing.ColorTranslator.FromHtml(My.Computer.Registry.GetValue(c_strKeyName, "RowBackAltColor", col5))
             RowFontColor = System.Drawing.ColorTranslator.FromHtml(My.Computer.Registry.GetValue(c_strKeyName, "RowFontColor", col6))
-            HeadFont = tc.ConvertFromString(My.Computer.Registry.GetValue(c_strKeyName, "HeadFont", fontString))
+            Try
+                HeadFont = tc.ConvertFromString(My.Computer.Registry.GetValue(c_strKeyName, "HeadFont", fontString))
+            Catch exFont As Exception
+                ' Stored font text that no longer parses under the current culture keeps the current font.
+                HeadFont = My.Settings.HeadFont
+            End Try
             With My.Settings
 
                 ' Keys from the registry are copied only into blank settings. A key already held
