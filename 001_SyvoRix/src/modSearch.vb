@@ -99,10 +99,14 @@ Module modSearch
                         ' own scan. Continue For skips the column loop, which would use values
                         ' left from the previous table.
                         Search_CassCus(tbDataTable, SearchPhrase, strDatabase)
+                        intTotalRecords += frmSearchResults.dgvSearchResults.Rows.Count - intRowCount
+                        intRowCount = frmSearchResults.dgvSearchResults.Rows.Count
                         Continue For
                     Case "Cassette_Video_Custom"
                         tbDataTable = g_dtCassVidCus
                         Search_CassCus(tbDataTable, SearchPhrase, strDatabase)
+                        intTotalRecords += frmSearchResults.dgvSearchResults.Rows.Count - intRowCount
+                        intRowCount = frmSearchResults.dgvSearchResults.Rows.Count
                         Continue For
                     Case "MP3Col"
                         strPresentation = "TrackTitle"
@@ -219,8 +223,7 @@ Module modSearch
                                 End With '  With frmSearchResults.dgvSearchResults
                                 intRowCount += 1
                                 ' The two counters move together here. Rows added by
-                                ' Search_CassCus are not counted in intTotalRecords or
-                                ' intRowCount.
+                                ' Search_CassCus are counted after each call to it.
                                 intTotalRecords += 1
                             End If '  If ResultofInstr Then
                         End If ' If Len(drDataRow(strColumn).ToString) > 0 Then
@@ -420,6 +423,7 @@ Module modSearch
         Dim DGVs As New DataGridViewCellStyle
         Try
             With frmSearchResults.dgvSearchResults ' Search datagridview
+                .Rows.Clear()
                 ' Seven columns hold cells 0-6 of the SearchAll layout.
                 .ColumnCount = 7 ' database name, data column name, ID, RowIndex
                 .ColumnHeadersVisible = False
@@ -472,7 +476,7 @@ Module modSearch
                 Else
                     ' Loop through the column indexes,
                     'if the inner "If" statement is getting a column index, do a search on the column:
-                    For I = 0 To UBound(arrDGVCol)
+                    For I = 0 To intColRecordArraySize - 1
                         If IsDBNull(arrDGVCol(I)) = False Then
                             Dim OuterInt As Integer = arrDGVCol(I)
                             For J As Integer = 0 To .Rows.Count - 1
@@ -504,7 +508,7 @@ Module modSearch
 
                             Next '  For J As Integer = 0 To .Rows.Count
                         End If '  If IsDBNull(arrDGVCol(I)) = False Then
-                    Next '  For I = 0 To UBound(arrDGVCol)
+                    Next '  For I = 0 To intColRecordArraySize - 1
                 End If '  If IsNothing(arrDGVCol) = True Then
 
                 ' ********************** Then get the number of result lines **********************
@@ -517,6 +521,7 @@ Module modSearch
                     If intNoDupSize > 1 Then ' find how many contains something
                         ReDim arrSingle(arrRow.Length)
                         arrSingle = arrRow ' Put arrRow to arrSingle
+                        Array.Sort(arrSingle, 0, arrSingle.Length - 1)
                         ' Remove_Dup_Int also sets intAfterDupArraySize to the upper index of the
                         ' values it keeps.
                         arrRow = Remove_Dup_Int(arrSingle)  ' parse to function to remove the duplicates, find the total number containing something and return it
@@ -625,8 +630,8 @@ Module modSearch
                 Case "CompCallMain"
                     If MainForm.lblLoadedDB.Text = String.Empty Then Exit Sub
                     If MainForm.dgvMain.Rows.Count < 2 Then Exit Sub
-                    ' If no row is current, CurrentRow is Nothing and this throws. The empty
-                    ' NullReferenceException Catch then ends the method without a message.
+                    ' If no row is current, CurrentRow is Nothing and this throws. The Catch
+                    ' then ends the method with an error message.
                     If MainForm.dgvMain.CurrentRow.Index = -1 Then Exit Sub
                     With MainForm.lblLoadedDB
                         If .Text = "CD Collection Index" Or .Text = "Vinyl Record Collection Index" _
@@ -683,6 +688,7 @@ Module modSearch
             End Select
 
             With frmSearchResults.dgvSearchResults
+                .Rows.Clear()
                 ' Column 0 and the ID column 7 are hidden. Column 6 fills the remaining width.
                 .ColumnCount = 8
                 .ColumnHeadersVisible = True
@@ -763,7 +769,6 @@ Module modSearch
 
             End If '  If J = 0 Then
 
-        Catch ex As NullReferenceException
         Catch ex As Exception
             MessageBox.Show("Error: " & ex.Message, "Compilation Contents List Error", _
                     MessageBoxButtons.OK, MessageBoxIcon.Error)
