@@ -259,8 +259,6 @@ Module modStatistics
             intMP3Rejects = g_dtRejects.Rows.Count
             intMP3All = intJukeSongArtist + intMP3Rejects
 
-            intMusicVideoTotal = g_dtVideoCol.Rows.Count
-
             intVAArtist = g_dtCompSong.Rows.Count
             intCDArtist = g_dtCDCol.Rows.Count
             intLPArtist = g_dtLPCol.Rows.Count
@@ -1108,13 +1106,13 @@ Module modStatistics
                 If intTotalArtists > 1 Then Array.Sort(arrArtistsTemp)
 
                 Dim arrTitles() As String
-                arrTitles = arrTitlesTemp.Distinct().ToArray()
+                arrTitles = If(arrTitlesTemp, New String() {}).Distinct().ToArray()
                 For Each strTitlesFilter In arrTitles
                     intUniqueTitles = (intUniqueTitles + 1)
                 Next
 
                 Dim arrArtists() As String
-                arrArtists = arrArtistsTemp.Distinct().ToArray()
+                arrArtists = If(arrArtistsTemp, New String() {}).Distinct().ToArray()
                 For Each strArtistsFilter In arrArtists
                     intUniqueArtists = (intUniqueArtists + 1)
                 Next
@@ -1208,13 +1206,13 @@ Module modStatistics
                 If intTotalArtists > 1 Then Array.Sort(arrArtistsTemp)
 
                 Dim arrTitles() As String
-                arrTitles = arrTitlesTemp.Distinct().ToArray()
+                arrTitles = If(arrTitlesTemp, New String() {}).Distinct().ToArray()
                 For Each strTitlesFilter In arrTitles
                     intUniqueTitles = (intUniqueTitles + 1)
                 Next
 
                 Dim arrArtists() As String
-                arrArtists = arrArtistsTemp.Distinct().ToArray()
+                arrArtists = If(arrArtistsTemp, New String() {}).Distinct().ToArray()
                 For Each strArtistsFilter In arrArtists
                     intUniqueArtists = (intUniqueArtists + 1)
                 Next
@@ -1801,7 +1799,7 @@ Module modStatistics
             Else
                 ' Resize the arrays used by the batch editor
                 If frmBatchEdit.Visible = True Then
-                    ReDim sArtistArray(0 To intTotRecCnt, 0 To 2)
+                    ReDim sArtistArray(0 To intTotRecCnt + g_dtCassAudCus.Rows.Count * 20, 0 To 2)
                     ReDim sAlbumArray(0 To intTotRecCnt, 0 To 2)
                     If intTotRecCnt = 0 Then
                         MessageBox.Show("All databases are empty.", "Statistics Data", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
@@ -2351,7 +2349,7 @@ Module modStatistics
 
         Try
             ' Get the count of the total number of items
-            intTotRecCnt += g_dtDVDCol.Rows.Count
+            intTotRecCnt = g_dtDVDCol.Rows.Count
             intTotRecCnt += g_dtCassVidOri.Rows.Count
 
             ' Custom video cassettes are not part of this total. It sizes sStarArray and
@@ -2787,6 +2785,7 @@ Module modStatistics
                 Exit Function
             Else
                 ReDim strNewTitleArray(0 To UBound(strArray))
+                intHoldCounter = strArray.Length
 
                 ' The first non-blank entry becomes output slot 0, and the scan for duplicates
                 ' starts just after it. Leading blanks are dropped this way, so all blanks are
