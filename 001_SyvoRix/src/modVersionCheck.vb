@@ -15,7 +15,7 @@ Module modVersionCheck
         blnWordInstalled = isInstalled(MSApplications.WORD)
         If blnWordInstalled = True Then
             Dim objWord = CreateObject("Word.Application") ' Create instance of Word
-            dbl_Version = objWord.Version ' Get version 
+            dbl_Version = Double.Parse(CStr(objWord.Version), System.Globalization.CultureInfo.InvariantCulture) ' Get version 
         End If
         Return dbl_Version
 
@@ -37,7 +37,7 @@ Module modVersionCheck
 
         If blnExcelInstalled = True Then
             Dim objExcel = CreateObject("Excel.Application") ' Create instance of Excel
-            dbl_Version = objExcel.Version ' Get version 
+            dbl_Version = Double.Parse(CStr(objExcel.Version), System.Globalization.CultureInfo.InvariantCulture) ' Get version 
         End If
         Return dbl_Version
 
