@@ -89,6 +89,7 @@ Module modWLEliminator
                 ' rows already.
                 g_daWishlists = New OleDb.OleDbDataAdapter("Select * From WishlistData", m_cnADONetConnection)
                 g_cbWishlists = New OleDb.OleDbCommandBuilder(g_daWishlists)
+                g_dtWishlists.Clear()
                 g_daWishlists.Fill(g_dtWishlists)
 
             End If
@@ -112,8 +113,14 @@ Module modWLEliminator
             End If
 
         Catch ex As Exception
-            ' After this message, execution still continues into the search block below.
+            ' After this message, the procedure ends without searching.
             MessageBox.Show("Error: " & ex.Message, "Wishlist Eliminator Preparation Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            With MainForm
+                .lblStatusLoadMain.Text = ""
+                .lblStatusLoadMain.Image = Nothing
+                .Refresh()
+            End With
+            Exit Sub
         End Try
 
         Try
@@ -205,12 +212,20 @@ Module modWLEliminator
                             dtDataTable = g_dtCassAudCus
                             ' Custom cassette rows hold twenty Title/Artist pairs, so they are
                             ' scanned separately. Continue For skips the single-pair scan below.
-                            WLEliminator_CassCus(strWishlistTitle, strWishlistArtist, strListName, strWishlistID, dtDataTable)
+                            If Len(strLookupMsg) > 0 Then
+                                If WLLookup_CassCus(strWishlistTitle, strWishlistArtist, strDatabase, dtDataTable, strLookupMsg) Then booWFound = True
+                            Else
+                                WLEliminator_CassCus(strWishlistTitle, strWishlistArtist, strListName, strWishlistID, dtDataTable)
+                            End If
                             Continue For
 
                         Case "Cassette_Video_Custom"
                             dtDataTable = g_dtCassVidCus
-                            WLEliminator_CassCus(strWishlistTitle, strWishlistArtist, strListName, strWishlistID, dtDataTable)
+                            If Len(strLookupMsg) > 0 Then
+                                If WLLookup_CassCus(strWishlistTitle, strWishlistArtist, strDatabase, dtDataTable, strLookupMsg) Then booWFound = True
+                            Else
+                                WLEliminator_CassCus(strWishlistTitle, strWishlistArtist, strListName, strWishlistID, dtDataTable)
+                            End If
                             Continue For
 
                         ' This is reached only when a name in arrDatabases has no Case. It clears
@@ -326,6 +341,11 @@ Module modWLEliminator
                     .lblStatusLoadMain.Image = Nothing
                     .Refresh()
                 End With
+                With frmOptions
+                    .tsslWaitWLE.Text = ""
+                    .tsslWaitWLE.Image = Nothing
+                    .Refresh()
+                End With
 
                 strLookupMsg = ""
 
@@ -433,6 +453,25 @@ Module modWLEliminator
         Next
 
     End Sub
+
+    ''' <summary>
+    ''' Lookup-mode scan of Title1..Title20 and Artist1..Artist20: every matching pair is appended to
+    ''' strLookupMsg, and True is returned when at least one pair matched.
+    ''' </summary>
+    Private Function WLLookup_CassCus(strWLIPrimary As String, strWLISecondary As String, strDatabase As String, dtDatatable As DataTable, ByRef strLookupMsg As String) As Boolean
+        Dim booFound As Boolean = False
+        For Each drRow As DataRow In dtDatatable.Rows
+            For ii As Integer = 1 To 20
+                If Len(drRow("Title" & ii).ToString) > 0 And Len(drRow("Artist" & ii).ToString) > 0 Then
+                    If InStr(drRow("Title" & ii).ToString, strWLIPrimary, CompareMethod.Text) > 0 And InStr(drRow("Artist" & ii).ToString, strWLISecondary, CompareMethod.Text) > 0 Then
+                        strLookupMsg = strLookupMsg & "Database :" & strDatabase & vbCrLf & "Title/Album: " & drRow("Title" & ii).ToString & vbCrLf & "Artist/Star: " & drRow("Artist" & ii).ToString & vbCrLf & vbCrLf
+                        booFound = True
+                    End If
+                End If
+            Next
+        Next
+        Return booFound
+    End Function
 
     ''' <summary>
     ''' Shows or hides the Search button according to how many wishlist rows exist. If g_dtWishlists
