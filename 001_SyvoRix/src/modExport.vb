@@ -521,6 +521,7 @@ Module modExport
         Dim strColValue As String
         Dim strTemp As String
         Dim strValueCollection() As String
+        Dim textwriter As IO.StreamWriter = Nothing
 
         Try
             ccolData = GetFormDGVName(strExpLocation)
@@ -574,7 +575,7 @@ Module modExport
             ' The file is created in the chosen folder and replaces any file of the same name. A
             ' name from NewFileName that contains characters not allowed in file names makes this
             ' throw, and the outer handler reports it.
-            Dim textwriter As New IO.StreamWriter(strFolderLoc & "\" & strFileNameOnly & ".txt")
+            textwriter = New IO.StreamWriter(strFolderLoc & "\" & strFileNameOnly & ".txt")
             intTSCols = GetColumnCount(strExpLocation)
             intTotalColumn = GetColumnCountTotal(strExpLocation)
             ' GetRowCount returns Rows.Count for Main but Rows.Count + 1 for every other grid, so
@@ -784,6 +785,7 @@ Module modExport
 
         Catch ex As Exception
             MessageBox.Show("Error: " & ex.Message, "Text Export Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If textwriter IsNot Nothing Then textwriter.Dispose()
         End Try
 
     End Sub
