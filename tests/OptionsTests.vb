@@ -77,6 +77,8 @@ Public Class OptionsTests
                        Dim report As String = File.ReadAllText(Path.Combine(folder, "Missing Catalog Numbers - COMPACT DISC.txt"))
                        Assert.Contains("<no catalog number>", report)
                        Assert.Contains("ABC-123", report)
+                       ' The last visible column closes each line with no bar.
+                       Assert.DoesNotContain(report.Split({vbCrLf, vbLf}, StringSplitOptions.None), Function(l) l.EndsWith("|"))
                    End Sub)
     End Sub
 
@@ -190,6 +192,27 @@ Public Class OptionsTests
                                                   End Sub)
 
                        Assert.Equal({"Now 5"}, listed)
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub VACheckSeesTracksAddedAfterASearchOfNoTracks()
+        RunProgram(Sub()
+                       Sql("insert into CDCol (Artist, Album) values ('Various Artists', 'Now 5');")
+                       StartProgram()
+                       Dim status As String = ""
+                       Dim listed As Integer
+
+                       WithOptions("VACheckTSMI", Sub(f)
+                                                      f.btnOptCompSongSearch.PerformClick()
+                                                      status = f.tsslStatusCompSong.Text
+                                                      Sql("insert into VACompSong (Song_Title, Artist, Album) values ('Hello', 'Lionel Richie', 'Now 3');")
+                                                      f.btnOptCompSongSearch.PerformClick()
+                                                      listed = f.dgvOptCompSong.Rows.Count
+                                                  End Sub)
+
+                       Assert.Equal("The databases contain no records.", status)
+                       Assert.Equal(1, listed)
                    End Sub)
     End Sub
 
