@@ -274,6 +274,22 @@ Public Class DatabaseTests
     End Sub
 
     <Fact>
+    Public Sub RestoreRefusesAMainDatabaseWithAnExtraTable()
+        RunProgram(Sub()
+                       File.Copy(AppFile("amm_main_db.mdb"), AppFile("amm_main_db_old.mdb"))
+                       Sql("create table Zones (ID INTEGER PRIMARY KEY AUTOINCREMENT, Zone TEXT)", "amm_main_db_old.mdb")
+                       Dim before As Byte() = File.ReadAllBytes(AppFile("amm_main_db.mdb"))
+                       StartProgram()
+                       Answer = DialogResult.Yes
+
+                       WithOptions("DBBackupSettingsTSMI", Sub(f) f.btnOptBackupRestore.PerformClick(), Sub(f) If f.Text = "Database Restore" Then ChooseFile(f, AppFile("amm_main_db_old.mdb")))
+
+                       Assert.Contains(Dialogs, Function(d) d.Contains("The database structure is invalid."))
+                       Assert.Equal(before, File.ReadAllBytes(AppFile("amm_main_db.mdb")))
+                   End Sub)
+    End Sub
+
+    <Fact>
     Public Sub InsertGetsItsIdentityBackOnTheSameConnection()
         RunProgram(Sub()
                        Sql(Rows)
