@@ -1535,8 +1535,8 @@ Public Class frmListManager
             .lblAboutOthersInfo.Text = "Resource List Manager allows you to edit your resource lists by adding, renaming and deleting list items." & vbNewLine & vbNewLine & _
                 "Resource lists contain information which is commonly used for various records, e.g. the names of music distributors or film labels."
             ' The label's own text is the format string. Placeholders {0} to {3} receive Major,
-            ' MajorRevision, Minor and MinorRevision, in that order.
-            .lblAboutOthersVersion.Text = String.Format(.lblAboutOthersVersion.Text, My.Application.Info.Version.Major, My.Application.Info.Version.MajorRevision, My.Application.Info.Version.Minor, My.Application.Info.Version.MinorRevision)
+            ' Minor, Build and Revision, in that order.
+            .lblAboutOthersVersion.Text = String.Format(.lblAboutOthersVersion.Text, My.Application.Info.Version.Major, My.Application.Info.Version.Minor, My.Application.Info.Version.Build, My.Application.Info.Version.Revision)
             .lblAboutOthersCopyright.Text = My.Application.Info.Copyright
             .lblAboutOthersMP3Link.Visible = False
             'Open the form
