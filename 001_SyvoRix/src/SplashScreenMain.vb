@@ -514,7 +514,7 @@ Public NotInheritable Class SplashScreenMain
     Private Sub SplashScreenMain_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             If frmDisclaimer.Visible Then frmDisclaimer.Close()
-            Version.Text = System.String.Format(Version.Text, My.Application.Info.Version.Major, My.Application.Info.Version.MajorRevision, My.Application.Info.Version.Minor, My.Application.Info.Version.MinorRevision)
+            Version.Text = System.String.Format(Version.Text, My.Application.Info.Version.Major, My.Application.Info.Version.Minor, My.Application.Info.Version.Build, My.Application.Info.Version.Revision)
             Copyright.Text = My.Application.Info.Copyright
             Me.WindowState = FormWindowState.Normal
         Catch ex As Exception
