@@ -32,13 +32,9 @@ Public Class HelpTests
         settings("SmtpPort") = mail.Port
         settings("SmtpSsl") = False
         intActivAttempt = 0
-        ' The update check writes version.txt into the working folder
-        Dim strWorkFolder As String = Environment.CurrentDirectory
-        Environment.CurrentDirectory = MailFolder
         Try
             RunProgram(body)
         Finally
-            Environment.CurrentDirectory = strWorkFolder
             web.Stop()
             mail.Stop()
             WebRequest.DefaultWebProxy = proxy
@@ -116,10 +112,18 @@ Public Class HelpTests
         RunWithStandIns(True, Sub()
                                   StartProgram()
                                   Dialogs.Clear()
+                                  File.Delete(Path.Combine(Path.GetTempPath(), "version.txt"))
                                   Forms.MainForm.UpdateTSMI.PerformClick()
                                   Assert.Contains(Dialogs, Function(d) d.Contains("2.0.0.0"))
-                                  Assert.Equal("2.0.0.0", File.ReadAllLines("version.txt")(0))
+                                  Assert.Equal("2.0.0.0", File.ReadAllLines(Path.Combine(Path.GetTempPath(), "version.txt"))(0))
                               End Sub)
+    End Sub
+
+    ''' <summary>The first part that differs decides; the lower parts do not count then.</summary>
+    <Fact>
+    Public Sub VersionCheckIsDecidedByTheFirstDifferingPart()
+        Assert.True(Version_Check("1.2.0.0", "2.0.0.0"))
+        Assert.False(Version_Check("1.2.0.0", "1.0.5.0"))
     End Sub
 
     <Fact>
@@ -142,6 +146,8 @@ Public Class HelpTests
     <Fact>
     Public Sub DownloadSavesTheUpdateAndInstallsTheNewHelpFiles()
         Dim strFolder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        ' A longer help page left in the temporary folder by an earlier update
+        File.WriteAllText(Path.Combine(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "ammhelpfiles")).FullName, "amm_help.htm"), New String("x"c, 100000))
         RunWithStandIns(True, Sub()
                                   With Forms.frmUpdates
                                       .Show()
