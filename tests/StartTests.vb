@@ -35,4 +35,15 @@ Public Class StartTests
                    End Sub)
     End Sub
 
+    <Fact>
+    Public Sub MissingCustomDatabaseStillLoadsTheMainForm()
+        RunProgram(Sub()
+                       File.Delete(strApplicationPath & "\amm_custom_db.mdb")
+                       StartProgram()
+
+                       Assert.Contains(Dialogs, Function(d) d.StartsWith("Missing Database:"))
+                       Assert.DoesNotContain(Dialogs, Function(d) d.StartsWith("Main Load Error:"))
+                   End Sub)
+    End Sub
+
 End Class
