@@ -231,6 +231,13 @@ Public Class DatabaseTests
                            StartProgram()
                            Forms.MainForm.Close()
                            Assert.Empty(Directory.GetFiles(folder))
+
+                           ' Backing up at every exit needs no period start.
+                           Settings.BackupInterval = "Everytime the application closes"
+                           StartProgram()
+                           Registry.SetValue(KeyName, "BackupPeriodStart", "")
+                           Forms.MainForm.Close()
+                           Assert.Equal(2, Directory.GetFiles(folder).Length)
                        Finally
                            DefaultSettings()
                        End Try
