@@ -2852,6 +2852,7 @@ Module modStatistics
         Try
             ' Setup the dgvSearchResults for the display of the search results
             With frmSearchResults.dgvSearchResults
+                .Rows.Clear()
                 ' Setting ColumnCount to 4 and naming the columns by index builds the layout the
                 ' rows below are written into. The hidden ID column still carries each record's ID
                 ' for later use by the results form.
@@ -2893,8 +2894,8 @@ Module modStatistics
                                         AndAlso strArrayDuplicates(n, 1) = strDBTest Then
                                         strArrayDuplicates(n, 4) = "FLAG"
                                         ' Rows are added one at a time and written through
-                                        ' intDupCount. That index matches the new row only while
-                                        ' dgvSearchResults holds no rows when the check starts.
+                                        ' intDupCount, which matches the new row because the grid
+                                        ' was cleared above.
                                         .Rows.Add(1)
                                         .Rows(intDupCount).Cells(0).Value = strArrayDuplicates(n, 0).ToString
                                         .Rows(intDupCount).Cells(1).Value = strArrayDuplicates(n, 1).ToString
