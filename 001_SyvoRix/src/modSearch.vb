@@ -315,8 +315,8 @@ Module modSearch
                 frmSearchResults.Close()
             End If '  If frmSearchResults.dgvSearchResults.Rows.Count > 0 Then
 
-            ' Runs only on the normal path. An exception jumps to the Catch, which skips this call
-            ' and the status reset.
+            ' Runs on the normal path; an exception jumps to the Catch, which calls it too but
+            ' skips the status reset.
             ClearDataConnections()
 
             ' Update the status bar:
@@ -328,6 +328,7 @@ Module modSearch
         Catch ex As Exception
             MessageBox.Show("Error: " & ex.Message, "Main Search Error", _
                    MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ClearDataConnections()
         End Try
 
     End Sub
