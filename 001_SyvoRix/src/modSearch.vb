@@ -315,8 +315,8 @@ Module modSearch
                 frmSearchResults.Close()
             End If '  If frmSearchResults.dgvSearchResults.Rows.Count > 0 Then
 
-            ' Runs on the normal path; an exception jumps to the Catch, which calls it too but
-            ' skips the status reset.
+            ' An exception jumps to the Catch, which also releases the connections and resets the
+            ' status.
             ClearDataConnections()
 
             ' Update the status bar:
@@ -329,6 +329,10 @@ Module modSearch
             MessageBox.Show("Error: " & ex.Message, "Main Search Error", _
                    MessageBoxButtons.OK, MessageBoxIcon.Error)
             ClearDataConnections()
+            With MainForm.lblStatusEventWait
+                .Text = ""
+                .Image = Nothing
+            End With
         End Try
 
     End Sub
