@@ -9,7 +9,7 @@ Public Class frmSearchResults
 
 
     Private Sub dgvSearchResults_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvSearchResults.CellDoubleClick
-        If tslSearchResultsMain.Text = "Custom Database Search Results" Then
+        If tslSearchResultsMain.Text = "Custom Database Search Results" Or e.RowIndex < 0 Then
             Exit Sub
         End If
         GoToLocation_Search()
@@ -69,6 +69,10 @@ Public Class frmSearchResults
             End With
             Me.Refresh()
         Catch EX As Exception
+            With Me.lblStatusLoadSR
+                .Text = ""
+                .Image = Nothing
+            End With
             MessageBox.Show("Error: " & EX.Message, "Search Results Transfer Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
