@@ -57,7 +57,8 @@ Public Class SearchStatsTests
     Public Sub FindAfterSwitchingCollectionsListsEachHitAndRejectOnce()
         RunProgram(Sub()
                        StartProgram()
-                       Seed("INSERT INTO Rejects (File_Name, Import_From) VALUES ('Drake - Jumpman.mp3', 'FILE')")
+                       Seed("INSERT INTO Rejects (File_Name, Import_From) VALUES ('Drake - Jumpman.mp3', 'FILE')",
+                            "INSERT INTO Cassette_Audio_Custom (Heading, Title1, Artist1) VALUES ('Road Mix', 'Marvins Room', 'Drake')")
                        Forms.MainForm.CDCollectionTSMI.PerformClick()
                        Forms.MainForm.DVDCollectionTSMI.PerformClick()
 
@@ -65,7 +66,8 @@ Public Class SearchStatsTests
 
                        For intFind As Integer = 1 To 2
                            Forms.MainForm.tssbFind.PerformButtonClick()
-                           Assert.Equal({"CDCol", "CDCol", "DVDCol", "Rejects", "VACompSong"}, Column(Forms.frmSearchResults.dgvSearchResults, "Database").OrderBy(Function(s) s))
+                           Assert.Equal({"Cassette_Audio_Custom", "CDCol", "CDCol", "DVDCol", "Rejects", "VACompSong"}, Column(Forms.frmSearchResults.dgvSearchResults, "Database").OrderBy(Function(s) s))
+                           Assert.Equal("6 record(s) total.", Forms.frmSearchResults.lblStatusRecordsSR.Text)
                        Next
                    End Sub)
     End Sub
@@ -144,13 +146,15 @@ Public Class SearchStatsTests
         RunProgram(Sub()
                        StartProgram()
                        Seed("INSERT INTO VideoCol (VideoTitle) VALUES ('Moon Landing')", "INSERT INTO Rejects (File_Name) VALUES ('moon.mp3')",
-                            "INSERT INTO WishlistData (List_Name, Artist, Title, Media) VALUES ('FOLK', 'Nick Drake', 'Moon Songs', 'AUDIO')")
+                            "INSERT INTO WishlistData (List_Name, Artist, Title, Media) VALUES ('FOLK', 'Nick Drake', 'Moon Songs', 'AUDIO')",
+                            "INSERT INTO Cassette_Audio_Custom (Heading, Title1, Artist1) VALUES ('Night Mix', 'Moon River', 'Andy Williams')")
 
                        Forms.MainForm.tsmiAdvSearch.PerformClick()
                        Forms.frmAdvancedSearch.txtAdvSearchPhrase.Text = "moon"
                        Forms.frmAdvancedSearch.btnAdvSearchFind.PerformClick()
 
-                       Assert.Equal({"CDCol", "VideoCol", "Wishlists"}, Column(Forms.frmSearchResults.dgvSearchResults, "Database").OrderBy(Function(s) s))
+                       Assert.Equal({"Cassette_Audio_Custom", "CDCol", "VideoCol", "Wishlists"}, Column(Forms.frmSearchResults.dgvSearchResults, "Database").OrderBy(Function(s) s))
+                       Assert.Equal("4 record(s) total.", Forms.frmSearchResults.lblStatusRecordsSR.Text)
                    End Sub)
     End Sub
 
@@ -243,6 +247,23 @@ Public Class SearchStatsTests
                        Assert.Equal({"Now Hits 50", "Take Care"}, strAlbums)
                        Assert.Equal("CD Collection Index", Forms.MainForm.lblLoadedDB.Text)
                        Assert.Equal("Take Care", Forms.MainForm.dgvMain.SelectedRows(0).Cells("Album").Value)
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub StatisticsCountMusicVideosOnceAndShowCustomCassettesWithoutTitles()
+        RunProgram(Sub()
+                       StartProgram()
+                       Seed("INSERT INTO VideoCol (VideoTitle, VideoArtist, VideoCategory) VALUES ('Hotline Bling', 'Drake', 'MUSIC')",
+                            "INSERT INTO VideoCol (VideoTitle, VideoCategory) VALUES ('Big', 'MOVIE')",
+                            "INSERT INTO Cassette_Audio_Custom (Heading) VALUES ('Empty Tape')")
+
+                       With Forms.frmStatistics
+                           .Show()
+                           Assert.Equal("2", RowOf(.dgvStats, "Description", "Total song titles").Cells("Data").Value)
+                           .treeviewStatistics.SelectedNode = .treeviewStatistics.Nodes.Find("nodeCassAuCu", True).Single()
+                           Assert.Equal({"1", "0", "0"}, Column(.dgvStats, "Data"))
+                       End With
                    End Sub)
     End Sub
 
