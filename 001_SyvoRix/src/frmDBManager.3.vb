@@ -121,10 +121,10 @@ Partial Public Class frmDBManager
 
                     ' The compilation box is forced to agree with the artist, overriding the
                     ' user's choice. "Various Artists" checks it and any other artist clears it.
-                    ' The match is on the raw text, before trimming or case conversion.
-                    If txtCDArtist.Text = "Various Artists" And checkCDCompilation.CheckState = CheckState.Unchecked Then
+                    ' The match is on the artist as it is saved, trimmed and proper-cased.
+                    If Trim(StrConv(txtCDArtist.Text, VbStrConv.ProperCase)) = "Various Artists" And checkCDCompilation.CheckState = CheckState.Unchecked Then
                         checkCDCompilation.CheckState = CheckState.Checked
-                    ElseIf txtCDArtist.Text <> "Various Artists" And checkCDCompilation.CheckState = CheckState.Checked Then
+                    ElseIf Trim(StrConv(txtCDArtist.Text, VbStrConv.ProperCase)) <> "Various Artists" And checkCDCompilation.CheckState = CheckState.Checked Then
                         checkCDCompilation.CheckState = CheckState.Unchecked
                     End If
 
@@ -304,9 +304,9 @@ Partial Public Class frmDBManager
                         Exit Sub
                     End If
 
-                    If txtLPArtist.Text = "Various Artists" And checkLPCompilation.CheckState = CheckState.Unchecked Then
+                    If Trim(StrConv(txtLPArtist.Text, VbStrConv.ProperCase)) = "Various Artists" And checkLPCompilation.CheckState = CheckState.Unchecked Then
                         checkLPCompilation.CheckState = CheckState.Checked
-                    ElseIf txtLPArtist.Text <> "Various Artists" And checkLPCompilation.CheckState = CheckState.Checked Then
+                    ElseIf Trim(StrConv(txtLPArtist.Text, VbStrConv.ProperCase)) <> "Various Artists" And checkLPCompilation.CheckState = CheckState.Checked Then
                         checkLPCompilation.CheckState = CheckState.Unchecked
                     End If
 
@@ -387,9 +387,9 @@ Partial Public Class frmDBManager
                     End If
                 End With
 
-                If txtCassAuOrArtist.Text = "Various Artists" And checkCTCompilation.CheckState = CheckState.Unchecked Then
+                If Trim(StrConv(txtCassAuOrArtist.Text, VbStrConv.ProperCase)) = "Various Artists" And checkCTCompilation.CheckState = CheckState.Unchecked Then
                     checkCTCompilation.CheckState = CheckState.Checked
-                ElseIf txtCassAuOrArtist.Text <> "Various Artists" And checkCTCompilation.CheckState = CheckState.Checked Then
+                ElseIf Trim(StrConv(txtCassAuOrArtist.Text, VbStrConv.ProperCase)) <> "Various Artists" And checkCTCompilation.CheckState = CheckState.Checked Then
                     checkCTCompilation.CheckState = CheckState.Unchecked
                 End If
 
