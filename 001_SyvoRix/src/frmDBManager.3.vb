@@ -85,6 +85,7 @@ Partial Public Class frmDBManager
                 blnNewRec = True
 
                 'Attach eventhandler for updates
+                RemoveHandler g_daCompSong.RowUpdated, AddressOf OnRowUpdated
                 AddHandler g_daCompSong.RowUpdated, New OleDbRowUpdatedEventHandler(AddressOf OnRowUpdated)
 
                 'Apply changes to the database
@@ -194,6 +195,7 @@ Partial Public Class frmDBManager
                 blnNewRec = True
 
                 'Attach eventhandler for updates
+                RemoveHandler g_daCDCol.RowUpdated, AddressOf OnRowUpdated
                 AddHandler g_daCDCol.RowUpdated, New OleDbRowUpdatedEventHandler(AddressOf OnRowUpdated)
 
                 'Apply changes to the database
@@ -280,6 +282,7 @@ Partial Public Class frmDBManager
                 blnNewRec = True
 
                 'Attach eventhandler for updates
+                RemoveHandler g_daDVDCol.RowUpdated, AddressOf OnRowUpdated
                 AddHandler g_daDVDCol.RowUpdated, New OleDbRowUpdatedEventHandler(AddressOf OnRowUpdated)
 
                 'Apply changes to the database
@@ -363,6 +366,7 @@ Partial Public Class frmDBManager
                 blnNewRec = True
 
                 'Attach eventhandler for updates
+                RemoveHandler g_daLPCol.RowUpdated, AddressOf OnRowUpdated
                 AddHandler g_daLPCol.RowUpdated, New OleDbRowUpdatedEventHandler(AddressOf OnRowUpdated)
 
                 'Apply changes to the database
@@ -438,6 +442,7 @@ Partial Public Class frmDBManager
                 blnNewRec = True
 
                 'Attach eventhandler for updates
+                RemoveHandler g_daCassAudOri.RowUpdated, AddressOf OnRowUpdated
                 AddHandler g_daCassAudOri.RowUpdated, New OleDbRowUpdatedEventHandler(AddressOf OnRowUpdated)
 
                 'Apply changes to the database
@@ -509,6 +514,7 @@ Partial Public Class frmDBManager
                 blnNewRec = True
 
                 'Attach eventhandler for updates
+                RemoveHandler g_daCassVidOri.RowUpdated, AddressOf OnRowUpdated
                 AddHandler g_daCassVidOri.RowUpdated, New OleDbRowUpdatedEventHandler(AddressOf OnRowUpdated)
 
                 'Apply changes to the database
@@ -561,6 +567,7 @@ Partial Public Class frmDBManager
                 blnNewRec = True
 
                 'Attach eventhandler for updates
+                RemoveHandler g_daWishlists.RowUpdated, AddressOf OnRowUpdated
                 AddHandler g_daWishlists.RowUpdated, New OleDbRowUpdatedEventHandler(AddressOf OnRowUpdated)
 
                 'Apply changes to the database
