@@ -94,10 +94,12 @@ Public Class frmCassetteManager
 
             'Apply changes to the database; the new ID is read back into the row
             If tpCass Is tpCassAudCus Then
+                RemoveHandler g_daCassAudCus.RowUpdated, AddressOf modImport.OnRowUpdated
                 AddHandler g_daCassAudCus.RowUpdated, New OleDbRowUpdatedEventHandler(AddressOf modImport.OnRowUpdated)
                 g_cbCassAudCus.RefreshSchema()
                 g_daCassAudCus.Update(dtCass)
             Else
+                RemoveHandler g_daCassVidCus.RowUpdated, AddressOf modImport.OnRowUpdated
                 AddHandler g_daCassVidCus.RowUpdated, New OleDbRowUpdatedEventHandler(AddressOf modImport.OnRowUpdated)
                 g_cbCassVidCus.RefreshSchema()
                 g_daCassVidCus.Update(dtCass)
