@@ -400,7 +400,9 @@ Module modCustomDatabase
                 If strIconPath.Length > 0 Then
 
                     stmImage = New FileStream(strIconPath, FileMode.Open, FileAccess.Read)
-                    imgIcon = Image.FromStream(stmImage)
+                    Using imgStream As Image = Image.FromStream(stmImage)
+                        imgIcon = New Bitmap(imgStream)
+                    End Using
 
                     'Set the image on the custom database form.
                     With frmCustomDB
@@ -453,7 +455,9 @@ Module modCustomDatabase
 
                     stmImage = New FileStream(strCDBIconForAll, FileMode.Open, FileAccess.Read)
 
-                    imgIcon = Image.FromStream(stmImage)
+                    Using imgStream As Image = Image.FromStream(stmImage)
+                        imgIcon = New Bitmap(imgStream)
+                    End Using
 
                     'Set the image on the custom database form.
                     With frmCustomDB
