@@ -171,7 +171,7 @@ Partial Public Class frmBatchEdit
                 ' Steps past a "<deleted>" entry to the following one, unless Genre is the
                 ' category being edited, where it stays selected. Changing SelectedIndex re-enters
                 ' this handler, so consecutive "<deleted>" entries are all skipped.
-                If cbBatchGenre.Text = "<deleted>" And cbBatchCategory.Text <> "Genre" Then
+                If cbBatchGenre.Text = "<deleted>" And cbBatchCategory.Text <> "Genre" And cbBatchGenre.SelectedIndex < cbBatchGenre.Items.Count - 1 Then
                     cbBatchGenre.SelectedIndex += 1
                 End If
             End If
@@ -184,7 +184,7 @@ Partial Public Class frmBatchEdit
             If cbBatchDistrLabel.Items.Count > 1 Then
                 ' Same skip rule as the genre list; the entry stays selected while Distributor,
                 ' Label or Era is the category being edited.
-                If cbBatchDistrLabel.Text = "<deleted>" And cbBatchCategory.Text <> "Distributor" And cbBatchCategory.Text <> "Label" And cbBatchCategory.Text <> "Era" Then
+                If cbBatchDistrLabel.Text = "<deleted>" And cbBatchCategory.Text <> "Distributor" And cbBatchCategory.Text <> "Label" And cbBatchCategory.Text <> "Era" And cbBatchDistrLabel.SelectedIndex < cbBatchDistrLabel.Items.Count - 1 Then
                     cbBatchDistrLabel.SelectedIndex += 1
                 End If
             End If
@@ -197,7 +197,7 @@ Partial Public Class frmBatchEdit
             If cbBatchTapeCnt.Items.Count > 1 Then
                 ' Same skip rule; it stays selected only while Media_Type is the category being
                 ' edited.
-                If cbBatchTapeCnt.Text = "<deleted>" And cbBatchCategory.Text <> "Media_Type" Then
+                If cbBatchTapeCnt.Text = "<deleted>" And cbBatchCategory.Text <> "Media_Type" And cbBatchTapeCnt.SelectedIndex < cbBatchTapeCnt.Items.Count - 1 Then
                     cbBatchTapeCnt.SelectedIndex += 1
                 End If
             End If
@@ -210,7 +210,7 @@ Partial Public Class frmBatchEdit
             If cbBatchVidCat.Items.Count > 1 Then
                 ' Same skip rule; it stays selected only while VideoCategory is the category being
                 ' edited.
-                If cbBatchVidCat.Text = "<deleted>" And cbBatchCategory.Text <> "VideoCategory" Then
+                If cbBatchVidCat.Text = "<deleted>" And cbBatchCategory.Text <> "VideoCategory" And cbBatchVidCat.SelectedIndex < cbBatchVidCat.Items.Count - 1 Then
                     cbBatchVidCat.SelectedIndex += 1
                 End If
             End If
