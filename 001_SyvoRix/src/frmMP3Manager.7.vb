@@ -268,7 +268,7 @@ Partial Public Class frmMP3Manager
 									' SelectedIndex raises this event again, so consecutive
 									' "<deleted>" entries are all passed over. Nothing is checked
 									' while the form is opening or when there is at most one item.
-									.SelectedIndex += 1
+									If .SelectedIndex < .Items.Count - 1 Then .SelectedIndex += 1
 								End With
 						End Select
 				End Select
@@ -286,7 +286,7 @@ Partial Public Class frmMP3Manager
 								With cbMP3Genre
 									' Same skip as the era list. Consecutive "<deleted>" entries
 									' are passed over by the repeated event.
-									.SelectedIndex += 1
+									If .SelectedIndex < .Items.Count - 1 Then .SelectedIndex += 1
 								End With
 						End Select
 				End Select
