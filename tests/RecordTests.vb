@@ -180,6 +180,24 @@ Public Class RecordTests
     End Sub
 
     <Fact>
+    Public Sub UpdateKeepsALowerCaseVariousArtistsACompilation()
+        RunProgram(Sub()
+                       StartProgram()
+                       Sql("INSERT INTO CDCol (Artist, Album, Catalog_Number, CD_Count, VA_Compilation) VALUES ('Various Artists', 'Now Hits 50', 'NOW 50', 1, 'CD')")
+                       Forms.MainForm.tsmiCD.PerformClick()
+                       SelectRow(0)
+                       WorkDialog(Of frmDBManager)(Sub(f)
+                                                       f.txtCDArtist.Text = "various artists "
+                                                       f.btnDBManUpdate.PerformClick()
+                                                   End Sub)
+
+                       Forms.MainForm.tsbRecordEdit.PerformClick()
+
+                       Assert.Equal("Various Artists|CD", Sql("SELECT Artist || '|' || VA_Compilation FROM CDCol"))
+                   End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EditorRefusesAnEmptyArtistAndWarnsOfADuplicate()
         RunProgram(Sub()
                        StartProgram()
