@@ -52,6 +52,13 @@ Public Class PlayerTests
 
                        Assert.Equal(4, Forms.frmPlayer.listPlay.Items.Count)
                        Assert.Equal(4, Forms.frmPlayer.WMPlayer.currentPlaylist.count)
+
+                       File.Delete(CStr(Forms.MainForm.dgvMain.Rows(2).Cells("FilePath").Value))
+                       Forms.MainForm.dgvMain.ClearSelection()
+                       Forms.MainForm.dgvMain.Rows(2).Selected = True
+                       Forms.MainForm.AddToListTSMI.PerformClick()
+
+                       Assert.Equal(4, Forms.frmPlayer.WMPlayer.currentPlaylist.count)
                    End Sub)
     End Sub
 
@@ -65,6 +72,21 @@ Public Class PlayerTests
 
                        Assert.False(Forms.frmPlayer.Visible)
                        Assert.Contains(Dialogs, Function(d) d.Contains("The media file(s) could not be found."))
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub PlayAFileWithoutAnExtensionListsItsName()
+        RunProgram(Sub()
+                       StartProgram()
+                       Dim strFile As String = Path.Combine(strAppData, "song")
+                       File.Move(MakeMp3("song.mp3", "Ann Artist", "First Song"), strFile)
+                       OpenAudioIndex(strFile)
+
+                       Forms.MainForm.PlayTSMI.PerformClick()
+
+                       Assert.True(Forms.frmPlayer.Visible)
+                       Assert.Equal("song", Forms.frmPlayer.listPlay.Items(0).SubItems(1).Text)
                    End Sub)
     End Sub
 
