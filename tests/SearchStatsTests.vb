@@ -205,6 +205,8 @@ Public Class SearchStatsTests
                        OnDialog = Sub(f)
                                       If TypeOf f Is frmMainSort Then
                                           With DirectCast(f, frmMainSort)
+                                              .cbSort1.SelectedIndex = .cbSort1.Items.Count - 1
+                                              .cbSort2.SelectedItem = "Album"
                                               .cbSort1.SelectedItem = "Artist"
                                               .cbSortDir1.SelectedItem = "Z to A"
                                               .cbSort2.SelectedItem = "Album"
