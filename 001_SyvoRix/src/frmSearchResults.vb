@@ -175,12 +175,14 @@ Public Class frmSearchResults
                             dcDataCol(0) = g_dtMP3.Columns("ID")
                             g_dtMP3.PrimaryKey = dcDataCol
                             g_dtMP3.Rows.Find(strRecID).Delete()
+                            RemoveHandler g_daMP3.RowUpdated, AddressOf OnRowDelete
                             AddHandler g_daMP3.RowUpdated, AddressOf OnRowDelete
                             g_daMP3.Update(g_dtMP3)
                         ElseIf .Rows(i).Cells("Database").Value = "VideoCol" Then
                             dcDataCol(0) = g_dtVideoCol.Columns("ID")
                             g_dtVideoCol.PrimaryKey = dcDataCol
                             g_dtVideoCol.Rows.Find(strRecID).Delete()
+                            RemoveHandler g_daVideoCol.RowUpdated, AddressOf OnRowDelete
                             AddHandler g_daVideoCol.RowUpdated, AddressOf OnRowDelete
                             g_daVideoCol.Update(g_dtVideoCol)
                         Else
