@@ -567,6 +567,7 @@ Module modCustomDatabase
                 c_dtCustDBName.Rows(intRowIndex)("Icon_Path") = ""
             End If
 
+            RemoveHandler c_daCustDBName.RowUpdated, AddressOf OnRowChange
             AddHandler c_daCustDBName.RowUpdated, AddressOf OnRowChange
             ' Rebuilds the generated commands for the current schema before the update.
             c_cbCustDBName.RefreshSchema()
