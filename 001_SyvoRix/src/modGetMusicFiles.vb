@@ -9,7 +9,7 @@ Module modGetMusicFiles
     ''' <summary>
     ''' Searches strPath for each extension pattern and returns the full paths found. Progress is
     ''' reported as 0 with the path, 1 with the count label, then 2. Returns Nothing when nothing
-    ''' matches, when cancelled before starting, or when an error is caught.
+    ''' matches, when cancelled before starting, or when an access-denied error is caught.
     ''' </summary>
     Function GetFilesByExtensions(ByVal strPath As String, ByVal searchType As Integer, ByVal colExtensions() As String, ByVal strFound As String, ByVal worker As System.ComponentModel.BackgroundWorker, ByVal e As System.ComponentModel.DoWorkEventArgs) As String()
 
@@ -23,7 +23,6 @@ Module modGetMusicFiles
         Dim strCount As String
         Dim strSize As String
         Dim strSearch As SearchOption
-        Dim strError As String = "Error: "
         Dim strLabel As String
 
         Dim foundList() As String
@@ -119,12 +118,12 @@ Module modGetMusicFiles
 
         Catch ex As Exception
             ' Access-denied errors are recognised by message text and only counted in
-            ' intAccDeniedErr. Any other error shows a message box.
+            ' intAccDeniedErr. Any other error is passed on to the search worker.
             If Left(Err.Description, 18) = "Access to the path" And Right(Err.Description, 7) = "denied." Then
                 intAccDeniedErr = intAccDeniedErr + 1
                 Err.Clear()
             Else
-                MessageBox.Show(strError & ex.Message, "Get Media Files Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Throw
             End If
         End Try
 
