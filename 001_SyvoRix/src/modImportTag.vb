@@ -848,7 +848,7 @@ Module modImportTag
             End If
         Catch exInvalid As InvalidCastException
         Catch ex As Exception
-            MessageBox.Show("Error: " + ex.Message, "Import From Tag Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Throw
         End Try
 
     End Sub 'ImportFromTag
