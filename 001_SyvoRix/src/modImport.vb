@@ -560,8 +560,7 @@ Module modImport
 
         Catch ex As Exception
 
-            e.Result = iCheckCnt
-            MessageBox.Show("Error: " & ex.Message, "File Import Filter Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Throw
 
         End Try
 
