@@ -274,6 +274,49 @@ Public Class MP3ManagerTests
     End Sub
 
     <Fact>
+    Public Sub ImportByFileNameKeepsADashedTitleAndSkipsAStrayClosingBracket()
+        RunManager(Sub()
+                       Dim strFolder As String = MediaFolder()
+                       MakeMp3(strFolder, "1) Rolling Band - Summer Rain (Live).mp3")
+                       MakeMp3(strFolder, "Rolling Band - Rain-Song.mp3")
+                       SearchAndSelect(strFolder)
+                       OnDialog = AddressOf ConfirmNotices
+
+                       With Forms.frmMP3Manager
+                           .optbtnMP3ImportFile.Checked = True
+                           .checkMP3RemLead.Checked = True
+                           .checkMP3RemStr.Checked = True
+                           .txtMP3RemStr.Text = "(*)"
+                           .tsbDMImport.PerformClick()
+                           WaitFor(.BackgroundWorkerImportFile)
+                       End With
+
+                       Assert.Equal({"Rain-Song|Rolling Band", "Summer Rain|Rolling Band"}, MainRows("SELECT TrackTitle, TrackArtist FROM MP3Col ORDER BY TrackTitle"))
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ImportByFileNameWithAnOversizedRemoveFirstNumberLeavesTheButtonsUsable()
+        RunManager(Sub()
+                       Dim strFolder As String = MediaFolder()
+                       MakeMp3(strFolder, "Rolling Band - Summer Rain.mp3")
+                       SearchAndSelect(strFolder)
+                       OnDialog = AddressOf ConfirmNotices
+
+                       With Forms.frmMP3Manager
+                           .optbtnMP3ImportFile.Checked = True
+                           .checkMP3RemFirst.Checked = True
+                           .txtMP3RemFirst.Text = "99999999999"
+                           .tsbDMImport.PerformClick()
+
+                           Assert.Contains(Dialogs, Function(d) d.StartsWith("Start Import Error: "))
+                           Assert.True(.tsbDMImport.Enabled)
+                           Assert.True(.tsbDMSearch.Enabled)
+                       End With
+                   End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ImportByTagStoresTheTagValuesAndTheGenreName()
         RunManager(Sub()
                        Dim strFolder As String = MediaFolder()
@@ -293,6 +336,30 @@ Public Class MP3ManagerTests
                        Assert.Equal(Path.Combine(strFolder, "song.mp3"), MainRows("SELECT FilePath FROM MP3Col")(0))
                        Assert.Contains(Dialogs, Function(d) d.StartsWith("Tag Import Complete: The tag information of 1 files"))
                        Assert.Equal("NoShow", Registry.GetValue(KeyName, "ImportMetaTag", ""))
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ImportByTagWithOverwriteUpdatesTheMatchingRowForEachFile()
+        RunManager(Sub()
+                       Dim strFolder As String = MediaFolder()
+                       MakeMp3(strFolder, "song.mp3", AddressOf HighwaySong)
+                       MakeMp3(strFolder, "song copy.mp3", AddressOf HighwaySong)
+                       Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & strApplicationPath & "/amm_main_db.mdb")
+                           cn.Open()
+                           Using cmd As New Mono.Data.Sqlite.SqliteCommand("INSERT INTO MP3Col (TrackTitle, TrackArtist) VALUES ('highway song', 'the testers')", cn)
+                               cmd.ExecuteNonQuery()
+                           End Using
+                       End Using
+                       SearchAndSelect(strFolder)
+                       OnDialog = AddressOf ConfirmNotices
+
+                       Forms.frmMP3Manager.checkMP3Overwrite.Checked = True
+                       Forms.frmMP3Manager.tsbDMImport.PerformClick()
+                       WaitFor(Forms.frmMP3Manager.BackgroundWorkerImportTag)
+
+                       Assert.Equal({"Highway Song|The Testers|TAG"}, MainRows("SELECT TrackTitle, TrackArtist, ImportFrom FROM MP3Col"))
+                       Assert.Contains(Dialogs, Function(d) d.StartsWith("Tag Import Complete: The tag information of 2 files"))
                    End Sub)
     End Sub
 
