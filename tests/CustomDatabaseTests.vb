@@ -154,6 +154,67 @@ Public Class CustomDatabaseTests
     End Sub
 
     <Fact>
+    Public Sub EditAfterSortingTheGridShowsTheChosenRecord()
+        RunProgram(Sub()
+                       StartWithBoardGames()
+                       Forms.frmCustomDB.Show()
+                       Forms.frmCustomDB.cbCDBSelect.Text = "Board Games"
+                       ' Sorted by title, the grid's first row is Azul while the table's first row is Catan.
+                       Forms.MainForm.dgvMain.Sort(Forms.MainForm.dgvMain.Columns("Title"), System.ComponentModel.ListSortDirection.Ascending)
+                       Forms.MainForm.dgvMain.CurrentCell = Forms.MainForm.dgvMain(1, 0)
+                       Dim strShown As String = Nothing
+                       OnDialog = Sub(f) If TypeOf f Is frmCustDBRecords AndAlso strShown Is Nothing Then strShown = f.Controls("TextBox2").Text
+                       Forms.frmCustomDB.CDBRecEditTSMI.PerformClick()
+
+                       Assert.Equal("Plan B", strShown)
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AddBesideARecordWithAnEmptyFieldSavesTheRecord()
+        RunProgram(Sub()
+                       StartWithBoardGames()
+                       Query("UPDATE board_games SET Publisher = NULL WHERE Title = 'Azul'")
+                       Forms.frmCustomDB.Show()
+                       Forms.frmCustomDB.cbCDBSelect.Text = "Board Games"
+                       With Forms.frmCustDBRecords
+                           .Show()
+                           .TextBox1.Text = "Carcassonne" : .TextBox2.Text = "Hans im Glück"
+                           .btnCustDBRecAdd.PerformClick()
+                       End With
+
+                       Assert.Equal({"Catan", "Azul", "Carcassonne"}, Query("SELECT Title FROM board_games ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString))
+                       Assert.DoesNotContain(Dialogs, Function(d) d.Contains("Error"))
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AWideTableShowsEachFieldOnceAfterTheEditorWasClosed()
+        RunProgram(Sub()
+                       StartProgram()
+                       Forms.frmCustomDB.Show()
+                       Create("Records", "Title", "Artist", "Label", "Year", "Genre", "Format", "Country", "Catalog", "Notes")
+                       Dim intTextBoxes As Integer = 0
+                       Dim intOpened As Integer = 0
+                       OnDialog = Sub(f)
+                                      If TypeOf f Is frmCustDBRecords Then
+                                          intOpened += 1
+                                          intTextBoxes = f.Controls.OfType(Of TextBox).Count(Function(t) t.Visible)
+                                          ' Closed once by its Close button, once as by the window's close box.
+                                          If intOpened = 1 Then Forms.frmCustDBRecords.btnCustDBRecClose.PerformClick()
+                                      End If
+                                  End Sub
+                       Forms.frmCustomDB.tsmiCDBRecAdd.PerformClick()
+                       Forms.frmCustomDB.tsmiCDBRecAdd.PerformClick()
+                       Forms.frmCustomDB.tsmiCDBRecAdd.PerformClick()
+
+                       Assert.Equal(3, intOpened)
+                       Assert.Equal(9, intTextBoxes)
+                       Assert.DoesNotContain(Dialogs, Function(d) d.Contains("Error"))
+                   End Sub)
+    End Sub
+
+    <Fact>
     Public Sub StartUpMenuItemsOpenTheirDatabase()
         RunProgram(Sub()
                        StartWithBoardGames()
