@@ -277,6 +277,21 @@ Public Class RecordTests
                            Assert.Equal("Philadelphia", Sql("SELECT Title FROM WishlistData WHERE Artist = 'Tom Hanks'"))
                            Assert.Equal(1, g_dtWishlists.Rows.Count)
                            Assert.Equal("Filter: FILMS TO BUY", .lblStatusFilterIndex.Text)
+
+                           ' The options window gets the focus back (after a message box, say) before OK.
+                           .WLAllTSMI.PerformClick()
+                           Dim intItems As Integer = 0
+                           WorkDialog(Of frmWishlistOption)(Sub(f)
+                                                               Activate(f)
+                                                               f.optbtnWLDBSelChoose.Checked = True
+                                                               f.cbWishlistDBSelChoose.SelectedIndex = f.cbWishlistDBSelChoose.FindStringExact("FILMS TO BUY")
+                                                               Activate(f)
+                                                               intItems = f.cbWishlistDBSelChoose.Items.Count
+                                                               f.btnWishlistDSOK.PerformClick()
+                                                           End Sub)
+                           .tsmiWishlist.PerformClick()
+                           Assert.Equal(3, intItems)
+                           Assert.Equal("Filter: FILMS TO BUY", .lblStatusFilterIndex.Text)
                        End With
                    End Sub)
     End Sub
