@@ -494,6 +494,9 @@ Partial Public Class frmMP3Manager
     ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) _
     Handles dgvMP3.CellDoubleClick
 
+        If e.RowIndex < 0 Then
+            Exit Sub
+        End If
         ' Load the double clicked media file.
         Call MP3Man_Load_Single_Mediafile()
 
