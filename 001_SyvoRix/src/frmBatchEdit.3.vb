@@ -228,7 +228,7 @@ Partial Public Class frmBatchEdit
 
     Private Sub dgvBatchEdit_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvBatchEdit.CellDoubleClick
         ' Without rows CurrentRow is Nothing, so this check comes before the cell lookup.
-        If dgvBatchEdit.Rows.Count = 0 Then Exit Sub
+        If dgvBatchEdit.Rows.Count = 0 Or e.RowIndex < 0 Then Exit Sub
 
         ' The cell is looked up by the column name shown in cbBatchChooseCol. An empty cell leaves
         ' the edit text unchanged.
