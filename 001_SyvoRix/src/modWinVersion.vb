@@ -43,58 +43,58 @@ Module modWinVersion
 
         Dim ws As OperatingSystem = Environment.OSVersion
 
-        Dim macaw As String = ""
+        Dim strWinName As String = ""
         Select Case ws.Platform
             Case PlatformID.Win32Windows
                 Select Case ws.Version.Minor
                     Case 0
-                        macaw = "Windows 95"
+                        strWinName = "Windows 95"
                     Case 10
-                        macaw = ws.Version.Revision.ToString
+                        strWinName = ws.Version.Revision.ToString
                     Case 90
-                        macaw = "Windows Me"
+                        strWinName = "Windows Me"
                 End Select
             Case PlatformID.Win32NT
                 Select Case ws.Version.Major
                     Case 3
-                        macaw = "Windows NT 3.51"
+                        strWinName = "Windows NT 3.51"
                     Case 4
-                        macaw = "Windows NT 4.0"
+                        strWinName = "Windows NT 4.0"
                     Case 5
                         Select Case ws.Version.Minor
                             Case 0
-                                macaw = "Windows 2000"
+                                strWinName = "Windows 2000"
                             Case 1
-                                macaw = "Windows XP"
+                                strWinName = "Windows XP"
                             Case 2
-                                macaw = "Windows Server 2003"
+                                strWinName = "Windows Server 2003"
                         End Select
                     Case 6
                         Select Case ws.Version.Minor
 
                             Case 0
-                                macaw = "Windows Vista"
+                                strWinName = "Windows Vista"
 
                             Case 1
-                                macaw = "Windows 7"
+                                strWinName = "Windows 7"
                         End Select
 
-                    ' An NT major version 6 with a minor other than 0 or 1 leaves macaw empty
+                    ' An NT major version 6 with a minor other than 0 or 1 leaves strWinName empty
                     ' rather than "Unknown", so strAppData keeps its previous value.
                     Case Else
-                        macaw = "Unknown"
+                        strWinName = "Unknown"
                 End Select
             Case Else
-                macaw = "Unknown"
+                strWinName = "Unknown"
         End Select
 
-        If macaw = "Windows XP" Then
+        If strWinName = "Windows XP" Then
             strAppData = "C:\Documents and Settings\" & Environment.UserName & "\Application Data"
 
-        ElseIf macaw = "Windows Vista" Or macaw = "Windows 7" Or ws.Platform = PlatformID.Unix Then
+        ElseIf strWinName = "Windows Vista" Or strWinName = "Windows 7" Or ws.Platform = PlatformID.Unix Then
             strAppData = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
 
-        ElseIf macaw = "Unknown" Then
+        ElseIf strWinName = "Unknown" Then
             strAppData = ""
 
         End If
