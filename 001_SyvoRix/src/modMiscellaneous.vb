@@ -1117,7 +1117,7 @@ Module modMiscellaneous
         Dim strHold As Char
         Dim intPos(), intOldPos(), intNew() As Integer
         Dim int0 As Integer
-        Dim Wind As Integer
+        Dim intPart As Integer
         Dim blnNewAvailable As Boolean = False
 
         Try
@@ -1138,17 +1138,17 @@ Module modMiscellaneous
 
             If IsDBNull(intNew) Then Exit Try
 
-            For Wind = 0 To intPos.Length - 1
-                If Not IsDBNull(intPos(Wind)) Then
-                    int0 = intPos(Wind)
-                    intNew(Wind) = strOldVers.Substring(intEnd, int0 - intEnd - 1)
+            For intPart = 0 To intPos.Length - 1
+                If Not IsDBNull(intPos(intPart)) Then
+                    int0 = intPos(intPart)
+                    intNew(intPart) = strOldVers.Substring(intEnd, int0 - intEnd - 1)
                     intEnd = int0
                 End If
             Next
 
-            ' When the loop ends, Wind equals the number of dots, so the text after the last dot
+            ' When the loop ends, intPart equals the number of dots, so the text after the last dot
             ' goes into the last slot of the array.
-            intNew(Wind) = Trim(strOldVers.Substring(intEnd, strOldVers.Length - intEnd))
+            intNew(intPart) = Trim(strOldVers.Substring(intEnd, strOldVers.Length - intEnd))
 
 
             'Clear variables
@@ -1156,7 +1156,7 @@ Module modMiscellaneous
             i = 0
             intEnd = 0
             int0 = 0
-            Wind = 0
+            intPart = 0
 
             'Clear arrays
             Array.Clear(intPos, 0, intPos.Length)
@@ -1178,15 +1178,15 @@ Module modMiscellaneous
 
             If IsDBNull(intOldPos) Then Exit Try
 
-            For Wind = 0 To intPos.Length - 1
-                If Not IsDBNull(intPos(Wind)) Then
-                    int0 = intPos(Wind)
-                    intOldPos(Wind) = strCurrVers.Substring(intEnd, int0 - intEnd - 1)
+            For intPart = 0 To intPos.Length - 1
+                If Not IsDBNull(intPos(intPart)) Then
+                    int0 = intPos(intPart)
+                    intOldPos(intPart) = strCurrVers.Substring(intEnd, int0 - intEnd - 1)
                     intEnd = int0
                 End If
             Next
 
-            intOldPos(Wind) = Trim(strCurrVers.Substring(intEnd, strCurrVers.Length - intEnd))
+            intOldPos(intPart) = Trim(strCurrVers.Substring(intEnd, strCurrVers.Length - intEnd))
 
             'Compare arrays for new version
             If intOldPos(0) <> intNew(0) Then
