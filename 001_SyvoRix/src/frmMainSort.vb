@@ -122,13 +122,13 @@ Public Class frmMainSort
         End If
 
         'Do the Sort
-        Dim dvBookmarked As Data.DataView
+        Dim dvSorted As Data.DataView
         'Make the data view
-        dvBookmarked = New Data.DataView(tblSort)
+        dvSorted = New Data.DataView(tblSort)
         'Set sort
-        dvBookmarked.Sort = strDatabaseSort
+        dvSorted.Sort = strDatabaseSort
         'Put sorted data into grid
-        MainForm.dgvMain.DataSource = dvBookmarked
+        MainForm.dgvMain.DataSource = dvSorted
 
         'Clear possible saved sort positions and values
         DisableSort()
