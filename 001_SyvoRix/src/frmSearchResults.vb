@@ -85,7 +85,7 @@ Public Class frmSearchResults
     ''' </summary>
     Private Sub frmSearchResults_ClientSizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ClientSizeChanged
         Try
-            Dim I As Integer, intTotalWidth As Integer, intLargethand As Integer
+            Dim I As Integer, intTotalWidth As Integer, intLastVisible As Integer
             If Me.dgvSearchResults.Rows.Count < 1 Then
                 Exit Sub
             End If
@@ -94,11 +94,11 @@ Public Class frmSearchResults
                     If .Columns(I).Visible = True Then
                         .Columns(I).AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
                         intTotalWidth += .Columns(I).Width
-                        intLargethand = I
+                        intLastVisible = I
                     End If
                 Next
                 If intTotalWidth < .Width Then
-                    .Columns(intLargethand).AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+                    .Columns(intLastVisible).AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
                 End If
             End With
             Me.Refresh()
