@@ -13,7 +13,7 @@ Module modAdvancedSearch
         Dim iStart As Integer
         Dim iEnd As Integer
         Dim iRecordCount As Integer
-        Dim iCardinal As Integer
+        Dim iColumns As Integer
         Dim iTotalRecordFound As Integer = 0
         Dim bCaseInsensitive As Boolean = True
         Dim bWholeWord As Boolean = False
@@ -287,8 +287,8 @@ StartSelect:
                     .Columns(5).Name = "ID" : .Columns("ID").Visible = False
 
                     ' Six matches the ColumnCount set in Prepare_DGV_AdvancedSearch.
-                    iCardinal = 6
-                    For i As Integer = 0 To iCardinal - 1
+                    iColumns = 6
+                    For i As Integer = 0 To iColumns - 1
                         .Columns(i).AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
                         iTotalWidth += .Columns(i).Width
                     Next
@@ -296,7 +296,7 @@ StartSelect:
                     ' When all columns fit, column 4 (artist) takes up the spare width. For
                     ' example, a total of 600 in a grid 800 wide lets it grow by 200.
                     If iTotalWidth < .Width Then
-                        .Columns(iCardinal - 2).AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+                        .Columns(iColumns - 2).AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
                     End If
                 End With
             Else
