@@ -21,7 +21,7 @@ Public Class frmCustDialogMessage
             Exit Sub
         End If
         ' The caption must be usable as a file name, because it becomes the file name below.
-        Dim strFileAreas As String = Me.Text
+        Dim strFileName As String = Me.Text
         Dim folderPath As String
         ' A set default folder always wins; the folder picker opens only when the setting is
         ' empty.
@@ -50,7 +50,7 @@ Public Class frmCustDialogMessage
         End If
         ' The file is named after the form's caption and any existing file of that name is
         ' overwritten.
-        Dim fileWriter As StreamWriter = New StreamWriter(folderPath & "\" & strFileAreas & ".txt")
+        Dim fileWriter As StreamWriter = New StreamWriter(folderPath & "\" & strFileName & ".txt")
         ' The time stamp uses the current culture's date format.
         fileWriter.WriteLine("Changes as on: " & Now)
         fileWriter.WriteLine("")
@@ -59,6 +59,6 @@ Public Class frmCustDialogMessage
         End With
         fileWriter.Close()
         fileWriter.Dispose()
-        MessageBox.Show(strFileAreas & " was saved at " & folderPath & ".", "Text File Saved", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        MessageBox.Show(strFileName & " was saved at " & folderPath & ".", "Text File Saved", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 End Class
