@@ -1,7 +1,7 @@
 Imports Mono.Data.Sqlite
 
 ''' <summary>
-''' Export to Word, Excel and text, and printing (issue 7). The Word and Excel stand-ins write what
+''' Export to Word, Excel and text, and printing. The Word and Excel stand-ins write what
 ''' they were given to "SyvoRix Word|Excel *.txt" in the Documents folder; text files go to the
 ''' text file folder set here.
 ''' </summary>

@@ -3,7 +3,7 @@ Imports System.Reflection
 Imports Microsoft.Win32
 
 ''' <summary>
-''' Help, About, feedback mail, updates and activation (issue 12), with the stand-in web server and
+''' Help, About, feedback mail, updates and activation, with the stand-in web server and
 ''' mail sink of stubs/StandIns run in this process on free loopback ports.
 ''' </summary>
 Public Class HelpTests
