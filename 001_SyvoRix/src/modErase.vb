@@ -357,12 +357,12 @@ Module modErase
 
             ' Tools that need records are turned off only if the delete left the table empty.
             If MainForm.lblLoadedDB.Text = "Compressed Format Audio Index" Then
-                If g_dtMP3.Rows.Count = CInt(0) Then
+                If g_dtMP3.Rows.Count = 0 Then
                     'No data in the db, so nothing to do anyway.
                     Disable_For_Empty_DB()
                 End If
             ElseIf MainForm.lblLoadedDB.Text = "Compressed Format Video Index" Then
-                If g_dtVideoCol.Rows.Count = CInt(0) Then
+                If g_dtVideoCol.Rows.Count = 0 Then
                     'No data in the db, so nothing to do anyway.
                     Disable_For_Empty_DB()
                 End If
@@ -394,10 +394,10 @@ Module modErase
             End If
             ' Batch mode is not entered for an empty table.
             If MainForm.lblLoadedDB.Text = "Compressed Format Audio Index" And
-               g_dtMP3.Rows.Count = CInt(0) Then
+               g_dtMP3.Rows.Count = 0 Then
                 Exit Sub
             ElseIf MainForm.lblLoadedDB.Text = "Compressed Format Video Index" And
-               g_dtVideoCol.Rows.Count = CInt(0) Then
+               g_dtVideoCol.Rows.Count = 0 Then
                 Exit Sub
             End If
 
@@ -454,13 +454,13 @@ Module modErase
             ' Play and Add To List come back only for the audio or video index, and only when that
             ' table still has rows.
             If MainForm.lblLoadedDB.Text = "Compressed Format Audio Index" Then
-                If g_dtMP3.Rows.Count > CInt(0) Then
+                If g_dtMP3.Rows.Count > 0 Then
                     .tsbPlay.Enabled = True
                     .PlayTSMI.Enabled = True
                     .AddToListTSMI.Enabled = True
                 End If
             ElseIf MainForm.lblLoadedDB.Text = "Compressed Format Video Index" Then
-                If g_dtVideoCol.Rows.Count > CInt(0) Then
+                If g_dtVideoCol.Rows.Count > 0 Then
                     .tsbPlay.Enabled = True
                     .PlayTSMI.Enabled = True
                     .AddToListTSMI.Enabled = True
@@ -480,7 +480,7 @@ Module modErase
     Public Sub Batch_Delete()
         Try
             ' In select mode, an empty selection is refused before any prompt is shown.
-            If MainForm.dgvMain.SelectedRows.Count = CInt(0) And blnBatchDelSelect = True Then
+            If MainForm.dgvMain.SelectedRows.Count = 0 And blnBatchDelSelect = True Then
                 MessageBox.Show("No records are selected for deletion.", "Batch Delete", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
             End If
