@@ -422,7 +422,7 @@ Partial Public Class frmMP3Manager
             End With
 
             ' Get the tags
-            ImportFromTag(sFileArr, strVideoCategory, CBool(blnOverwrite), worker, e)
+            ImportFromTag(sFileArr, strVideoCategory, blnOverwrite, worker, e)
             ' Setting e.Cancel after a requested stop makes RunWorkerCompleted report the run as
             ' cancelled instead of reading a result.
             If worker.CancellationPending Then e.Cancel = True
