@@ -70,7 +70,7 @@ Partial Public Class frmDBManager
                 drowNewComSong.Item("Artist") = Trim(StrConv(txtVACompArtist.Text, VbStrConv.ProperCase))
                 drowNewComSong.Item("Album") = Trim(StrConv(cbVACompAlbum.Text, VbStrConv.ProperCase))
                 drowNewComSong.Item("Composer") = Trim(StrConv(txtVACompComposer.Text, VbStrConv.ProperCase))
-                drowNewComSong.Item("Media_Nr") = CStr(cbVACompMedNr.Text)
+                drowNewComSong.Item("Media_Nr") = cbVACompMedNr.Text
                 drowNewComSong.Item("Cover_Art") = lblDBManPicPath.Text
                 If checkVACDPersRec.Checked = True Then
                     ' Personal_Rec is text, either "Yes" or an empty string, not a Boolean.
@@ -170,11 +170,11 @@ Partial Public Class frmDBManager
                 ' cdp-123 " becomes "CDP-123".
                 drowNewCDCol.Item("Catalog_Number") = Trim(UCase(txtCDCatalogNr.Text))
                 ' Combo box values are stored as shown, without trimming or case conversion.
-                drowNewCDCol.Item("Distributor") = CStr(cbCDDistributor.Text)
-                drowNewCDCol.Item("Genre") = CStr(cbCDGenre.Text)
-                drowNewCDCol.Item("CD_Count") = CStr(cbCDCDQty.Text)
-                drowNewCDCol.Item("Release_Year") = CStr(cbCDYear.Text)
-                drowNewCDCol.Item("Country") = CStr(cbCDCountry.Text)
+                drowNewCDCol.Item("Distributor") = cbCDDistributor.Text
+                drowNewCDCol.Item("Genre") = cbCDGenre.Text
+                drowNewCDCol.Item("CD_Count") = cbCDCDQty.Text
+                drowNewCDCol.Item("Release_Year") = cbCDYear.Text
+                drowNewCDCol.Item("Country") = cbCDCountry.Text
                 drowNewCDCol.Item("Cover_Art") = lblDBManPicPath.Text
                 If checkCDPersRec.Checked = True Then
                     drowNewCDCol.Item("Personal_Rec") = "Yes"
@@ -254,21 +254,21 @@ Partial Public Class frmDBManager
                 drowNewDVDCol.Item("Title") = Trim(StrConv(txtDVDTitle.Text, VbStrConv.ProperCase))
                 drowNewDVDCol.Item("Director_Producer") = Trim(StrConv(txtDVDDirProd.Text, VbStrConv.ProperCase))
                 drowNewDVDCol.Item("Catalog_Number") = Trim(UCase(txtDVDCatalogNr.Text))
-                drowNewDVDCol.Item("Label") = CStr(cbDVDLabel.Text)
-                drowNewDVDCol.Item("Genre") = CStr(cbDVDGenre.Text)
-                drowNewDVDCol.Item("Disc_Count") = CStr(cbDVDQty.Text)
-                drowNewDVDCol.Item("Release_Year") = CStr(cbDVDYear.Text)
-                drowNewDVDCol.Item("Country") = CStr(cbDVDCountry.Text)
+                drowNewDVDCol.Item("Label") = cbDVDLabel.Text
+                drowNewDVDCol.Item("Genre") = cbDVDGenre.Text
+                drowNewDVDCol.Item("Disc_Count") = cbDVDQty.Text
+                drowNewDVDCol.Item("Release_Year") = cbDVDYear.Text
+                drowNewDVDCol.Item("Country") = cbDVDCountry.Text
                 drowNewDVDCol.Item("Cover_Art") = lblDBManPicPath.Text
-                drowNewDVDCol.Item("Media_Type") = CStr(cbDVDMediaType.Text)
-                drowNewDVDCol.Item("Rating") = CStr(cbDVDFilmRating.Text)
+                drowNewDVDCol.Item("Media_Type") = cbDVDMediaType.Text
+                drowNewDVDCol.Item("Rating") = cbDVDFilmRating.Text
                 ' The review fields come from form-level variables, not controls.
                 ' FilmReview_Variable_Reset clears them after a successful save.
-                drowNewDVDCol.Item("Review") = CStr(strReviewText)
-                drowNewDVDCol.Item("Summary") = CStr(strReviewSummary)
+                drowNewDVDCol.Item("Review") = strReviewText
+                drowNewDVDCol.Item("Summary") = strReviewSummary
                 ' Stars is the only numeric column set here; the other counts and years are stored
                 ' as text.
-                drowNewDVDCol.Item("Stars") = CInt(intStarCount)
+                drowNewDVDCol.Item("Stars") = intStarCount
 
                 If checkDVDPersRec.Checked = True Then
                     drowNewDVDCol.Item("Personal_Rec") = "Yes"
@@ -345,14 +345,14 @@ Partial Public Class frmDBManager
                 drowNewLPCol.Item("Album") = Trim(StrConv(txtLPAlbum.Text, VbStrConv.ProperCase))
                 drowNewLPCol.Item("Composer") = Trim(StrConv(txtLPComposer.Text, VbStrConv.ProperCase))
                 drowNewLPCol.Item("Catalog_Number") = Trim(UCase(txtLPCatalogNr.Text))
-                drowNewLPCol.Item("Distributor") = CStr(cbLPDistributor.Text)
-                drowNewLPCol.Item("Genre") = CStr(cbLPGenre.Text)
-                drowNewLPCol.Item("LP_Count") = CStr(cbLPLPQty.Text)
-                drowNewLPCol.Item("Release_Year") = CStr(cbLPYear.Text)
-                drowNewLPCol.Item("Country") = CStr(cbLPCountry.Text)
+                drowNewLPCol.Item("Distributor") = cbLPDistributor.Text
+                drowNewLPCol.Item("Genre") = cbLPGenre.Text
+                drowNewLPCol.Item("LP_Count") = cbLPLPQty.Text
+                drowNewLPCol.Item("Release_Year") = cbLPYear.Text
+                drowNewLPCol.Item("Country") = cbLPCountry.Text
                 drowNewLPCol.Item("Cover_Art") = lblDBManPicPath.Text
-                drowNewLPCol.Item("Diameter") = CStr(cbLPDiameter.Text)
-                drowNewLPCol.Item("RPM") = CStr(cbLPRPM.Text)
+                drowNewLPCol.Item("Diameter") = cbLPDiameter.Text
+                drowNewLPCol.Item("RPM") = cbLPRPM.Text
 
                 If checkLPCompilation.Checked = True Then
                     drowNewLPCol.Item("VA_Compilation") = "LP"
@@ -415,10 +415,10 @@ Partial Public Class frmDBManager
                 drowNewCassAuOri.Item("Artist") = Trim(StrConv(txtCassAuOrArtist.Text, VbStrConv.ProperCase))
                 drowNewCassAuOri.Item("Album") = Trim(StrConv(txtCassAuOrAlbum.Text, VbStrConv.ProperCase))
                 drowNewCassAuOri.Item("Composer") = Trim(StrConv(txtCassAuOrComposer.Text, VbStrConv.ProperCase))
-                drowNewCassAuOri.Item("Genre") = CStr(cbCassAuOrGenre.Text)
-                drowNewCassAuOri.Item("Tape_Count") = CStr(cbCassAuOrQty.Text)
-                drowNewCassAuOri.Item("Release_Year") = CStr(cbCassAuOrYear.Text)
-                drowNewCassAuOri.Item("Country") = CStr(cbCassAuOrCountry.Text)
+                drowNewCassAuOri.Item("Genre") = cbCassAuOrGenre.Text
+                drowNewCassAuOri.Item("Tape_Count") = cbCassAuOrQty.Text
+                drowNewCassAuOri.Item("Release_Year") = cbCassAuOrYear.Text
+                drowNewCassAuOri.Item("Country") = cbCassAuOrCountry.Text
 
                 If checkCassAuOrDiscStatus.Checked = True Then
                     ' On_Disc records the disc format the tape also exists on: "CD" here and "DVD"
@@ -489,15 +489,15 @@ Partial Public Class frmDBManager
                 drowNewCassViOri.Item("Director_Producer") = Trim(StrConv(txtCassViOrDirProd.Text, VbStrConv.ProperCase))
                 ' Description is stored as typed, with no trimming or case change.
                 drowNewCassViOri.Item("Description") = txtCassViOrDesc.Text
-                drowNewCassViOri.Item("Label") = CStr(cbCassViOrLabel.Text)
-                drowNewCassViOri.Item("Genre") = CStr(cbCassViOrGenre.Text)
-                drowNewCassViOri.Item("Tape_Count") = CStr(cbCassViOrQty.Text)
-                drowNewCassViOri.Item("Release_Year") = CStr(cbCassViOrYear.Text)
-                drowNewCassViOri.Item("Country") = CStr(cbCassViOrCountry.Text)
-                drowNewCassViOri.Item("Rating") = CStr(cbCassViOrRating.Text)
-                drowNewCassViOri.Item("Review") = CStr(strReviewText)
-                drowNewCassViOri.Item("Summary") = CStr(strReviewSummary)
-                drowNewCassViOri.Item("Stars") = CInt(intStarCount)
+                drowNewCassViOri.Item("Label") = cbCassViOrLabel.Text
+                drowNewCassViOri.Item("Genre") = cbCassViOrGenre.Text
+                drowNewCassViOri.Item("Tape_Count") = cbCassViOrQty.Text
+                drowNewCassViOri.Item("Release_Year") = cbCassViOrYear.Text
+                drowNewCassViOri.Item("Country") = cbCassViOrCountry.Text
+                drowNewCassViOri.Item("Rating") = cbCassViOrRating.Text
+                drowNewCassViOri.Item("Review") = strReviewText
+                drowNewCassViOri.Item("Summary") = strReviewSummary
+                drowNewCassViOri.Item("Stars") = intStarCount
 
                 If checkCassViOrDiscStatus.Checked = True Then
                     drowNewCassViOri.Item("On_Disc") = "DVD"
@@ -553,7 +553,7 @@ Partial Public Class frmDBManager
                 CopyImage(strCheckCovNext)
 
                 drowWishlist.Item("ID") = -1
-                drowWishlist.Item("List_Name") = CStr(cbWLList.Text)
+                drowWishlist.Item("List_Name") = cbWLList.Text
                 drowWishlist.Item("Artist") = Trim(StrConv(txtWLArtist.Text, VbStrConv.ProperCase))
                 drowWishlist.Item("Title") = Trim(StrConv(txtWLTitle.Text, VbStrConv.ProperCase))
                 ' The Info column is filled from txtWLAlbum as typed.
