@@ -1,5 +1,5 @@
 -- Main database of SyvoRix (amm_main_db.mdb): the 23 tables in the order the restore check
--- expects (frmOptions.8.vb), columns in the order the code reads them, and the seed rows.
+-- expects (frmOptions.BackupAndAlignment.vb), columns in the order the code reads them, and the seed rows.
 -- Build: sqlite3 amm_main_db.mdb < amm_main_db.sql
 
 CREATE TABLE Cassette_Audio_Custom (
