@@ -180,6 +180,24 @@ Public Class RecordTests
     End Sub
 
     <Fact>
+    Public Sub UpdateKeepsALowerCaseVariousArtistsACompilation()
+        RunProgram(Sub()
+                       StartProgram()
+                       Sql("INSERT INTO CDCol (Artist, Album, Catalog_Number, CD_Count, VA_Compilation) VALUES ('Various Artists', 'Now Hits 50', 'NOW 50', 1, 'CD')")
+                       Forms.MainForm.tsmiCD.PerformClick()
+                       SelectRow(0)
+                       WorkDialog(Of frmDBManager)(Sub(f)
+                                                       f.txtCDArtist.Text = "various artists "
+                                                       f.btnDBManUpdate.PerformClick()
+                                                   End Sub)
+
+                       Forms.MainForm.tsbRecordEdit.PerformClick()
+
+                       Assert.Equal("Various Artists|CD", Sql("SELECT Artist || '|' || VA_Compilation FROM CDCol"))
+                   End Sub)
+    End Sub
+
+    <Fact>
     Public Sub EditorRefusesAnEmptyArtistAndWarnsOfADuplicate()
         RunProgram(Sub()
                        StartProgram()
@@ -258,6 +276,21 @@ Public Class RecordTests
                            .tsbRecordEdit.PerformClick()
                            Assert.Equal("Philadelphia", Sql("SELECT Title FROM WishlistData WHERE Artist = 'Tom Hanks'"))
                            Assert.Equal(1, g_dtWishlists.Rows.Count)
+                           Assert.Equal("Filter: FILMS TO BUY", .lblStatusFilterIndex.Text)
+
+                           ' The options window gets the focus back (after a message box, say) before OK.
+                           .WLAllTSMI.PerformClick()
+                           Dim intItems As Integer = 0
+                           WorkDialog(Of frmWishlistOption)(Sub(f)
+                                                               Activate(f)
+                                                               f.optbtnWLDBSelChoose.Checked = True
+                                                               f.cbWishlistDBSelChoose.SelectedIndex = f.cbWishlistDBSelChoose.FindStringExact("FILMS TO BUY")
+                                                               Activate(f)
+                                                               intItems = f.cbWishlistDBSelChoose.Items.Count
+                                                               f.btnWishlistDSOK.PerformClick()
+                                                           End Sub)
+                           .tsmiWishlist.PerformClick()
+                           Assert.Equal(3, intItems)
                            Assert.Equal("Filter: FILMS TO BUY", .lblStatusFilterIndex.Text)
                        End With
                    End Sub)

@@ -9,7 +9,7 @@ Public Class frmSearchResults
 
 
     Private Sub dgvSearchResults_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvSearchResults.CellDoubleClick
-        If tslSearchResultsMain.Text = "Custom Database Search Results" Then
+        If tslSearchResultsMain.Text = "Custom Database Search Results" Or e.RowIndex < 0 Then
             Exit Sub
         End If
         GoToLocation_Search()
@@ -69,6 +69,10 @@ Public Class frmSearchResults
             End With
             Me.Refresh()
         Catch EX As Exception
+            With Me.lblStatusLoadSR
+                .Text = ""
+                .Image = Nothing
+            End With
             MessageBox.Show("Error: " & EX.Message, "Search Results Transfer Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
@@ -81,7 +85,7 @@ Public Class frmSearchResults
     ''' </summary>
     Private Sub frmSearchResults_ClientSizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ClientSizeChanged
         Try
-            Dim I As Integer, intTotalWidth As Integer, intLargethand As Integer
+            Dim I As Integer, intTotalWidth As Integer, intLastVisible As Integer
             If Me.dgvSearchResults.Rows.Count < 1 Then
                 Exit Sub
             End If
@@ -90,11 +94,11 @@ Public Class frmSearchResults
                     If .Columns(I).Visible = True Then
                         .Columns(I).AutoSizeMode = DataGridViewAutoSizeColumnMode.AllCells
                         intTotalWidth += .Columns(I).Width
-                        intLargethand = I
+                        intLastVisible = I
                     End If
                 Next
                 If intTotalWidth < .Width Then
-                    .Columns(intLargethand).AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+                    .Columns(intLastVisible).AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
                 End If
             End With
             Me.Refresh()
@@ -171,12 +175,14 @@ Public Class frmSearchResults
                             dcDataCol(0) = g_dtMP3.Columns("ID")
                             g_dtMP3.PrimaryKey = dcDataCol
                             g_dtMP3.Rows.Find(strRecID).Delete()
+                            RemoveHandler g_daMP3.RowUpdated, AddressOf OnRowDelete
                             AddHandler g_daMP3.RowUpdated, AddressOf OnRowDelete
                             g_daMP3.Update(g_dtMP3)
                         ElseIf .Rows(i).Cells("Database").Value = "VideoCol" Then
                             dcDataCol(0) = g_dtVideoCol.Columns("ID")
                             g_dtVideoCol.PrimaryKey = dcDataCol
                             g_dtVideoCol.Rows.Find(strRecID).Delete()
+                            RemoveHandler g_daVideoCol.RowUpdated, AddressOf OnRowDelete
                             AddHandler g_daVideoCol.RowUpdated, AddressOf OnRowDelete
                             g_daVideoCol.Update(g_dtVideoCol)
                         Else

@@ -230,6 +230,7 @@ Module modCustomDatabase
             End If
 
         Catch ex As Exception
+            MessageBox.Show("Error: " & ex.Message, "Custom Database Load Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             With MainForm.lblLoadedDB
                 .Text = ""
                 .Image = My.Resources.AMM_main_watermark_48 'Reset the watermark image.
@@ -348,7 +349,7 @@ Module modCustomDatabase
         Dim strIconPath As String
         Dim strDBName As String
         Dim drDataRow As DataRow
-        Dim stmImage As FileStream
+        Dim stmImage As FileStream = Nothing
         Dim imgIcon As Image
 
         Try
@@ -399,7 +400,9 @@ Module modCustomDatabase
                 If strIconPath.Length > 0 Then
 
                     stmImage = New FileStream(strIconPath, FileMode.Open, FileAccess.Read)
-                    imgIcon = Image.FromStream(stmImage)
+                    Using imgStream As Image = Image.FromStream(stmImage)
+                        imgIcon = New Bitmap(imgStream)
+                    End Using
 
                     'Set the image on the custom database form.
                     With frmCustomDB
@@ -452,7 +455,9 @@ Module modCustomDatabase
 
                     stmImage = New FileStream(strCDBIconForAll, FileMode.Open, FileAccess.Read)
 
-                    imgIcon = Image.FromStream(stmImage)
+                    Using imgStream As Image = Image.FromStream(stmImage)
+                        imgIcon = New Bitmap(imgStream)
+                    End Using
 
                     'Set the image on the custom database form.
                     With frmCustomDB
@@ -500,6 +505,7 @@ Module modCustomDatabase
             blnCustDBIconError = True
         Catch ex As Exception
             'Don't need a message to display.
+            If stmImage IsNot Nothing Then stmImage.Dispose()
         End Try
 
     End Sub
@@ -561,6 +567,7 @@ Module modCustomDatabase
                 c_dtCustDBName.Rows(intRowIndex)("Icon_Path") = ""
             End If
 
+            RemoveHandler c_daCustDBName.RowUpdated, AddressOf OnRowChange
             AddHandler c_daCustDBName.RowUpdated, AddressOf OnRowChange
             ' Rebuilds the generated commands for the current schema before the update.
             c_cbCustDBName.RefreshSchema()

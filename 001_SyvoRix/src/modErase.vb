@@ -38,6 +38,7 @@ Module modErase
                 'Delete it locally.
                 drDataRow.Delete()
                 'Add a RoeUpdated event handler delegate on the data adapter object.
+                RemoveHandler g_daMP3.RowUpdated, AddressOf OnRowDelete
                 AddHandler g_daMP3.RowUpdated, AddressOf OnRowDelete
                 'Refresh the command builder.
                 g_cbMP3.RefreshSchema()
@@ -113,6 +114,7 @@ Module modErase
                 'Delete it locally.
                 drDataRow.Delete()
                 'Add a RoeUpdated event handler delegate on the data adapter object.
+                RemoveHandler g_daRejects.RowUpdated, AddressOf OnRowDelete
                 AddHandler g_daRejects.RowUpdated, AddressOf OnRowDelete
                 'Refresh the command builder.
                 g_cbRejects.RefreshSchema()
@@ -190,6 +192,7 @@ Module modErase
                 'Delete it locally.
                 drDataRow.Delete()
                 'Add a RoeUpdated event handler delegate on the data adapter object.
+                RemoveHandler g_daWishlists.RowUpdated, AddressOf OnRowDelete
                 AddHandler g_daWishlists.RowUpdated, AddressOf OnRowDelete
                 'Refresh the command builder.
                 g_cbWishlists.RefreshSchema()
@@ -250,6 +253,7 @@ Module modErase
                 'Delete it locally.
                 drDataRow.Delete()
                 'Add a RoeUpdated event handler delegate on the data adapter object.
+                RemoveHandler g_daVideoCol.RowUpdated, AddressOf OnRowDelete
                 AddHandler g_daVideoCol.RowUpdated, AddressOf OnRowDelete
                 'Refresh the command builder.
                 g_cbVideoCol.RefreshSchema()
@@ -353,12 +357,12 @@ Module modErase
 
             ' Tools that need records are turned off only if the delete left the table empty.
             If MainForm.lblLoadedDB.Text = "Compressed Format Audio Index" Then
-                If g_dtMP3.Rows.Count = CInt(0) Then
+                If g_dtMP3.Rows.Count = 0 Then
                     'No data in the db, so nothing to do anyway.
                     Disable_For_Empty_DB()
                 End If
             ElseIf MainForm.lblLoadedDB.Text = "Compressed Format Video Index" Then
-                If g_dtVideoCol.Rows.Count = CInt(0) Then
+                If g_dtVideoCol.Rows.Count = 0 Then
                     'No data in the db, so nothing to do anyway.
                     Disable_For_Empty_DB()
                 End If
@@ -390,10 +394,10 @@ Module modErase
             End If
             ' Batch mode is not entered for an empty table.
             If MainForm.lblLoadedDB.Text = "Compressed Format Audio Index" And
-               g_dtMP3.Rows.Count = CInt(0) Then
+               g_dtMP3.Rows.Count = 0 Then
                 Exit Sub
             ElseIf MainForm.lblLoadedDB.Text = "Compressed Format Video Index" And
-               g_dtVideoCol.Rows.Count = CInt(0) Then
+               g_dtVideoCol.Rows.Count = 0 Then
                 Exit Sub
             End If
 
@@ -450,13 +454,13 @@ Module modErase
             ' Play and Add To List come back only for the audio or video index, and only when that
             ' table still has rows.
             If MainForm.lblLoadedDB.Text = "Compressed Format Audio Index" Then
-                If g_dtMP3.Rows.Count > CInt(0) Then
+                If g_dtMP3.Rows.Count > 0 Then
                     .tsbPlay.Enabled = True
                     .PlayTSMI.Enabled = True
                     .AddToListTSMI.Enabled = True
                 End If
             ElseIf MainForm.lblLoadedDB.Text = "Compressed Format Video Index" Then
-                If g_dtVideoCol.Rows.Count > CInt(0) Then
+                If g_dtVideoCol.Rows.Count > 0 Then
                     .tsbPlay.Enabled = True
                     .PlayTSMI.Enabled = True
                     .AddToListTSMI.Enabled = True
@@ -476,7 +480,7 @@ Module modErase
     Public Sub Batch_Delete()
         Try
             ' In select mode, an empty selection is refused before any prompt is shown.
-            If MainForm.dgvMain.SelectedRows.Count = CInt(0) And blnBatchDelSelect = True Then
+            If MainForm.dgvMain.SelectedRows.Count = 0 And blnBatchDelSelect = True Then
                 MessageBox.Show("No records are selected for deletion.", "Batch Delete", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 Exit Sub
             End If
@@ -619,6 +623,7 @@ Module modErase
                         'Delete it locally.
                         drDataRow.Delete()
                         'Add a RoeUpdated event handler delegate on the data adapter object.
+                        RemoveHandler g_daMP3.RowUpdated, AddressOf OnRowDelete
                         AddHandler g_daMP3.RowUpdated, AddressOf OnRowDelete
                         'Refresh the command builder.
                         g_cbMP3.RefreshSchema()
@@ -631,6 +636,7 @@ Module modErase
                         'Delete it locally.
                         drDataRow.Delete()
                         'Add a RoeUpdated event handler delegate on the data adapter object.
+                        RemoveHandler g_daVideoCol.RowUpdated, AddressOf OnRowDelete
                         AddHandler g_daVideoCol.RowUpdated, AddressOf OnRowDelete
                         'Refresh the command builder.
                         g_cbVideoCol.RefreshSchema()

@@ -171,7 +171,7 @@ Partial Public Class frmBatchEdit
                 ' Steps past a "<deleted>" entry to the following one, unless Genre is the
                 ' category being edited, where it stays selected. Changing SelectedIndex re-enters
                 ' this handler, so consecutive "<deleted>" entries are all skipped.
-                If cbBatchGenre.Text = "<deleted>" And cbBatchCategory.Text <> "Genre" Then
+                If cbBatchGenre.Text = "<deleted>" And cbBatchCategory.Text <> "Genre" And cbBatchGenre.SelectedIndex < cbBatchGenre.Items.Count - 1 Then
                     cbBatchGenre.SelectedIndex += 1
                 End If
             End If
@@ -184,7 +184,7 @@ Partial Public Class frmBatchEdit
             If cbBatchDistrLabel.Items.Count > 1 Then
                 ' Same skip rule as the genre list; the entry stays selected while Distributor,
                 ' Label or Era is the category being edited.
-                If cbBatchDistrLabel.Text = "<deleted>" And cbBatchCategory.Text <> "Distributor" And cbBatchCategory.Text <> "Label" And cbBatchCategory.Text <> "Era" Then
+                If cbBatchDistrLabel.Text = "<deleted>" And cbBatchCategory.Text <> "Distributor" And cbBatchCategory.Text <> "Label" And cbBatchCategory.Text <> "Era" And cbBatchDistrLabel.SelectedIndex < cbBatchDistrLabel.Items.Count - 1 Then
                     cbBatchDistrLabel.SelectedIndex += 1
                 End If
             End If
@@ -197,7 +197,7 @@ Partial Public Class frmBatchEdit
             If cbBatchTapeCnt.Items.Count > 1 Then
                 ' Same skip rule; it stays selected only while Media_Type is the category being
                 ' edited.
-                If cbBatchTapeCnt.Text = "<deleted>" And cbBatchCategory.Text <> "Media_Type" Then
+                If cbBatchTapeCnt.Text = "<deleted>" And cbBatchCategory.Text <> "Media_Type" And cbBatchTapeCnt.SelectedIndex < cbBatchTapeCnt.Items.Count - 1 Then
                     cbBatchTapeCnt.SelectedIndex += 1
                 End If
             End If
@@ -210,7 +210,7 @@ Partial Public Class frmBatchEdit
             If cbBatchVidCat.Items.Count > 1 Then
                 ' Same skip rule; it stays selected only while VideoCategory is the category being
                 ' edited.
-                If cbBatchVidCat.Text = "<deleted>" And cbBatchCategory.Text <> "VideoCategory" Then
+                If cbBatchVidCat.Text = "<deleted>" And cbBatchCategory.Text <> "VideoCategory" And cbBatchVidCat.SelectedIndex < cbBatchVidCat.Items.Count - 1 Then
                     cbBatchVidCat.SelectedIndex += 1
                 End If
             End If
@@ -228,7 +228,7 @@ Partial Public Class frmBatchEdit
 
     Private Sub dgvBatchEdit_CellDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgvBatchEdit.CellDoubleClick
         ' Without rows CurrentRow is Nothing, so this check comes before the cell lookup.
-        If dgvBatchEdit.Rows.Count = 0 Then Exit Sub
+        If dgvBatchEdit.Rows.Count = 0 Or e.RowIndex < 0 Then Exit Sub
 
         ' The cell is looked up by the column name shown in cbBatchChooseCol. An empty cell leaves
         ' the edit text unchanged.
@@ -429,7 +429,7 @@ Partial Public Class frmBatchEdit
                                   "All the records to be edited at the same time, must be in the same column of the open database."
             ' The label's own text is used as the format string, so it must contain placeholders
             ' {0} to {3} for the four version parts passed here.
-            .lblAboutOthersVersion.Text = String.Format(.lblAboutOthersVersion.Text, My.Application.Info.Version.Major, My.Application.Info.Version.MajorRevision, My.Application.Info.Version.Minor, My.Application.Info.Version.MinorRevision)
+            .lblAboutOthersVersion.Text = String.Format(.lblAboutOthersVersion.Text, My.Application.Info.Version.Major, My.Application.Info.Version.Minor, My.Application.Info.Version.Build, My.Application.Info.Version.Revision)
             .lblAboutOthersCopyright.Text = My.Application.Info.Copyright
             .lblAboutOthersMP3Link.Visible = False
             .ShowDialog()
