@@ -233,20 +233,6 @@ Partial Public Class frmOptions
         ' If either table is empty, there is nothing to compare and the search stops here.
         If g_dtCompSong.Rows.Count = 0 Or g_dtCDCol.Rows.Count = 0 Then
             tsslStatusCompSong.Text = "The databases contain no records."
-
-            If Not boolCompSongOpen Then
-                g_daCompSong = Nothing
-                g_cbCompSong = Nothing
-                g_dtCompSong.Clear()
-            End If
-
-            If Not boolCDColOpen Then
-                g_daCDCol = Nothing
-                g_cbCDCol = Nothing
-                g_dtCDCol.Clear()
-            End If
-
-            Exit Sub
         Else
             With Me
                 .tsslStatusCompSong.Text = ""
@@ -304,20 +290,20 @@ Partial Public Class frmOptions
                     .Columns(0).Name = "Compilations"
                 End With
             End If
+        End If
 
-            ' Only tables loaded by this method are released, so a table the main form already has
-            ' open stays filled.
-            If Not boolCompSongOpen Then
-                g_daCompSong = Nothing
-                g_cbCompSong = Nothing
-                g_dtCompSong.Clear()
-            End If
+        ' Only tables loaded by this method are released, also when one was empty, so a table the
+        ' main form already has open stays filled.
+        If Not boolCompSongOpen Then
+            g_daCompSong = Nothing
+            g_cbCompSong = Nothing
+            g_dtCompSong.Clear()
+        End If
 
-            If Not boolCDColOpen Then
-                g_daCDCol = Nothing
-                g_cbCDCol = Nothing
-                g_dtCDCol.Clear()
-            End If
+        If Not boolCDColOpen Then
+            g_daCDCol = Nothing
+            g_cbCDCol = Nothing
+            g_dtCDCol.Clear()
         End If
     End Sub
 
