@@ -137,7 +137,6 @@ Partial Public Class frmDBManager
 
     'Routine to zoom in on an image when the picture is clicked or when the enlarge image label is clicked 
     Public Sub Image_Zoom()
-        Dim myFileStream As FileStream
         Dim myImage As Image
 
         ' An empty path label means no picture is set, and nothing is shown.
@@ -146,14 +145,7 @@ Partial Public Class frmDBManager
         Else
             ' The image is read from the file last chosen in the dialog, not from the label text,
             ' opened read-only.
-            myFileStream = New FileStream(OpenFileDialogDBMan.FileName, FileMode.Open, FileAccess.Read)
-            Try
-                Using imgSource As Image = Bitmap.FromStream(myFileStream)
-                    myImage = New Bitmap(imgSource)
-                End Using
-            Finally
-                myFileStream.Dispose()
-            End Try
+            myImage = Load_Image_Copy(OpenFileDialogDBMan.FileName)
 
             With frmImageView
                 ' Focus starts on the zoom button of the image viewer.

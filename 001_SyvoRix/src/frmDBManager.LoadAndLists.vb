@@ -301,7 +301,6 @@ Partial Public Class frmDBManager
     '----- Show the page of the loaded collection and, when editing, fill it from the selected record
     Private Sub DetermineOpenDatabase()
         Dim strPage As String = ""
-        Dim fsImageFile As FileStream
 
         '----- Determine what is currently loaded
         strLoadedDB = My.Forms.MainForm.lblLoadedDB.Text
@@ -438,15 +437,8 @@ Partial Public Class frmDBManager
             '----- The stored cover art; CopyImage leaves an unchanged path as it is
             lblDBManPicPath.Text = .Cells("Cover_Art").Value.ToString
             If lblDBManPicPath.Text <> "" AndAlso File.Exists(lblDBManPicPath.Text) Then
-                fsImageFile = New FileStream(lblDBManPicPath.Text, FileMode.Open, FileAccess.Read)
                 pbDBManager.BackgroundImageLayout = ImageLayout.Zoom
-                Try
-                    Using imgStreamImage As Image = Image.FromStream(fsImageFile)
-                        pbDBManager.BackgroundImage = New Bitmap(imgStreamImage)
-                    End Using
-                Finally
-                    fsImageFile.Dispose()
-                End Try
+                pbDBManager.BackgroundImage = Load_Image_Copy(lblDBManPicPath.Text)
                 ' Image_Zoom opens the image from the dialog's file name.
                 OpenFileDialogDBMan.FileName = lblDBManPicPath.Text
             End If
@@ -562,7 +554,6 @@ Partial Public Class frmDBManager
     '----- Retrieve a selected image
     '-----(v1.3.9.0 - Updated with improved conversion methods)
     Private Sub btnDBManGetImage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDBManGetImage.Click
-        Dim fsImageFile As FileStream
         Dim imgLocalImage As Image
 
         Try
@@ -578,14 +569,7 @@ Partial Public Class frmDBManager
             With Me
                 '-----(1.3.9.0)
                 If OpenFileDialogDBMan.ShowDialog() <> Windows.Forms.DialogResult.Cancel Then
-                    fsImageFile = New FileStream(OpenFileDialogDBMan.FileName, FileMode.Open, FileAccess.Read)
-                    Try
-                        Using imgStreamImage As Image = Image.FromStream(fsImageFile)
-                            imgLocalImage = New Bitmap(imgStreamImage)
-                        End Using
-                    Finally
-                        fsImageFile.Dispose()
-                    End Try
+                    imgLocalImage = Load_Image_Copy(OpenFileDialogDBMan.FileName)
 
                     .pbDBManager.BackgroundImageLayout = ImageLayout.Zoom
 

@@ -349,7 +349,6 @@ Module modCustomDatabase
         Dim strIconPath As String
         Dim strDBName As String
         Dim drDataRow As DataRow
-        Dim stmImage As FileStream = Nothing
         Dim imgIcon As Image
 
         Try
@@ -399,10 +398,7 @@ Module modCustomDatabase
                 ' branch.
                 If strIconPath.Length > 0 Then
 
-                    stmImage = New FileStream(strIconPath, FileMode.Open, FileAccess.Read)
-                    Using imgStream As Image = Image.FromStream(stmImage)
-                        imgIcon = New Bitmap(imgStream)
-                    End Using
+                    imgIcon = Load_Image_Copy(strIconPath)
 
                     'Set the image on the custom database form.
                     With frmCustomDB
@@ -419,8 +415,6 @@ Module modCustomDatabase
                             .Refresh()
                         End If
                     End With
-
-                    stmImage.Dispose()
 
                     'Enable the remove icon button.
                     With frmCustomDB
@@ -453,11 +447,7 @@ Module modCustomDatabase
                 ElseIf My.Settings.CDBIconForAll <> "Default" And My.Settings.CDBIconForAll <> "" Then
                     strCDBIconForAll = My.Settings.CDBIconForAll
 
-                    stmImage = New FileStream(strCDBIconForAll, FileMode.Open, FileAccess.Read)
-
-                    Using imgStream As Image = Image.FromStream(stmImage)
-                        imgIcon = New Bitmap(imgStream)
-                    End Using
+                    imgIcon = Load_Image_Copy(strCDBIconForAll)
 
                     'Set the image on the custom database form.
                     With frmCustomDB
@@ -476,8 +466,6 @@ Module modCustomDatabase
                             .Refresh()
                         End If
                     End With
-
-                    stmImage.Dispose()
                 End If
             End If
 
@@ -505,7 +493,6 @@ Module modCustomDatabase
             blnCustDBIconError = True
         Catch ex As Exception
             'Don't need a message to display.
-            If stmImage IsNot Nothing Then stmImage.Dispose()
         End Try
 
     End Sub

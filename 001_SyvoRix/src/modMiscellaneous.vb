@@ -2,6 +2,18 @@ Imports System.Data.OleDb
 
 Module modMiscellaneous
 
+    ''' <summary>
+    ''' Reads an image file into a copy that needs neither the file nor its stream, so the file is
+    ''' closed again at once, also when it holds no image.
+    ''' </summary>
+    Public Function Load_Image_Copy(ByVal strPath As String) As Image
+        Using fsImage As New IO.FileStream(strPath, IO.FileMode.Open, IO.FileAccess.Read)
+            Using imgStream As Image = Image.FromStream(fsImage)
+                Return New Bitmap(imgStream)
+            End Using
+        End Using
+    End Function
+
     Public Sub ClearDataGrid()
 
         'Sub determines which elements to set to blank and clear.
