@@ -113,6 +113,31 @@ Friend Module Harness
         GetType(Form).GetMethod("OnActivated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {EventArgs.Empty})
     End Sub
 
+    Private Declare Function seteuid Lib "libc" (ByVal euid As UInteger) As Integer
+    Private Declare Function chmod Lib "libc" (ByVal strPath As String, ByVal mode As UInteger) As Integer
+
+    ''' <summary>
+    ''' A new folder in the temp folder that another user may read, with the given subfolders: the
+    ''' last one empty and only root may read it, the others anyone may change.
+    ''' </summary>
+    Public Function TreeWithALockedFolder(ByVal ParamArray strFolders As String()) As String
+        Dim strTree As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        For i As Integer = 0 To strFolders.Length - 1
+            chmod(Directory.CreateDirectory(Path.Combine(strTree, strFolders(i))).FullName, If(i < strFolders.Length - 1, &O777UI, 0UI))
+        Next
+        Return strTree
+    End Function
+
+    ''' <summary>Runs body as the user nobody (root reads a folder whatever its mode), then as root again.</summary>
+    Public Sub AsAnotherUser(ByVal body As Action)
+        seteuid(65534)
+        Try
+            body()
+        Finally
+            seteuid(0)
+        End Try
+    End Sub
+
     ''' <summary>Starts the program as a user does: the disclaimer, Accept, the splash screen's start-up, MainForm.</summary>
     Public Sub StartProgram()
         Forms.frmDisclaimer.Show()

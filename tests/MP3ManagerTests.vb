@@ -222,7 +222,21 @@ Public Class MP3ManagerTests
                            Assert.Equal(2, .dgvMP3.Rows.Count)
                            Assert.Equal("2 file(s) found.", .lblStatusMP3BarFileCount.Text)
                            Assert.Equal(2, .dgvMP3.SelectedRows.Count)
-                           End With
+
+                           ' With sub-folders, one that may not be read is reported and skipped.
+                           Dim strTree As String = TreeWithALockedFolder("sub", "locked")
+                           MakeMp3(strTree, "c.mp3")
+                           MakeMp3(Path.Combine(strTree, "sub"), "d.mp3")
+                           .checkMP3SubFolder.Checked = True
+                           .cbMP3Path.Text = strTree
+                           AsAnotherUser(Sub()
+                                             .tsbDMSearch.PerformClick()
+                                             WaitFor(.BackgroundWorkerFindFiles)
+                                         End Sub)
+                           Directory.Delete(strTree, True)
+                           Assert.Equal(2, .dgvMP3.Rows.Count)
+                           Assert.Contains("Access Denied Error: 1 folder(s) could not be accessed during the file search.", Dialogs)
+                       End With
                    End Sub)
     End Sub
 

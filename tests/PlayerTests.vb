@@ -117,6 +117,20 @@ Public Class PlayerTests
                        Forms.MainForm.DeletePlaylistTSMI.PerformClick()
 
                        Assert.Empty(Directory.GetFiles(strPlaylists, "*tempListAMM*.wpl"))
+
+                       ' A Desktop subfolder that may not be read does not keep My Music's playlists.
+                       Dim strTree As String = TreeWithALockedFolder("Music", Path.Combine("Desktop", "locked"))
+                       File.WriteAllText(Path.Combine(strTree, "Music", "tempListAMM.wpl"), "")
+                       Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", Path.Combine(strTree, "Desktop"))
+                       Environment.SetEnvironmentVariable("XDG_MUSIC_DIR", Path.Combine(strTree, "Music"))
+                       Try
+                           AsAnotherUser(AddressOf Forms.MainForm.DeletePlaylistTSMI.PerformClick)
+                           Assert.Empty(Directory.GetFiles(Path.Combine(strTree, "Music")))
+                       Finally
+                           Environment.SetEnvironmentVariable("XDG_DESKTOP_DIR", Nothing)
+                           Environment.SetEnvironmentVariable("XDG_MUSIC_DIR", Nothing)
+                           Directory.Delete(strTree, True)
+                       End Try
                    End Sub)
     End Sub
 

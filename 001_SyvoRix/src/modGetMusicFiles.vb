@@ -9,7 +9,8 @@ Module modGetMusicFiles
     ''' <summary>
     ''' Searches strPath for each extension pattern and returns the full paths found. Progress is
     ''' reported as 0 with the path, 1 with the count label, then 2. Returns Nothing when nothing
-    ''' matches, when cancelled before starting, or when an access-denied error is caught.
+    ''' matches, when cancelled before starting, or when strPath itself denies access. A subfolder
+    ''' that denies access is counted in intAccDeniedErr and skipped.
     ''' </summary>
     Function GetFilesByExtensions(ByVal strPath As String, ByVal searchType As Integer, ByVal colExtensions() As String, ByVal strFound As String, ByVal worker As System.ComponentModel.BackgroundWorker, ByVal e As System.ComponentModel.DoWorkEventArgs) As String()
 
@@ -43,13 +44,16 @@ Module modGetMusicFiles
                 'report progress at the beginning of this directory to update statusbar text
                 worker.ReportProgress(0, strPath)
 
+                ' The folder's files are listed once, each subfolder that denies access skipped.
+                Dim fiAllFiles() As FileInfo = FilesInFolder(diSource, strSearch)
+
                 'loop through extensions and find files
                 For Each extension As String In colExtensions
                     ' Empty slots in colExtensions are skipped rather than passed to GetFiles.
                     If extension IsNot Nothing Then
                         ' Windows matches the pattern without regard to case, the file systems here do
                         ' not: every file is listed and its name matched to the pattern in capitals.
-                        fiFiles = Array.FindAll(diSource.GetFiles("*", strSearch), Function(fi) UCase(fi.Name) Like UCase(extension))
+                        fiFiles = Array.FindAll(fiAllFiles, Function(fi) UCase(fi.Name) Like UCase(extension))
 
                         For Each fiSingleFile In fiFiles
                             fiFilesList.Add(fiSingleFile)
@@ -117,7 +121,7 @@ Module modGetMusicFiles
             End If
 
         Catch ex As Exception
-            ' Access-denied errors are recognised by message text and only counted in
+            ' Access denied to strPath itself is recognised by message text and only counted in
             ' intAccDeniedErr. Any other error is passed on to the search worker.
             If Left(Err.Description, 18) = "Access to the path" And Right(Err.Description, 7) = "denied." Then
                 intAccDeniedErr = intAccDeniedErr + 1
@@ -127,6 +131,24 @@ Module modGetMusicFiles
             End If
         End Try
 
+    End Function
+
+    ''' <summary>
+    ''' The files of diFolder, and with AllDirectories those of its subfolders; a subfolder that
+    ''' denies access is counted in intAccDeniedErr and left out.
+    ''' </summary>
+    Private Function FilesInFolder(ByVal diFolder As DirectoryInfo, ByVal strSearch As SearchOption) As FileInfo()
+        Dim fiList As New List(Of FileInfo)(diFolder.GetFiles("*"))
+        If strSearch = SearchOption.AllDirectories Then
+            For Each diSubFolder As DirectoryInfo In diFolder.GetDirectories()
+                Try
+                    fiList.AddRange(FilesInFolder(diSubFolder, strSearch))
+                Catch ex As UnauthorizedAccessException
+                    intAccDeniedErr = intAccDeniedErr + 1
+                End Try
+            Next
+        End If
+        Return fiList.ToArray()
     End Function
 
     ''' <summary>

@@ -406,8 +406,8 @@ Module modMediaPlayer
         arrPLDirs(0) = sWalkDir
         arrPLDirs(1) = sMyMusPath
 
-        ' Any exception, such as one from an unreadable subfolder, ends the search for all
-        ' remaining folders without a message.
+        ' An unreadable subfolder is skipped; any other exception, such as one from an unreadable
+        ' Desktop folder itself, ends the search for all remaining folders without a message.
         Try
             For i As Integer = 0 To 1
                 sDir = arrPLDirs(i)
@@ -440,7 +440,10 @@ Module modMediaPlayer
 
         ' Recursion depth follows the folder nesting.
         For Each d As IO.DirectoryInfo In aDir.GetDirectories()
-            WorkWithDirectory(d)
+            Try
+                WorkWithDirectory(d)
+            Catch ex As UnauthorizedAccessException
+            End Try
         Next
 
     End Sub

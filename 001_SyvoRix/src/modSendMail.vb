@@ -12,8 +12,9 @@ Module modSendMail
         Dim myHost As System.Net.IPHostEntry
         Try
             strMailAddr = "support@mailhost.example"
-            strEmail = "mailuser"
-            strPass = "YOUR_SMTP_PASSWORD"
+            ' The mail account's login comes from the settings, not from the program.
+            strEmail = My.Settings.SmtpUser
+            strPass = My.Settings.SmtpPassword
             ' Returns "" when the value is missing, but Nothing when the key itself does not
             ' exist.
             strLicenseKey = My.Computer.Registry.GetValue(c_strKeyName, "LicenseKey", "")

@@ -36,8 +36,9 @@ Module modWinVersion
 
     ''' <summary>
     ''' Sets strAppData from Environment.OSVersion. XP builds the Documents and Settings path, Vista,
-    ''' 7 and Unix (Mono) use the ApplicationData special folder, and any other "Unknown" clears
-    ''' it. Any other detected name leaves strAppData unchanged.
+    ''' 7, later NT 6 versions (8, and 10 as an unmanifested program sees it) and Unix (Mono) use
+    ''' the ApplicationData special folder, and any other "Unknown" clears it. Any other detected
+    ''' name leaves strAppData unchanged.
     ''' </summary>
     Public Sub WinVersion()
 
@@ -77,10 +78,11 @@ Module modWinVersion
 
                             Case 1
                                 strWinName = "Windows 7"
+
+                            Case Else
+                                strWinName = "Windows 8"
                         End Select
 
-                    ' An NT major version 6 with a minor other than 0 or 1 leaves strWinName empty
-                    ' rather than "Unknown", so strAppData keeps its previous value.
                     Case Else
                         strWinName = "Unknown"
                 End Select
@@ -91,7 +93,7 @@ Module modWinVersion
         If strWinName = "Windows XP" Then
             strAppData = "C:\Documents and Settings\" & Environment.UserName & "\Application Data"
 
-        ElseIf strWinName = "Windows Vista" Or strWinName = "Windows 7" Or ws.Platform = PlatformID.Unix Then
+        ElseIf strWinName = "Windows Vista" Or strWinName = "Windows 7" Or strWinName = "Windows 8" Or ws.Platform = PlatformID.Unix Then
             strAppData = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
 
         ElseIf strWinName = "Unknown" Then
